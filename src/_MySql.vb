@@ -1,0 +1,26 @@
+Imports MySql.Data
+Imports MySql.Data.MySqlClient
+Imports DevExpress.XtraEditors
+
+Friend Class _MySql
+
+    Private _MySqlServer As String = "172.24.44.200"
+    Private _MySqlUserId As String = "app_user"
+    Private _MySqlpassword As String = "YOUR_PASSWORD"
+    Private _MySqldatabase As String = "DIP_Servey"
+    ''' <summary>
+    ''' Built once from the fields above when the instance is created; the property getter returns
+    ''' this string.
+    ''' </summary>
+    Private V_MySqlConnectiongString As String = String.Format("Data Source={0}; Initial Catalog={1}; User ID={2}; Password={3};", _MySqlServer, _MySqldatabase, _MySqlUserId, _MySqlpassword)
+
+    Property _MySqlConnectiongString() As String
+        Get
+            Return V_MySqlConnectiongString
+        End Get
+        Set(ByVal value As String)
+
+        End Set
+    End Property
+    
+End Class
