@@ -19,7 +19,7 @@ Partial Public Class FrmAdd_Edit
         Dim _Mysqlcon As New SqlConnection()
         If _Mysqlcon.State = ConnectionState.Closed Then
             _Mysqlcon = New SqlConnection()
-            _Mysqlcon.ConnectionString = _MySqlConnectiongString
+            _Mysqlcon.ConnectionString = M._MySqlConnectiongString
             _Mysqlcon.Open()
         End If
 
@@ -30,7 +30,7 @@ Partial Public Class FrmAdd_Edit
             If V_variable.add_edit_show = "ADD" Then
                 ' The new Stock_Id is taken before anything is written, so the Insert below and
                 ' the attachment step both use this value.
-                TextEdit99.Text = BillNo("Stock_Id")
+                TextEdit99.Text = v.BillNo("Stock_Id")
 
                 ' Writes the issued id into BillRec. There is no Where clause, so every BillRec
                 ' row gets this value.
@@ -38,7 +38,7 @@ Partial Public Class FrmAdd_Edit
                 Dim _SqlCmd As SqlCommand
                 _SqlCmd = Nothing
                 _SqlCmd = New SqlCommand(cmdTxt, _Mysqlcon)
-                _SqlCmd.Parameters.AddWithValue("@Stock_Id", null2string(TextEdit99.Text))
+                _SqlCmd.Parameters.AddWithValue("@Stock_Id", v.null2string(TextEdit99.Text))
                 _SqlCmd.ExecuteNonQuery()
 
                 cmdTxt = "Insert into Stock("
@@ -110,51 +110,51 @@ Partial Public Class FrmAdd_Edit
             ' match the placeholders in whichever statement was built.
             crCmd.Parameters.Clear()
             With crCmd.Parameters
-                .AddWithValue("@Stock_Id", null2string(TextEdit99.Text))
-                .AddWithValue("@Stock_Kind", null2string(ComboBoxEdit1.Text))
-                .AddWithValue("@Stock_Regis", null2string(TextEdit18.Text))
-                .AddWithValue("@Stock_SerialNumber", null2string(TextEdit1.Text))
-                .AddWithValue("@Stock_methodName", null2string(ComboBoxEdit2.Text))
-                .AddWithValue("@Stock_Status", null2string(ComboBoxEdit3.Text))
-                .AddWithValue("@Stock_pee", null2string(TextEdit2.Text))
-                .AddWithValue("@Stock_values", text2number(TextEdit5.EditValue))
+                .AddWithValue("@Stock_Id", v.null2string(TextEdit99.Text))
+                .AddWithValue("@Stock_Kind", v.null2string(ComboBoxEdit1.Text))
+                .AddWithValue("@Stock_Regis", v.null2string(TextEdit18.Text))
+                .AddWithValue("@Stock_SerialNumber", v.null2string(TextEdit1.Text))
+                .AddWithValue("@Stock_methodName", v.null2string(ComboBoxEdit2.Text))
+                .AddWithValue("@Stock_Status", v.null2string(ComboBoxEdit3.Text))
+                .AddWithValue("@Stock_pee", v.null2string(TextEdit2.Text))
+                .AddWithValue("@Stock_values", v.text2number(TextEdit5.EditValue))
 
-                .AddWithValue("@Stock_Location_building", null2string(TextEdit4.Text))
-                .AddWithValue("@Stock_Location_class", null2string(TextEdit6.Text))
-                .AddWithValue("@Stock_Location_room", null2string(TextEdit7.Text))
+                .AddWithValue("@Stock_Location_building", v.null2string(TextEdit4.Text))
+                .AddWithValue("@Stock_Location_class", v.null2string(TextEdit6.Text))
+                .AddWithValue("@Stock_Location_room", v.null2string(TextEdit7.Text))
 
-                .AddWithValue("@Stock_operator_name", null2string(TextEdit23.Text))
-                .AddWithValue("@Stock_operator_position", null2string(TextEdit24.Text))
+                .AddWithValue("@Stock_operator_name", v.null2string(TextEdit23.Text))
+                .AddWithValue("@Stock_operator_position", v.null2string(TextEdit24.Text))
 
-                .AddWithValue("@Stock_note", null2string(MemoEdit3.Text))
+                .AddWithValue("@Stock_note", v.null2string(MemoEdit3.Text))
 
-                .AddWithValue("@GetMachineName", null2string(TextEdit8.Text))
-                .AddWithValue("@GetOSPlatform", null2string(TextEdit10.Text))
-                .AddWithValue("@IsOs64Bit", null2string(TextEdit21.Text))
+                .AddWithValue("@GetMachineName", v.null2string(TextEdit8.Text))
+                .AddWithValue("@GetOSPlatform", v.null2string(TextEdit10.Text))
+                .AddWithValue("@IsOs64Bit", v.null2string(TextEdit21.Text))
                 .AddWithValue("@DateRec", get_DateFormat(DateEdit2.EditValue, "ddmmyyyy"))
 
-                .AddWithValue("@GetOSFullName", null2string(TextEdit11.Text))
-                .AddWithValue("@GetOSVersion", null2string(TextEdit12.Text))
-                .AddWithValue("@getMacAddress", null2string(TextEdit13.Text))
-                .AddWithValue("@GetIPv4Address", null2string(TextEdit22.Text))
-                .AddWithValue("@GetTotalPhysicalMemory", text2number(TextEdit9.Text))
-                .AddWithValue("@CpuNameAndSeed", null2string(TextEdit15.Text))
-                .AddWithValue("@Manufacturer", null2string(TextEdit16.Text))
-                .AddWithValue("@Model", null2string(TextEdit17.Text))
-                .AddWithValue("@VgaCard", null2string(TextEdit19.Text))
-                .AddWithValue("@GetFormatDate", null2string(TextEdit20.Text))
-                .AddWithValue("@GetDriveSerialNumber", null2string(TextEdit14.Text))
-                .AddWithValue("@GetHdd", null2string(MemoEdit1.Text))
-                .AddWithValue("@GetNote", null2string(MemoEdit2.Text))
-                .AddWithValue("@GetStock_Regis", null2string(TextEdit3.Text))
+                .AddWithValue("@GetOSFullName", v.null2string(TextEdit11.Text))
+                .AddWithValue("@GetOSVersion", v.null2string(TextEdit12.Text))
+                .AddWithValue("@getMacAddress", v.null2string(TextEdit13.Text))
+                .AddWithValue("@GetIPv4Address", v.null2string(TextEdit22.Text))
+                .AddWithValue("@GetTotalPhysicalMemory", v.text2number(TextEdit9.Text))
+                .AddWithValue("@CpuNameAndSeed", v.null2string(TextEdit15.Text))
+                .AddWithValue("@Manufacturer", v.null2string(TextEdit16.Text))
+                .AddWithValue("@Model", v.null2string(TextEdit17.Text))
+                .AddWithValue("@VgaCard", v.null2string(TextEdit19.Text))
+                .AddWithValue("@GetFormatDate", v.null2string(TextEdit20.Text))
+                .AddWithValue("@GetDriveSerialNumber", v.null2string(TextEdit14.Text))
+                .AddWithValue("@GetHdd", v.null2string(MemoEdit1.Text))
+                .AddWithValue("@GetNote", v.null2string(MemoEdit2.Text))
+                .AddWithValue("@GetStock_Regis", v.null2string(TextEdit3.Text))
 
-                .AddWithValue("@SubDirect_Id", null2string(GridLookUpEdit1.EditValue))
-                .AddWithValue("@Computer_kind", null2string(ComboBoxEdit4.Text))
+                .AddWithValue("@SubDirect_Id", v.null2string(GridLookUpEdit1.EditValue))
+                .AddWithValue("@Computer_kind", v.null2string(ComboBoxEdit4.Text))
 
                 ' Stores the user name and the current date/time joined by a space, so the column
                 ' shows who last saved the record and when.
-                .AddWithValue("@User_1", null2string(MainMenu.user.Text) & " " & Now)
-                .AddWithValue("@datafrom", null2string(CheckedComboBoxEdit1.Text))
+                .AddWithValue("@User_1", v.null2string(MainMenu.user.Text) & " " & Now)
+                .AddWithValue("@datafrom", v.null2string(CheckedComboBoxEdit1.Text))
 
                 'ใช้ในการซ่อนข้อมูล
                 If RadioGroup1.SelectedIndex = 0 Then
@@ -222,13 +222,13 @@ Partial Public Class FrmAdd_Edit
     Private Sub TextEdit18_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles TextEdit18.Validating
 
         ' Codes shorter than 5 characters are not looked up.
-        If null2string(TextEdit18.Text).Length < 5 Then
+        If v.null2string(TextEdit18.Text).Length < 5 Then
             Exit Sub
         End If
 
         If _Mysqlcon.State = ConnectionState.Closed Then
             _Mysqlcon = New SqlConnection()
-            _Mysqlcon.ConnectionString = _MySqlConnectiongString
+            _Mysqlcon.ConnectionString = M._MySqlConnectiongString
             _Mysqlcon.Open()
         End If
 
@@ -242,7 +242,7 @@ Partial Public Class FrmAdd_Edit
         End If
 
         Dim _GradeAdpt As SqlDataAdapter = New SqlDataAdapter(strSQL, _Mysqlcon)
-        _GradeAdpt.SelectCommand.Parameters.AddWithValue("@Stock_Regis", null2string(TextEdit18.Text))
+        _GradeAdpt.SelectCommand.Parameters.AddWithValue("@Stock_Regis", v.null2string(TextEdit18.Text))
         If V_variable.add_edit_show <> "ADD" Then
             _GradeAdpt.SelectCommand.Parameters.AddWithValue("@Runrecno", V_variable.P_Number)
         End If
@@ -297,7 +297,7 @@ Partial Public Class FrmAdd_Edit
         If _MysqlconHis.State = ConnectionState.Closed Then
             _MysqlconHis.ConnectionString = Nothing
             _MysqlconHis = New SqlConnection()
-            _MysqlconHis.ConnectionString = _MySqlConnectiongString
+            _MysqlconHis.ConnectionString = M._MySqlConnectiongString
             _MysqlconHis.Open()
         End If
 
@@ -329,7 +329,7 @@ Partial Public Class FrmAdd_Edit
         _Strsql += " Where S.Direct_Id=D.Direct_Id"
 
         If V_variable.add_edit_show = "ADD" Then
-            If null2string(_Drsit("u_10")) <> "1" Then
+            If v.null2string(_Drsit("u_10")) <> "1" Then
                 _Strsql += " And D.Direct_Id=@Direct_Id"
             End If
         End If
@@ -381,7 +381,7 @@ Partial Public Class FrmAdd_Edit
     ''' is reverted to Old_did. With nothing selected, no check is made.
     ''' </summary>
     Private Sub GridLookUpEdit1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles GridLookUpEdit1.Validating
-        If null2string(_Drsit("u_10")) <> "1" Then
+        If v.null2string(_Drsit("u_10")) <> "1" Then
             Dim row As DataRowView = CType(GridLookUpEdit1.GetSelectedDataRow(), DataRowView)
             If IsNothing(row) Then
                 Exit Sub
@@ -391,7 +391,7 @@ Partial Public Class FrmAdd_Edit
                 Exit Sub
             End If
 
-            If null2string(current("Direct_Id")) <> null2string(MainMenu.Direct_Id.Text) Then
+            If v.null2string(current("Direct_Id")) <> v.null2string(MainMenu.Direct_Id.Text) Then
                 XtraMessageBox.Show("ไม่พบสิทธิ์บันทึกข้ามกองได้", "สิทธิ์", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 GridLookUpEdit1.EditValue = Old_did
             End If
@@ -403,10 +403,13 @@ Partial Public Class FrmAdd_Edit
         ' Keeps the current selection so it can be reselected after the list is reloaded.
         Dim Curren_value As String = GridLookUpEdit1.EditValue
         ' Setting the default form instance to Nothing makes the next access create a fresh
-        ' FrmSubDirect.
-        FrmSubDirect = Nothing
-        FrmSubDirect.ShowDialog()
-        FrmSubDirect = Nothing
+        ' FrmAddEditSubDirect, opened to add; the item form's own mode is restored afterwards.
+        Dim Mode_Save As String = add_edit_show
+        add_edit_show = "ADD"
+        FrmAddEditSubDirect = Nothing
+        FrmAddEditSubDirect.ShowDialog()
+        FrmAddEditSubDirect = Nothing
+        add_edit_show = Mode_Save
 
         AddDirec()
         GridLookUpEdit1.EditValue = Curren_value
@@ -422,8 +425,8 @@ Partial Public Class FrmAdd_Edit
     ''' and focus stays on it. Other kinds are not checked.
     ''' </summary>
     Private Sub ComboBoxEdit4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ComboBoxEdit4.Validating
-        If null2string(ComboBoxEdit1.Text).ToUpper = "Computer".ToUpper Then
-            If null2string(ComboBoxEdit4.EditValue).Length = 0 Then
+        If v.null2string(ComboBoxEdit1.Text).ToUpper = "Computer".ToUpper Then
+            If v.null2string(ComboBoxEdit4.EditValue).Length = 0 Then
                 e.Cancel = True
             Else
                 e.Cancel = False
@@ -526,7 +529,7 @@ Partial Public Class FrmAdd_Edit
 
         Try
             as400Conn = New SqlConnection
-            as400Conn.ConnectionString = _MySqlConnectiongString
+            as400Conn.ConnectionString = M._MySqlConnectiongString
             Try
                 as400Conn.Open()
             Catch ex As Exception
@@ -544,7 +547,7 @@ Partial Public Class FrmAdd_Edit
             Cmdtxt &= " Order by Runrecno"
 
             Dim da As SqlDataAdapter = New SqlDataAdapter(Cmdtxt, as400Conn)
-            da.SelectCommand.Parameters.AddWithValue("@Stock_Id", null2string(TextEdit99.Text))
+            da.SelectCommand.Parameters.AddWithValue("@Stock_Id", v.null2string(TextEdit99.Text))
             Dim dt As DataTable = New DataTable
 
             da.Fill(dt)
@@ -588,7 +591,7 @@ Partial Public Class FrmAdd_Edit
         XtraFrmBrower = Nothing
         ' The stored file name is appended to the file server base path and shown in the browser
         ' form.
-        Dim targetfile As String = "http://172.24.44.200:81/Stock_Filename/" & filename
+        Dim targetfile As String = My.Settings.FileServer & filename
         XtraFrmBrower.TextEdit2.Text = targetfile
 
         XtraFrmBrower.ShowDialog()
@@ -615,7 +618,7 @@ Partial Public Class FrmAdd_Edit
         If _MysqlconHis.State = ConnectionState.Closed Then
             _MysqlconHis.ConnectionString = Nothing
             _MysqlconHis = New SqlConnection()
-            _MysqlconHis.ConnectionString = _MySqlConnectiongString
+            _MysqlconHis.ConnectionString = M._MySqlConnectiongString
             _MysqlconHis.Open()
         End If
 

@@ -16,7 +16,7 @@ Friend Class LoginForm
     Dim Vpwd As String
     Dim SeverOrLocal As Boolean
     Dim Connection As String
-    Dim OleCn As New OleDb.OleDbConnection
+    Dim OleCn As New Odbc.OdbcConnection
 
     Sub New()
 

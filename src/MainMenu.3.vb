@@ -64,7 +64,7 @@ Partial Public Class MainMenu
         Dim UserDownload As String = ""
         Dim PassDownload As String = ""
         Template_Path = Application.StartupPath
-        Download_Path = "172.24.44.200/fileupdate/"
+        Download_Path = My.Settings.UpdatePath
         UserDownload = "win7"
         PassDownload = "<password>"
 

@@ -412,7 +412,7 @@ Partial Class MainMenu
         Me.Ipftp.Name = "Ipftp"
         Me.Ipftp.Size = New System.Drawing.Size(239, 16)
         Me.Ipftp.TabIndex = 37
-        Me.Ipftp.Text = "ftp://203.0.113.10:21/Stock_Filename/"
+        Me.Ipftp.Text = My.Settings.FtpFolder
         '
         'DriveSaveImageScan
         '

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports DevExpress.XtraEditors
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Partial Class Member_1
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -138,10 +138,10 @@ Partial Class Member_1
                 ' catch shows the message.
                 SqlStr = ""
             End If
-            Dim oCmd As OleDbCommand = Nothing
+            Dim oCmd As OdbcCommand = Nothing
             ' OLE DB binds "?" placeholders by position, not name, so the AddWithValue calls below
             ' must follow the column order of both statements exactly: 23 placeholders, 23 values.
-            oCmd = New OleDbCommand(SqlStr, OleCn)
+            oCmd = New OdbcCommand(SqlStr, OleCn)
             oCmd.Parameters.Clear()
             With oCmd.Parameters
                 Dim result As Byte() = V.ConvertImage(PictureEdit1.Image)

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports talteNia.DLL_Miridor
 Imports talteNia.DLL_Miridor.Servey
 
@@ -11,7 +11,7 @@ Module ModConnection
     ''' </summary>
     Public Connection As String
     Dim v As New Vfunction
-    Public OleCn As New OleDbConnection
+    Public OleCn As New OdbcConnection
 
 
     Function MS_Access_ConnectionString(ByVal NameMDB As Object) As String
@@ -26,14 +26,14 @@ Module ModConnection
         Return Connection
     End Function
     '----------------------------------------------------------
-    Public Ipaddress As String = "172.24.44.200"
-    Public Dataname As String = "DIP_Servey"
-    Public Vuid As String = "app_user"
-    Public Vpwd As String = "<DB_PASSWORD>"
+    Public Ipaddress As String = My.Settings.ServerAddress
+    Public Dataname As String = My.Settings.DatabaseName
+    Public Vuid As String = My.Settings.DatabaseUser
+    Public Vpwd As String = My.Settings.DatabasePassword
 
-    'ต่อ sqlserver
+    'ต่อ sqlserver (through the ODBC driver of the settings)
     Function MS_Sql_ConnectionString() As String
-        Connection = "Provider=SQLOLEDB;" & _
+        Connection = "Driver={" & My.Settings.OdbcDriver & "};" & _
                      "Server=" & Ipaddress & ";" & _
                      "Database=" & Dataname & ";" & _
                      "uid=" & Vuid & ";" & _

@@ -1,6 +1,6 @@
 Imports DevExpress.Utils
 Imports System.Data
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports DevExpress.Data.Filtering
 Imports MySql.Data.MySqlClient
 Imports DevExpress.Data
@@ -17,11 +17,11 @@ Public Class PrivotG_1
     Dim t As New System.Data.DataTable
     Dim M As New _MySql
     Dim _Mysqlcon As New SqlClient.SqlConnection
-    Dim cmd As New OleDbCommand
-    Dim cnobj As New OleDbConnection
+    Dim cmd As New OdbcCommand
+    Dim cnobj As New OdbcConnection
     Dim Dset As DataSet
     Dim DataBaseTable As DataTable
-    Dim DataAdapter As OleDbDataAdapter
+    Dim DataAdapter As OdbcDataAdapter
     Dim voption As String
 
     Public Sub New()

@@ -13,7 +13,7 @@ Imports DevExpress.XtraEditors.ViewInfo
 Imports DevExpress.XtraEditors.Drawing
 Imports DevExpress.XtraEditors.Utils
 Imports System
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports DevExpress.Office.Utils
 Imports talteNia.DLL_Miridor
 Imports talteNia.DLL_Miridor.Servey

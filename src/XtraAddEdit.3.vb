@@ -46,7 +46,7 @@ Partial Public Class XtraAddEdit
             End Try
             sqlquery = ""
             sqlquery = "Select * From tb10_nsw_lite_order"
-            sqlquery = sqlquery & " Where auto_no=" & text2number(TextEdit99.Text)
+            sqlquery = sqlquery & " Where auto_no=" & v.text2number(TextEdit99.Text)
             sqlquery = sqlquery & voption
             da = New MySqlDataAdapter(sqlquery, MySqlConn)
             dt = New DataTable
@@ -71,16 +71,16 @@ Partial Public Class XtraAddEdit
 
             ' Entry 1 of SetupExcelName.txt is the workbook path and entry 2 the sheet. Entries 3
             ' and 4 are the documents opened for each button.
-            oBook = oApp.Workbooks.Open(ReadTxtFile("SetupExcelName.txt", 1))
-            oSheet = oBook.Worksheets(ReadTxtFile("SetupExcelName.txt", 2))
+            oBook = oApp.Workbooks.Open(v.ReadTxtFile("SetupExcelName.txt", 1))
+            oSheet = oBook.Worksheets(v.ReadTxtFile("SetupExcelName.txt", 2))
             oApp.Visible = False
 
             ' All values go to row 2, columns 2 to 18. Columns 3 and 11 to 18 come from form
             ' fields, not the order row, so the template layout must follow this column order.
             With dt.Rows(0)
-                oSheet.cells(2, 2) = null2string(.Item("trader_name"))
-                oSheet.cells(2, 3) = null2string(TextEdit21.Text)
-                oSheet.cells(2, 4) = null2string(.Item("order_refer"))
+                oSheet.cells(2, 2) = v.null2string(.Item("trader_name"))
+                oSheet.cells(2, 3) = v.null2string(TextEdit21.Text)
+                oSheet.cells(2, 4) = v.null2string(.Item("order_refer"))
                 ' A null or unparsable value leaves the cell blank. "d MMMM yyyy" follows the
                 ' current culture: the day has no leading zero and the month name is written in
                 ' full. Under a Thai culture with its Buddhist calendar, the year is the
@@ -91,24 +91,24 @@ Partial Public Class XtraAddEdit
                 Else
                     oSheet.cells(2, 5) = ""
                 End If
-                oSheet.cells(2, 6) = null2string(.Item("order_invoice"))
+                oSheet.cells(2, 6) = v.null2string(.Item("order_invoice"))
                 If IsDate(.Item("order_invoice_date").ToString) Then
                     Dim n As Date = .Item("order_invoice_date").ToString
                     oSheet.cells(2, 7) = n.ToString("d MMMM yyyy")
                 Else
                     oSheet.cells(2, 7) = ""
                 End If
-                oSheet.cells(2, 8) = null2string(.Item("order_detial"))
-                oSheet.cells(2, 9) = null2string(.Item("order_detail_no"))
-                oSheet.cells(2, 10) = null2string(.Item("order_tis"))
-                oSheet.cells(2, 11) = null2string(MemoEdit1.Text)
-                oSheet.cells(2, 12) = null2string(TextEdit4.Text)
-                oSheet.cells(2, 13) = null2string(TextEdit6.Text)
-                oSheet.cells(2, 14) = null2string(TextEdit8.Text)
-                oSheet.cells(2, 15) = null2string(TextEdit1.Text)
-                oSheet.cells(2, 16) = null2string(TextEdit11.Text)
-                oSheet.cells(2, 17) = null2string(TextEdit12.Text)
-                oSheet.cells(2, 18) = null2string(TextEdit13.Text)
+                oSheet.cells(2, 8) = v.null2string(.Item("order_detial"))
+                oSheet.cells(2, 9) = v.null2string(.Item("order_detail_no"))
+                oSheet.cells(2, 10) = v.null2string(.Item("order_tis"))
+                oSheet.cells(2, 11) = v.null2string(MemoEdit1.Text)
+                oSheet.cells(2, 12) = v.null2string(TextEdit4.Text)
+                oSheet.cells(2, 13) = v.null2string(TextEdit6.Text)
+                oSheet.cells(2, 14) = v.null2string(TextEdit8.Text)
+                oSheet.cells(2, 15) = v.null2string(TextEdit1.Text)
+                oSheet.cells(2, 16) = v.null2string(TextEdit11.Text)
+                oSheet.cells(2, 17) = v.null2string(TextEdit12.Text)
+                oSheet.cells(2, 18) = v.null2string(TextEdit13.Text)
             End With
 
             ' The workbook is saved and closed before Excel quits. References are then released
@@ -129,9 +129,9 @@ Partial Public Class XtraAddEdit
             ' Name is read late-bound. Both sides are upper-cased, so the match ignores case.
             Dim name As String = sender.name.ToString.ToUpper
             If name = "SimpleButton2".ToUpper Then
-                System.Diagnostics.Process.Start(ReadTxtFile("SetupExcelName.txt", 3))
+                System.Diagnostics.Process.Start(v.ReadTxtFile("SetupExcelName.txt", 3))
             ElseIf name = "SimpleButton3".ToUpper Then
-                System.Diagnostics.Process.Start(ReadTxtFile("SetupExcelName.txt", 4))
+                System.Diagnostics.Process.Start(v.ReadTxtFile("SetupExcelName.txt", 4))
             End If
 
 
@@ -154,26 +154,26 @@ Partial Public Class XtraAddEdit
                 ' The "?" placeholders bind by position, so values must be added in the same order
                 ' as the column list. The empty parameter names carry no meaning.
                 With cmd.Parameters
-                    .AddWithValue("", get_date(DateEdit1.EditValue, TimeEdit1.Text))
-                    .AddWithValue("", null2string(TextEdit13.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit1.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit4.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit6.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit8.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit11.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit12.Text.ToString))
-                    .AddWithValue("", null2string(TextEdit14.Text.ToString))
-                    .AddWithValue("", null2string(MemoEdit4.Text.ToString))
+                    .AddWithValue("", v.get_date(DateEdit1.EditValue, TimeEdit1.Text))
+                    .AddWithValue("", v.null2string(TextEdit13.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit1.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit4.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit6.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit8.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit11.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit12.Text.ToString))
+                    .AddWithValue("", v.null2string(TextEdit14.Text.ToString))
+                    .AddWithValue("", v.null2string(MemoEdit4.Text.ToString))
                     ' SimpleButton2 stores "แบบที่ 1". Any other sender stores "แบบที่ 2".
                     If sender.name.ToString.ToUpper = "SimpleButton2".ToUpper Then
                         .AddWithValue("", "แบบที่ 1")
                     Else
                         .AddWithValue("", "แบบที่ 2")
                     End If
-                    .AddWithValue("", get_date(DateEdit6.EditValue))
-                    .AddWithValue("", null2string(TextEdit20.Text))
-                    .AddWithValue("", null2string(MainMenu.user.Text) & " " & Now.ToString("dd/MM/yy hh:mm"))
-                    .AddWithValue("", get_date(DateEdit8.EditValue))
+                    .AddWithValue("", v.get_date(DateEdit6.EditValue))
+                    .AddWithValue("", v.null2string(TextEdit20.Text))
+                    .AddWithValue("", v.null2string(MainMenu.user.Text) & " " & Now.ToString("dd/MM/yy hh:mm"))
+                    .AddWithValue("", v.get_date(DateEdit8.EditValue))
                 End With
                 cmd.ExecuteNonQuery()
 
@@ -186,10 +186,10 @@ Partial Public Class XtraAddEdit
                 cmd = New MySqlCommand(sqlquery, MySqlConn)
                 cmd.Parameters.Clear()
                 With cmd.Parameters
-                    .AddWithValue("", get_date(DateEdit6.EditValue))
-                    .AddWithValue("", null2string(TextEdit20.Text))
-                    .AddWithValue("", get_date(DateEdit8.EditValue))
-                    .AddWithValue("", null2string(TextEdit9.Text))
+                    .AddWithValue("", v.get_date(DateEdit6.EditValue))
+                    .AddWithValue("", v.null2string(TextEdit20.Text))
+                    .AddWithValue("", v.get_date(DateEdit8.EditValue))
+                    .AddWithValue("", v.null2string(TextEdit9.Text))
                 End With
                 cmd.ExecuteNonQuery()
 
@@ -199,12 +199,12 @@ Partial Public Class XtraAddEdit
 
                 ChkAddAutoCompleteStringCollection = False
                 ' Only names longer than five characters are kept in the operator list.
-                If null2string(TextEdit1.Text).Length > 5 Then
+                If v.null2string(TextEdit1.Text).Length > 5 Then
 
                     sqlquery = "Select Runrecno From tb10_nsw_lite_operator"
                     sqlquery = sqlquery & " Where name=?"
                     da = New MySqlDataAdapter(sqlquery, MySqlConn)
-                    da.SelectCommand.Parameters.AddWithValue("", null2string(TextEdit1.Text))
+                    da.SelectCommand.Parameters.AddWithValue("", v.null2string(TextEdit1.Text))
                     dt = Nothing
                     dt = New DataTable
                     dt.Clear()
@@ -232,13 +232,13 @@ Partial Public Class XtraAddEdit
                     MyCommand = New MySqlCommand(sqlquery, MySqlConn)
                     MyCommand.Parameters.Clear()
                     With MyCommand.Parameters
-                        .AddWithValue("", null2string(TextEdit1.Text.ToString))
-                        .AddWithValue("", null2string(TextEdit4.Text.ToString))
-                        .AddWithValue("", null2string(TextEdit6.Text.ToString))
-                        .AddWithValue("", null2string(TextEdit8.Text.ToString))
-                        .AddWithValue("", null2string(TextEdit11.Text.ToString))
-                        .AddWithValue("", null2string(TextEdit12.Text.ToString))
-                        .AddWithValue("", null2string(TextEdit14.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit1.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit4.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit6.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit8.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit11.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit12.Text.ToString))
+                        .AddWithValue("", v.null2string(TextEdit14.Text.ToString))
                     End With
                     MyCommand.ExecuteNonQuery()
 
@@ -274,8 +274,8 @@ Partial Public Class XtraAddEdit
         w.CreateWaitDialog("", "")
         ' MaskBox.Clear() empties the box, so the typed text is kept first and put back
         ' afterwards.
-        Dim TextEdit1_ As String = null2string(TextEdit1.Text)
-        Dim TextEdit16_ As String = null2string(TextEdit16.Text)
+        Dim TextEdit1_ As String = v.null2string(TextEdit1.Text)
+        Dim TextEdit16_ As String = v.null2string(TextEdit16.Text)
         Dim MySqlConn = New MySqlConnection
         MySqlConn.ConnectionString = M._MySqlConnectiongString
         Try
@@ -329,7 +329,7 @@ Partial Public Class XtraAddEdit
             autoList.Add(dt.Rows(cnt).Item("prename_trader"))
         Next
 
-        Dim TextEditnull2string As String = null2string(TextEdit21.Text)
+        Dim TextEditnull2string As String = v.null2string(TextEdit21.Text)
         TextEdit21.MaskBox.Clear()
         TextEdit21.MaskBox.AutoCompleteSource = AutoCompleteSource.CustomSource
         TextEdit21.MaskBox.AutoCompleteMode = AutoCompleteMode.SuggestAppend
@@ -394,7 +394,7 @@ Partial Public Class XtraAddEdit
 
         ' The file lands in c:\TempPdf. The viewer path below uses lower case, which Windows
         ' treats as the same folder.
-        WebDownloadFile("c:\TempPdf", file_name, MainMenu.Ipftp.Text, "admin", "PLACEHOLDER_FTP_PASSWORD")
+        v.WebDownloadFile("c:\TempPdf", file_name, MainMenu.Ipftp.Text, "admin", "PLACEHOLDER_FTP_PASSWORD")
 
         w.CloseWaitDialog()
         Me.Cursor = Cursors.Default
@@ -426,7 +426,7 @@ Partial Public Class XtraAddEdit
         End If
 
         XtraFrmBrower = Nothing
-        Dim url As String = "http://appdb.example/app_dev/p10_nswlite/File/" & file_name
+        Dim url As String = My.Settings.OrderFileServer & file_name
         XtraFrmBrower.TextEdit2.Text = url
         XtraFrmBrower.ShowDialog()
         XtraFrmBrower = Nothing
@@ -437,7 +437,7 @@ Partial Public Class XtraAddEdit
     ''' leaves the field.
     ''' </summary>
     Private Sub TextEdit1_Validating(sender As Object, e As CancelEventArgs) Handles TextEdit1.Validating
-        If null2string(TextEdit1.Text).Length < 5 Then
+        If v.null2string(TextEdit1.Text).Length < 5 Then
             Exit Sub
         End If
         Dim MySqlConn As MySqlConnection
@@ -462,7 +462,7 @@ Partial Public Class XtraAddEdit
         sqlquery = sqlquery & " Where 1=1"
         sqlquery = sqlquery & " And name=?"
         da = New MySqlDataAdapter(sqlquery, MySqlConn)
-        da.SelectCommand.Parameters.AddWithValue("", null2string(TextEdit1.Text))
+        da.SelectCommand.Parameters.AddWithValue("", v.null2string(TextEdit1.Text))
         dt = New DataTable
         da.Fill(dt)
 
@@ -472,12 +472,12 @@ Partial Public Class XtraAddEdit
         ' no row matches.
         If dt.Rows.Count > 0 Then
             With dt.Rows(0)
-                TextEdit4.Text = null2string(.Item("sub_did"))
-                TextEdit6.Text = null2string(.Item("sub_did_number"))
-                TextEdit8.Text = null2string(.Item("group_number"))
-                TextEdit11.Text = null2string(.Item("group_tel"))
-                TextEdit12.Text = null2string(.Item("mobilephone"))
-                TextEdit14.Text = null2string(.Item("fax"))
+                TextEdit4.Text = v.null2string(.Item("sub_did"))
+                TextEdit6.Text = v.null2string(.Item("sub_did_number"))
+                TextEdit8.Text = v.null2string(.Item("group_number"))
+                TextEdit11.Text = v.null2string(.Item("group_tel"))
+                TextEdit12.Text = v.null2string(.Item("mobilephone"))
+                TextEdit14.Text = v.null2string(.Item("fax"))
             End With
 
         Else
@@ -491,7 +491,7 @@ Partial Public Class XtraAddEdit
     End Sub
 
     Private Sub TextEdit1_GotFocus(sender As Object, e As EventArgs) Handles TextEdit1.GotFocus
-        ThaiOrEngl("Thai")
+        v.ThaiOrEngl("Thai")
     End Sub
 
     ''' <summary>
@@ -521,7 +521,7 @@ Partial Public Class XtraAddEdit
             sqlquery = sqlquery & " Order by Runrecno"
 
             Dim da As New MySqlDataAdapter(sqlquery, MySqlConn)
-            da.SelectCommand.Parameters.AddWithValue("", null2string(TextEdit9.Text))
+            da.SelectCommand.Parameters.AddWithValue("", v.null2string(TextEdit9.Text))
             Dim dt As New DataTable
             da.Fill(dt)
 

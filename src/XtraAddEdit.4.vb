@@ -243,7 +243,7 @@ Partial Public Class XtraAddEdit
             SmtpMail.Port = 587 ' Gmail works on this port
             ' SmtpClient starts TLS on the port-587 session only when EnableSsl is set.
             SmtpMail.EnableSsl = True
-            SmtpMail.Host = "smtp.gmail.com"
+            SmtpMail.Host = My.Settings.SmtpHost
 
             'สร้างเนื้อหา
             email = New MailMessage
@@ -400,7 +400,7 @@ Partial Public Class XtraAddEdit
             End With
 
 
-            Dim smtpp As New System.Net.Mail.SmtpClient("smtp.gmail.com")
+            Dim smtpp As New System.Net.Mail.SmtpClient(My.Settings.SmtpHost)
 
             With smtpp
                 .UseDefaultCredentials = False

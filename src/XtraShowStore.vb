@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Base
 Imports System.IO
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports System.IO.Directory
 Imports System.IO.Path
 Imports MySql.Data.MySqlClient

@@ -2,12 +2,12 @@ Imports MySql.Data
 Imports MySql.Data.MySqlClient
 Imports DevExpress.XtraEditors
 
-Friend Class _MySql
+Public Class _MySql
 
-    Private _MySqlServer As String = "172.24.44.200"
-    Private _MySqlUserId As String = "app_user"
-    Private _MySqlpassword As String = "YOUR_PASSWORD"
-    Private _MySqldatabase As String = "DIP_Servey"
+    Private _MySqlServer As String = My.Settings.ServerAddress
+    Private _MySqlUserId As String = My.Settings.DatabaseUser
+    Private _MySqlpassword As String = My.Settings.DatabasePassword
+    Private _MySqldatabase As String = My.Settings.DatabaseName
     ''' <summary>
     ''' Built once from the fields above when the instance is created; the property getter returns
     ''' this string.
