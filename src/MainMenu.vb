@@ -48,8 +48,8 @@ Partial Public Class MainMenu
     Friend WithEvents subname As System.Windows.Forms.Label
     Friend WithEvents didname As System.Windows.Forms.Label
 
-    Dim M As _MySql
-    Dim v As Vfunction
+    Dim M As New _MySql
+    Dim v As New Vfunction
     Dim H As HideDesktopIcon
     Dim HT As HideTaskbar
     ''' <summary>
@@ -58,8 +58,8 @@ Partial Public Class MainMenu
     Dim IsHide As Boolean
     ''' <summary>
     ''' This field uses System.Data.SqlClient, so it connects through the ADO.NET SQL Server
-    ''' provider. It is Nothing until code assigns it, and Dispose does not close it.
+    ''' provider. It starts closed, and Dispose does not close it.
     ''' </summary>
-    Dim _Mysqlcon As SqlConnection
+    Dim _Mysqlcon As New SqlConnection
 
 End Class

@@ -1,0 +1,25 @@
+' Stand-in for the DevExpress PDF viewer. Rendering a PDF is a renderer's work, so this plain
+' viewer loads the file and shows what it can of it: its name, size, page count and the text
+' that stands uncompressed in it.
+Imports System.Text.RegularExpressions
+
+Namespace DevExpress.XtraPdfViewer
+    Public Class PdfViewer
+        Inherits TextBox
+        Public Sub New()
+            Multiline = True
+            Me.ReadOnly = True
+            ScrollBars = ScrollBars.Both
+        End Sub
+
+        ''' <summary>The number of pages of the loaded document.</summary>
+        Public Property PageCount As Integer
+
+        Public Sub LoadDocument(path As String)
+            Dim raw = IO.File.ReadAllText(path, System.Text.Encoding.GetEncoding("ISO-8859-1"))
+            PageCount = Regex.Matches(raw, "/Type\s*/Page[^s]").Count
+            Dim words = Regex.Matches(raw, "\(([^)]*)\)\s*Tj").Cast(Of Match).Select(Function(m) m.Groups(1).Value)
+            Me.Text = IO.Path.GetFileName(path) & " - " & New IO.FileInfo(path).Length & " bytes, " & PageCount & " page(s)" & vbCrLf & vbCrLf & String.Join(vbCrLf, words)
+        End Sub
+    End Class
+End Namespace

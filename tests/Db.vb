@@ -1,0 +1,42 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>The test database: reloaded from the shipped schema and seed, and read back directly.</summary>
+Public Class Db
+    Private Shared ReadOnly Settings As Global.talteNia.My.MySettings = Global.talteNia.My.MySettings.Default
+    Private Shared ReadOnly Server As String = "Server=" & Settings.ServerAddress & ";Port=3306;User ID=" & Settings.DatabaseUser & ";Password=" & Settings.DatabasePassword & ";CharSet=utf8mb4;"
+    Private Shared ReadOnly Name As String = Settings.DatabaseName
+    Private Shared ReadOnly SqlFolder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Database")
+
+    ''' <summary>Drops the settings' database and loads schema.sql and seed.sql again.</summary>
+    Public Shared Sub Reset()
+        Using cn As New MySqlConnection(Server)
+            cn.Open()
+            Dim cmd As New MySqlCommand("DROP DATABASE IF EXISTS " & Name & "; CREATE DATABASE " & Name & " CHARACTER SET utf8mb4; USE " & Name & ";", cn)
+            cmd.ExecuteNonQuery()
+            For Each f In {"schema.sql", "seed.sql"}
+                Dim script As New MySqlScript(cn, File.ReadAllText(Path.Combine(SqlFolder, f)))
+                script.Execute()
+            Next
+        End Using
+    End Sub
+
+    Public Shared Function Table(sql As String) As DataTable
+        Dim dt As New DataTable
+        Using cn As New MySqlConnection(Server & "Database=" & Name & ";")
+            Call New MySqlDataAdapter(sql, cn).Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    Public Shared Function Scalar(sql As String) As Object
+        Dim dt = Table(sql)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
+
+    Public Shared Sub Exec(sql As String)
+        Using cn As New MySqlConnection(Server & "Database=" & Name & ";")
+            cn.Open()
+            Call New MySqlCommand(sql, cn).ExecuteNonQuery()
+        End Using
+    End Sub
+End Class

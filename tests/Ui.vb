@@ -1,0 +1,53 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's modal windows from a test: while an action runs, each window that opens
+''' modally (a message box or a form shown with ShowDialog) is handed to the handler, which reads
+''' it and closes it. Message texts are collected in Messages.
+''' </summary>
+Public Class Ui
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly seen As New HashSet(Of Form)
+
+    ''' <summary>Runs action; every modal window is passed to handle (default: answer OK / close).</summary>
+    Public Shared Function Run(action As Action, Optional handle As Func(Of Form, DialogResult) = Nothing) As Ui
+        Dim ui As New Ui
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub() ui.Tick(handle)
+            timer.Start()
+            action()
+            timer.Stop()
+        End Using
+        Return ui
+    End Function
+
+    Private Sub Tick(handle As Func(Of Form, DialogResult))
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse seen.Contains(f) OrElse Not f.Visible Then Continue For
+            seen.Add(f)
+            Messages.Add(TextOf(f))
+            Dim answer = If(handle Is Nothing, DialogResult.OK, handle(f))
+            If answer <> DialogResult.None Then f.DialogResult = answer
+        Next
+    End Sub
+
+    ''' <summary>The title and every text shown on a window.</summary>
+    Public Shared Function TextOf(c As Control) As String
+        Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
+    End Function
+
+    ''' <summary>True when a collected message contains text.</summary>
+    Public Function Said(text As String) As Boolean
+        Return Messages.Any(Function(m) m.Contains(text))
+    End Function
+
+    ''' <summary>A fresh working folder for the files the program keeps beside it (login.txt, ...).</summary>
+    Public Shared Function InNewFolder() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "talteNia-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.CurrentDirectory = dir
+        Return dir
+    End Function
+End Class
