@@ -98,13 +98,14 @@ Namespace DLL_Miridor.Servey
         Public Function WebDownloadFile(ByVal folder As String, ByVal fileName As String, ByVal remotePath As String, ByVal user As String, ByVal password As String) As Boolean
             If Not remotePath.StartsWith("ftp://", StringComparison.OrdinalIgnoreCase) Then remotePath = "ftp://" & remotePath
             If Not remotePath.EndsWith("/") Then remotePath &= "/"
+            Dim target = folder & "\" & fileName
             Try
-                Directory.CreateDirectory(folder)
+                Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(target)))
                 Dim request = CType(WebRequest.Create(remotePath & fileName), FtpWebRequest)
                 request.Method = WebRequestMethods.Ftp.DownloadFile
                 request.Credentials = New NetworkCredential(user, password)
-                Using response = request.GetResponse(), source = response.GetResponseStream(), target = File.Create(Path.Combine(folder, fileName))
-                    source.CopyTo(target)
+                Using response = request.GetResponse(), source = response.GetResponseStream(), saved = File.Create(target)
+                    source.CopyTo(saved)
                 End Using
                 Return True
             Catch ex As Exception

@@ -40,3 +40,10 @@ Public Class Db
         End Using
     End Sub
 End Class
+
+''' <summary>The folders of the servers that stubs/start.sh runs (files over FTP and HTTP, saved mails).</summary>
+Public Class Server
+    Public Shared ReadOnly Run As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".run"))
+    Public Shared ReadOnly Files As String = Path.Combine(Run, "files")
+    Public Shared ReadOnly Mail As String = Path.Combine(Run, "mail")
+End Class

@@ -20,6 +20,7 @@ Public Class Ui
             action()
             timer.Stop()
         End Using
+        AbsorbQuit()
         Return ui
     End Function
 
@@ -33,15 +34,34 @@ Public Class Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' The program calls Application.Exit on some paths; under Mono that leaves a quit message that
+    ''' would end the next modal window at once; handling the waiting messages takes it.
+    ''' </summary>
+    Private Shared Sub AbsorbQuit()
+        For i = 1 To 10
+            Application.DoEvents()
+        Next
+    End Sub
+
     ''' <summary>The title and every text shown on a window.</summary>
     Public Shared Function TextOf(c As Control) As String
-        Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
+        ' A message box draws its text itself and keeps it in a field of its own.
+        Dim drawn = c.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Where(Function(f) f.FieldType Is GetType(String) AndAlso f.DeclaringType.Assembly Is GetType(Form).Assembly AndAlso TypeOf c Is Form).
+            Select(Function(f) CStr(f.GetValue(c)))
+        Return c.Text & " " & String.Join(" ", drawn) & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
     End Function
 
     ''' <summary>True when a collected message contains text.</summary>
     Public Function Said(text As String) As Boolean
         Return Messages.Any(Function(m) m.Contains(text))
     End Function
+
+    ''' <summary>Raises a control's event as the user's key or focus change would (OnKeyDown, OnValidating, ...).</summary>
+    Public Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
 
     ''' <summary>A fresh working folder for the files the program keeps beside it (login.txt, ...).</summary>
     Public Shared Function InNewFolder() As String

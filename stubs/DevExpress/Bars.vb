@@ -126,6 +126,11 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class ApplicationMenu
         Inherits Component
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub

@@ -41,6 +41,11 @@ Namespace DevExpress.XtraLayout
 
     Public Class BaseLayoutItem
         Inherits Component
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Friend Owner As LayoutControl
         Private _visibility As Utils.LayoutVisibility
         Private _enabled As Boolean = True
