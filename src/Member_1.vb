@@ -18,8 +18,13 @@ Partial Friend Class Member_1
     Friend WithEvents TextEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DateEdit5 As DevExpress.XtraEditors.DateEdit
 
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'autoID card
     Private RetValue As Int16
+    Private ReaderNum As Short
+    Private ReaderNameString As String
     Private ReaderList() As String
     Private CardObj As Integer
     Private CardNIDNum As String

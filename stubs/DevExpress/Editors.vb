@@ -419,13 +419,21 @@ Namespace DevExpress.XtraEditors
         Inherits LookUpEditBase
     End Class
 
-    ''' <summary>A picture box; EditValue takes an Image or its bytes.</summary>
+    ''' <summary>A picture box; EditValue takes an Image or its bytes. Its menu loads or deletes the picture, as the user's way to give one.</summary>
     Public Class PictureEdit
         Inherits PictureBox
         Public Event EditValueChanged As EventHandler
         Public Sub New()
             Properties = New Repository.RepositoryItemPictureEdit(Me)
             SizeMode = PictureBoxSizeMode.Zoom
+            ContextMenuStrip = New ContextMenuStrip
+            ContextMenuStrip.Items.Add("Load...", Nothing, Sub() LoadImage())
+            ContextMenuStrip.Items.Add("Delete", Nothing, Sub() Image = Nothing)
+        End Sub
+        Private Sub LoadImage()
+            Using d As New OpenFileDialog With {.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.png;*.gif"}
+                If d.ShowDialog() = DialogResult.OK Then EditValue = IO.File.ReadAllBytes(d.FileName)
+            End Using
         End Sub
         Public ReadOnly Property Properties As Repository.RepositoryItemPictureEdit
         Public Property StyleController As Object
