@@ -203,7 +203,8 @@ Friend Class LoginForm
         daLogin = New SqlClient.SqlDataAdapter(sql, _Mysqlcon)
         daLogin.SelectCommand.Parameters.AddWithValue("@subdirect", dtLogin.Rows(0).Item("SubDirect_Id"))
         _Mysqlcon.Close()
-        dtLogin.Clear()
+        ' A new table, so drSit keeps the user's row (Clear would remove it).
+        dtLogin = New System.Data.DataTable
         daLogin.Fill(dtLogin)
 
         If dtLogin.Rows.Count > 0 Then

@@ -396,6 +396,8 @@ Partial Public Class XtraAddEdit
                 .To.Add(_Emailalert)
                 ' Email id of sender
                 .From = New System.Net.Mail.MailAddress(_Emailalert)
+                ' Empty as .NET starts it; Mono starts it as Nothing and then sends a lone view without its logo.
+                .Body = ""
                 .AlternateViews.Add(htmlVieww)
             End With
 

@@ -26,7 +26,7 @@ Public Class Ui
 
     Private Sub Tick(handle As Func(Of Form, DialogResult))
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse seen.Contains(f) OrElse Not f.Visible Then Continue For
+            If Not f.Modal OrElse seen.Contains(f) OrElse Not f.Visible OrElse Not Loaded(f) Then Continue For
             seen.Add(f)
             Messages.Add(TextOf(f))
             Dim answer = If(handle Is Nothing, DialogResult.OK, handle(f))
@@ -43,6 +43,11 @@ Public Class Ui
             Application.DoEvents()
         Next
     End Sub
+
+    ''' <summary>False while the window's Load still runs (a wait dialog there lets this timer tick).</summary>
+    Private Shared Function Loaded(f As Form) As Boolean
+        Return CBool(GetType(Form).GetProperty("IsLoaded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+    End Function
 
     ''' <summary>The title and every text shown on a window.</summary>
     Public Shared Function TextOf(c As Control) As String

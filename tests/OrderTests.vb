@@ -1,0 +1,331 @@
+Imports System.ComponentModel
+Imports System.Text.RegularExpressions
+Imports DocumentFormat.OpenXml.Packaging
+Imports DocumentFormat.OpenXml.Spreadsheet
+Imports talteNia
+
+''' <summary>
+''' Orders and traders: XtraAddEdit opened on an order (P_Number = its auto_no), XtraShowStore on a
+''' trader (P_Char), the files they show in PdfViewer_1 and XtraFrmBrower, and the mailed notice.
+''' </summary>
+Public Class OrderTests
+    Private Shared ReadOnly Property Forms As Global.talteNia.My.MyProject.MyForms
+        Get
+            Return Global.talteNia.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Fresh data and folder; the seeded admin (with rights changed by a SET list) logged in as LoginForm does, Thai formats too.</summary>
+    Private Shared Sub Login(Optional rights As String = "")
+        Call New DLL_Miridor.Servey.Vfunction().ThaiFormat()
+        Db.Reset()
+        Ui.InNewFolder()
+        If rights <> "" Then Db.Exec("Update userpassword Set " & rights)
+        Module1.drSit = Db.Table("Select * From userpassword Where email='admin@dip.local'").Rows(0)
+        Forms.MainMenu.user.Text = "Admin"
+        Forms.MainMenu.did.Text = "1000"
+    End Sub
+
+    ''' <summary>Opens an order as a caller does: P_Number and a new default instance.</summary>
+    Private Shared Function Open(Optional order As Long = 1) As XtraAddEdit
+        P_Number = order
+        Forms.XtraAddEdit = Nothing
+        Dim f = Forms.XtraAddEdit
+        Ui.Run(Sub() f.Show())
+        Return f
+    End Function
+
+    Private Shared Function Rows(grid As DevExpress.XtraGrid.GridControl) As DataRowCollection
+        Return CType(grid.DataSource, DataTable).Rows
+    End Function
+
+    <Fact>
+    Public Sub OpenOrder_FillsFieldsGroupsFilesAndSuggestions()
+        Login()
+        Dim f = Open()
+        Assert.Equal({"1", "INV-0001", "REF-0001", "บริษัท ตัวอย่าง จำกัด", "agent@trader.example", "ยังไม่ปิด"},
+                     {f.TextEdit99.Text, f.TextEdit2.Text, f.TextEdit9.Text, f.MemoEdit2.Text, f.TextEdit17.Text, f.ComboBoxEdit2.Text})
+        Assert.Equal({"", "กลุ่ม 1", "กลุ่ม 2"}, f.ComboBoxEdit1.Properties.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+        Assert.Equal("กลุ่ม 1", f.ComboBoxEdit1.Text)
+        Assert.Equal("1.pdf", Rows(f.GridControl2)(0)("file_name"))
+        Assert.Contains("สมศักดิ์ ตรวจดี", f.TextEdit1.MaskBox.AutoCompleteCustomSource.Cast(Of String))
+        Assert.Contains("บริษัท", f.TextEdit21.MaskBox.AutoCompleteCustomSource.Cast(Of String))
+        Assert.True(f.SimpleButton1.Enabled And f.SimpleButton2.Enabled And f.SimpleButton3.Enabled And f.SimpleButton4.Enabled)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub OpenOrder_WithoutRightU2_OrU5OutsideItsGroup_LocksButtons_UnknownOrderSaysSo()
+        For Each rights In {"u_2=0", "u_5=0"}
+            Login(rights)
+            Dim f = Open()
+            Assert.False(f.SimpleButton1.Enabled Or f.SimpleButton2.Enabled Or f.SimpleButton3.Enabled Or f.SimpleButton4.Enabled, rights)
+            Ui.Run(Sub() f.Close())
+        Next
+        P_Number = 99
+        Forms.XtraAddEdit = Nothing
+        Dim shown = Ui.Run(Sub() Forms.XtraAddEdit.Show())
+        Assert.True(shown.Said("พบปัญหา"))
+        Assert.Equal("", Forms.XtraAddEdit.TextEdit9.Text)
+        Ui.Run(Sub() Forms.XtraAddEdit.Close())
+    End Sub
+
+    <Fact>
+    Public Sub OpenOrder_AfterRealLogin_TakesRightsFromTheLoggedInUser()
+        Db.Reset()
+        Ui.InNewFolder()
+        Forms.LoginForm = Nothing
+        Dim login = Forms.LoginForm
+        Dim unlocked As Boolean
+        Ui.Run(Sub()
+                   login.Show()
+                   login.TxtUserName.Text = "admin@dip.local"
+                   login.TxtPassword.Text = "1234"
+                   login.SimpleButton1.PerformClick()
+                   If Not login.IsDisposed Then login.Close()
+               End Sub,
+               Function(d)
+                   If Not TypeOf d Is MainMenu Then Return DialogResult.OK
+                   Dim f = Open()
+                   unlocked = f.SimpleButton1.Enabled And f.SimpleButton4.Enabled
+                   Ui.Run(Sub() f.Close())
+                   Return DialogResult.Cancel
+               End Function)
+        Assert.True(unlocked)
+    End Sub
+
+    <Fact>
+    Public Sub SaveOrder_WritesTheEditedFieldsAndCloses()
+        Login()
+        Dim f = Open()
+        f.MemoEdit3.Text = "จอภาพ"
+        f.ComboBoxEdit1.Text = "กลุ่ม 2"
+        f.TextEdit18.Text = "BK-7"
+        f.DateEdit5.EditValue = New Date(2024, 4, 2)
+        f.TextEdit19.Text = "12"
+        Saveform = False
+        Dim shown = Ui.Run(Sub() f.SimpleButton1.PerformClick())
+        Assert.True(shown.Said("บันทึกรายการเรียบร้อยแล้ว"))
+        Dim row = Db.Table("Select * From tb10_nsw_lite_order Where auto_no=1").Rows(0)
+        Assert.Equal({"จอภาพ", "กลุ่ม 2", "BK-7", "12", "INV-0001"},
+                     {row("order_detial"), row("order_surveillance_group"), row("order_book_no"), row("order_detail_no"), row("order_invoice")})
+        Assert.Equal(New Date(2024, 4, 2), row("order_book_date"))
+        Assert.True(Saveform And f.IsDisposed)
+    End Sub
+
+    ''' <summary>
+    ''' SetupExcelName.txt: a one-sheet workbook, its sheet, and the two documents opened after it is
+    ''' filled; no program here opens documents, so each is a script that leaves a file "opened1"/"opened2".
+    ''' </summary>
+    Private Shared Function Template() As String
+        Dim book = Path.Combine(Environment.CurrentDirectory, "letter.xlsx")
+        Using doc = SpreadsheetDocument.Create(book, DocumentFormat.OpenXml.SpreadsheetDocumentType.Workbook)
+            Dim wb = doc.AddWorkbookPart()
+            wb.Workbook = New Workbook()
+            Dim ws = wb.AddNewPart(Of WorksheetPart)()
+            ws.Worksheet = New Worksheet(New SheetData())
+            wb.Workbook.AppendChild(New Sheets(New Sheet With {.Id = wb.GetIdOfPart(ws), .SheetId = 1UI, .Name = "letter"}))
+        End Using
+        For Each n In {"1", "2"}
+            File.WriteAllText("letter" & n & ".sh", "#!/bin/sh" & vbLf & "touch '" & Path.Combine(Environment.CurrentDirectory, "opened" & n) & "'" & vbLf)
+            Process.Start("chmod", "+x letter" & n & ".sh").WaitForExit()
+        Next
+        File.WriteAllLines("SetupExcelName.txt", {book & "#workbook", "letter#sheet", Path.GetFullPath("letter1.sh") & "#document 1", Path.GetFullPath("letter2.sh") & "#document 2"})
+        Return book
+    End Function
+
+    ''' True once the document script named by n has run (it runs on its own, so this waits up to 5 s).</summary>
+    Private Shared Function Opened(n As String) As Boolean
+        For i = 1 To 50
+            If File.Exists("opened" & n) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Fills the work-log tab as a user would and clicks the button, answering the question with answer.</summary>
+    Private Shared Function Log(f As XtraAddEdit, button As Button, answer As DialogResult) As Ui
+        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
+        f.TextEdit1.Text = "นายทดสอบ ระบบ"
+        f.TextEdit4.Text = "กองทดสอบ"
+        f.TextEdit11.Text = "029999999"
+        f.TextEdit20.Text = "นายผู้อนุญาต"
+        f.DateEdit6.EditValue = New Date(2024, 4, 1)
+        f.DateEdit8.EditValue = New Date(2024, 4, 5)
+        Return Ui.Run(Sub() button.PerformClick(), Function(d) If(d.Text = "บันทึกข้อมูล", answer, DialogResult.OK))
+    End Function
+
+    <Fact>
+    Public Sub WorkLog_Yes_FillsTemplate_AddsLog_UpdatesOrderAndOperators()
+        Login()
+        Dim book = Template()
+        Dim f = Open()
+        Dim shown = Log(f, f.SimpleButton2, DialogResult.Yes)
+        Assert.Equal(1, shown.Messages.Count)
+        Assert.True(Opened("1"))
+        Using doc = SpreadsheetDocument.Open(book, False)
+            Dim cells = doc.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of Cell)().ToDictionary(Function(c) c.CellReference.Value, Function(c) c.InnerText)
+            Assert.Equal({"บริษัท ตัวอย่าง จำกัด", "REF-0001", "กองทดสอบ"}, {cells("B2"), cells("D2"), cells("L2")})
+        End Using
+        Dim entry = Db.Table("Select * From tb10_nsw_lite_order_tran_operator").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"REF-0001", "นายทดสอบ ระบบ", "แบบที่ 1", "นายผู้อนุญาต"}, {entry("order_refer"), entry("name"), entry("action"), entry("allower_name")})
+        Dim order = Db.Table("Select * From tb10_nsw_lite_order").Rows(0)
+        Assert.Equal({New Date(2024, 4, 1), New Date(2024, 4, 5)}, {order("order_allow_date"), order("order_nut_date")})
+        Assert.Equal("นายผู้อนุญาต", order("allower_name"))
+        Assert.Equal("029999999", Db.Scalar("Select group_tel From tb10_nsw_lite_operator Where name='นายทดสอบ ระบบ'"))
+        Assert.Equal(1, Rows(f.GridControl1).Count)
+        Assert.Contains("นายทดสอบ ระบบ", f.TextEdit16.MaskBox.AutoCompleteCustomSource.Cast(Of String))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub WorkLog_AnsweredNo_OrWithoutTemplate_WritesNothing()
+        Login()
+        Template()
+        Dim f = Open()
+        Log(f, f.SimpleButton3, DialogResult.No)
+        Assert.True(Opened("2"))
+        File.Delete("SetupExcelName.txt")
+        Dim shown = Log(f, f.SimpleButton2, DialogResult.Yes)
+        Assert.Equal(2, shown.Messages.Count)   ' the question, then the error
+        Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_tran_operator"))
+        Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_operator Where name='นายทดสอบ ระบบ'"))
+        Assert.True(IsDBNull(Db.Scalar("Select allower_name From tb10_nsw_lite_order")))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    ''' <summary>Fills the status tab (reason, closer) and ticks the two boxes (web record, mail) as given, then clicks SimpleButton4.</summary>
+    Private Shared Function CloseOrder(f As XtraAddEdit, reason As String, closer As String, record As Boolean, mail As Boolean) As Ui
+        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage4
+        f.MemoEdit5.Text = reason
+        f.TextEdit16.Text = closer
+        f.ComboBoxEdit2.Text = "ปิดแล้ว"
+        CType(f.CheckedListBoxControl1, CheckedListBox).SetItemChecked(0, record)
+        CType(f.CheckedListBoxControl1, CheckedListBox).SetItemChecked(1, mail)
+        Return Ui.Run(Sub() f.SimpleButton4.PerformClick())
+    End Function
+
+    ''' <summary>The saved mail (quoted-printable undone) that holds marker, or Nothing.</summary>
+    Private Shared Function MailWith(marker As String) As String
+        For Each eml In Directory.GetFiles(Server.Mail, "*.eml")
+            Dim raw = Regex.Replace(File.ReadAllText(eml).Replace("=" & vbCrLf, ""), "=([0-9A-F]{2})", Function(m) ChrW(Convert.ToInt32(m.Groups(1).Value, 16)))
+            Dim decoded = System.Text.Encoding.UTF8.GetString(System.Text.Encoding.GetEncoding(28591).GetBytes(raw))
+            If decoded.Contains(marker) Then Return decoded
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub CloseOrder_FirstBox_RecordsStatusAndUpdatesOrder_WithoutMail()
+        Login()
+        Dim reason = "ตรวจแล้วครบถ้วน " & Guid.NewGuid().ToString("N")
+        Dim f = Open()
+        Assert.True(CloseOrder(f, reason, "Admin", True, False).Said("ดำเนินการเรียบร้อยแล้ว"))
+        Dim status = Db.Table("Select * From tb10_nsw_lite_order_status").Rows(0)
+        Assert.Equal({"REF-0001", "Admin", "ปิดแล้ว", reason, "Yes", "No"},
+                     {status("order_refer"), status("order_whoclose"), status("order_status"), status("order_status_mess"), status("issendmess2web"), status("issendmess2email")})
+        Dim order = Db.Table("Select * From tb10_nsw_lite_order").Rows(0)
+        Assert.Equal({"ปิดแล้ว", reason, "Admin"}, {order("order_status_isclose"), order("order_status_mess"), order("order_status_who_close")})
+        Assert.Equal(Date.Today, CDate(order("order_status_date_close")).Date)
+        Assert.Null(MailWith(reason))
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CloseOrder_SecondBox_MailsNoticeWithLogo_WithoutStatus()
+        Login()
+        Dim logo = Path.Combine(Application.StartupPath, "MiridorLogo.jpg")   ' the test runner is the program here
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MiridorLogo.jpg"), logo, True)
+        Try
+            Dim reason = "อนุญาตให้นำเข้า " & Guid.NewGuid().ToString("N")
+            Dim f = Open()
+            Dim shown = CloseOrder(f, reason, "Admin", False, True)
+            Assert.True(shown.Said("ดำเนินการเรียบร้อยแล้ว") And Not shown.Said("Not Ok"))
+            Dim mail = MailWith(reason)
+            Assert.True(mail IsNot Nothing, String.Join("|", shown.Messages))
+            Assert.Contains("X-Envelope-To: agent@trader.example", mail)
+            Assert.Contains("Ref_no >> REF-0001", mail)
+            Assert.Contains("<img src=cid:Image1", mail)
+            Assert.Matches("(?i)content-id: <Image1>", mail)
+            Assert.Contains(Convert.ToBase64String(File.ReadAllBytes(logo)).TrimEnd("="c), mail.Replace(vbCrLf, ""))
+            Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_status"))
+            Assert.Equal("ยังไม่ปิด", Db.Scalar("Select order_status_isclose From tb10_nsw_lite_order"))
+        Finally
+            File.Delete(logo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CloseOrder_ShortReasonOrCloser_MarksThemAndWritesNothing()
+        Login()
+        Dim f = Open()
+        Dim shown = CloseOrder(f, "สั้น", "Adm", True, False)
+        Assert.Empty(shown.Messages)
+        Assert.Equal({"โปรดใส่เหตุผลการดำเนินการ", "โปรดใส่ข้อมูล", ""},
+                     {f.DxErrorProvider1.GetError(f.MemoEdit5), f.DxErrorProvider1.GetError(f.TextEdit16), f.DxErrorProvider1.GetError(f.ComboBoxEdit2)})
+        Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_status"))
+        Assert.False(f.IsDisposed)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub OrderFiles_FtpFileInPdfViewer_AddressInBrowser_TraderInShowStore()
+        Login()
+        Dim f = Open()
+        Dim seen As New List(Of String)
+        Dim record = Function(d As Form)
+                         If TypeOf d Is PdfViewer_1 Then seen.Add(CType(d, PdfViewer_1).PdfViewer1.Text)
+                         If TypeOf d Is XtraFrmBrower Then seen.Add(CType(d, XtraFrmBrower).TextEdit2.Text)
+                         If TypeOf d Is XtraShowStore Then seen.Add(CType(d, XtraShowStore).TextEdit7.Text & " " & CType(d, XtraShowStore).TextEdit3.Text)
+                         Return DialogResult.OK
+                     End Function
+        P_Char = "other"
+        Ui.Run(Sub()
+                   Ui.Raise(f.PictureEdit3, "OnClick", EventArgs.Empty)
+                   Ui.Raise(f.PictureEdit1, "OnClick", EventArgs.Empty)
+                   Ui.Raise(f.PictureEdit2, "OnClick", EventArgs.Empty)
+               End Sub, record)
+        Assert.Equal(3, seen.Count)
+        Assert.Contains("1 page(s)", seen(0))
+        Assert.Contains("talteNia test file", seen(0))
+        Assert.Equal("http://127.0.0.1:81/File/1.pdf", seen(1))
+        Assert.Equal("T0001 กรุงเทพมหานคร", seen(2))
+        Assert.Equal("other", P_Char)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub ShowStore_TraderDetails_FileOverFtpOpensInPdfViewer()
+        Login()
+        P_Char = "T0001"
+        Forms.XtraShowStore = Nothing
+        Dim s = Forms.XtraShowStore
+        Ui.Run(Sub() s.Show())
+        Assert.Equal({"บริษัท ตัวอย่าง จำกัด", "สมชาย ใจดี", "021234567 ต่อ 11 Fax 021234568 ต่อ 12", "agent@trader.example"},
+                     {s.MemoEdit2.Text, s.TextEdit2.Text, s.MemoEdit4.Text, s.TextEdit1.Text})
+        Dim viewer = ""
+        Ui.Run(Sub() Ui.Raise(s.GridControl2, "OnDoubleClick", EventArgs.Empty),
+               Function(d)
+                   viewer = CType(d, PdfViewer_1).PdfViewer1.Text
+                   Return DialogResult.OK
+               End Function)
+        Assert.StartsWith("1.pdf - 627 bytes, 1 page(s)", viewer)
+        s.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AllowerName_KeptInAllowerTxt_WhenLongerThanFive()
+        Login()
+        Dim f = Open()
+        f.TextEdit20.Text = "นายอนุญาต ลงนาม"
+        Ui.Raise(f.TextEdit20, "OnValidating", New CancelEventArgs())
+        Assert.Equal("นายอนุญาต ลงนาม#ผู้ลงนามอนุญาติ", File.ReadAllLines("Allower.txt")(0))
+        Ui.Run(Sub() f.Close())
+        f = Open()
+        Assert.Equal("นายอนุญาต ลงนาม", f.TextEdit20.Text)
+        f.TextEdit20.Text = "นายก"
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("", Open().TextEdit20.Text)
+        Ui.Run(Sub() Forms.XtraAddEdit.Close())
+    End Sub
+End Class
