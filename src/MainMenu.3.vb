@@ -44,6 +44,53 @@ Partial Public Class MainMenu
         Xtradashborad = Nothing
     End Sub
 
+    Private Sub ToolStripMenuItem_4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem_4.Click
+        add_edit_show = "ADD"
+        Admin_1 = Nothing
+        Admin_1.ShowDialog()
+        Admin_1 = Nothing
+    End Sub
+
+    Private Sub กองToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles กองToolStripMenuItem.Click
+        add_edit_show = "ADD"
+        FrmAddEditDirect = Nothing
+        FrmAddEditDirect.ShowDialog()
+        FrmAddEditDirect = Nothing
+    End Sub
+
+    Private Sub กลมToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles กลมToolStripMenuItem.Click
+        add_edit_show = "ADD"
+        FrmAddEditSubDirect = Nothing
+        FrmAddEditSubDirect.ShowDialog()
+        FrmAddEditSubDirect = Nothing
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        PrivotG_1 = Nothing
+        PrivotG_1.ShowDialog()
+        PrivotG_1 = Nothing
+    End Sub
+
+    ''' <summary>Shows or hides the panel of the session's environment (user, division, FTP address).</summary>
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
+        GroupBox1.Visible = Not GroupBox1.Visible
+    End Sub
+
+    ''' <summary>Shows the import page, which starts hidden.</summary>
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
+        XtraTabPage3.PageVisible = True
+        XtraTabControl1.SelectedTabPage = XtraTabPage3
+    End Sub
+
+    ''' <summary>Picks the workbook that the import (PictureEdit1) reads from TextEdit6.</summary>
+    Private Sub PictureEdit3_Click(sender As Object, e As EventArgs) Handles PictureEdit3.Click
+        Using opf As New OpenFileDialog
+            opf.Filter = "Excel files (*.xlsx)|*.xlsx|All files (*.*)|*.*"
+            opf.Title = "Open File"
+            If opf.ShowDialog() = Windows.Forms.DialogResult.OK Then TextEdit6.Text = opf.FileName
+        End Using
+    End Sub
+
     Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles SimpleButton7.Click
         If XtraMessageBox.Show("คุณต้องการ Update UpdateDipVersion.exe", "Update", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then Exit Sub
 

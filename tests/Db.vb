@@ -2,10 +2,22 @@ Imports MySql.Data.MySqlClient
 
 ''' <summary>The test database: reloaded from the shipped schema and seed, and read back directly.</summary>
 Public Class Db
-    Private Shared ReadOnly Settings As Global.talteNia.My.MySettings = Global.talteNia.My.MySettings.Default
+    Private Shared ReadOnly Settings As Global.talteNia.My.MySettings = Configured()
     Private Shared ReadOnly Server As String = "Server=" & Settings.ServerAddress & ";Port=3306;User ID=" & Settings.DatabaseUser & ";Password=" & Settings.DatabasePassword & ";CharSet=utf8mb4;"
     Private Shared ReadOnly Name As String = Settings.DatabaseName
     Private Shared ReadOnly SqlFolder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Database")
+
+    ''' <summary>The program's settings as this test assembly's config file gives them. Mono reads
+    ''' application settings from the entry assembly's config (the test runner's), so without this the
+    ''' program and the tests would use the defaults (the shared database DIP_Servey).</summary>
+    Private Shared Function Configured() As Global.talteNia.My.MySettings
+        Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(Db).Assembly.Location)
+        Dim section = CType(config.GetSectionGroup("applicationSettings").Sections("talteNia.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each setting As Configuration.SettingElement In section.Settings
+            Global.talteNia.My.MySettings.Default(setting.Name) = setting.Value.ValueXml.InnerText
+        Next
+        Return Global.talteNia.My.MySettings.Default
+    End Function
 
     ''' <summary>Drops the settings' database and loads schema.sql and seed.sql again.</summary>
     Public Shared Sub Reset()

@@ -35,7 +35,9 @@ Public Class Ui
 
     ''' <summary>The title and every text shown on a window.</summary>
     Public Shared Function TextOf(c As Control) As String
-        Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
+        ' Mono's message box draws its text itself; the text is in the form's field msgbox_text.
+        Dim drawn = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(c)
+        Return c.Text & " " & If(drawn Is Nothing, "", drawn & " ") & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
     End Function
 
     ''' <summary>True when a collected message contains text.</summary>

@@ -126,8 +126,13 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class ApplicationMenu
         Inherits Component
+        Implements ISupportInitialize
         Public Sub New(container As IContainer)
             container.Add(Me)
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
         Public Property Name As String
         Public Property Ribbon As RibbonControl

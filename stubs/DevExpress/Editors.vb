@@ -362,9 +362,11 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
 
         Friend Sub Bind()
+            Dim keep = pending ' binding selects the first row; the value asked for stays
             DisplayMember = Properties.DisplayMember
             ValueMember = Properties.ValueMember
             DataSource = Properties.DataSource
+            pending = keep
             If pending IsNot Nothing Then EditValue = pending Else SelectedIndex = -1
         End Sub
 

@@ -41,6 +41,7 @@ Namespace DevExpress.XtraLayout
 
     Public Class BaseLayoutItem
         Inherits Component
+        Implements ISupportInitialize
         Friend Owner As LayoutControl
         Private _visibility As Utils.LayoutVisibility
         Private _enabled As Boolean = True
@@ -90,6 +91,10 @@ Namespace DevExpress.XtraLayout
 
         Friend Overridable Sub Arrange(owner As LayoutControl, origin As Point, shown As Boolean)
             Me.Owner = owner
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 

@@ -1,7 +1,6 @@
 ' Stand-in for the DevExpress XtraPivotGrid library: the pivot table is worked out from the bound
 ' DataTable (row and column area fields group, data area fields are summed) and shown in a grid.
 Imports System.ComponentModel
-Imports System.Drawing.Printing
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraPivotGrid
@@ -210,25 +209,31 @@ Namespace DevExpress.XtraPivotGrid
                                             End Sub
         End Sub
 
-        ''' <summary>A print preview of the pivot table, drawn as plain text rows.</summary>
+        ''' <summary>A print preview of the pivot table: A4 pages (at 100 dpi) drawn as plain text rows and
+        ''' shown in a window. It draws the pages itself, so no printer need be installed.</summary>
         Public Sub ShowPrintPreview()
-            Dim doc As New PrintDocument
-            AddHandler doc.PrintPage, Sub(s, e)
-                                          Dim y = e.MarginBounds.Top
-                                          Dim t = Result
-                                          If t Is Nothing Then Return
-                                          Dim w = e.MarginBounds.Width \ Math.Max(t.Columns.Count, 1)
-                                          For i = 0 To t.Columns.Count - 1
-                                              e.Graphics.DrawString(t.Columns(i).ColumnName, Font, Brushes.Black, e.MarginBounds.Left + i * w, y)
-                                          Next
-                                          For Each r As DataRow In t.Rows
-                                              y += Font.Height + 4
-                                              For i = 0 To t.Columns.Count - 1
-                                                  e.Graphics.DrawString(Convert.ToString(r(i)), Font, Brushes.Black, e.MarginBounds.Left + i * w, y)
-                                              Next
-                                          Next
-                                      End Sub
-            Using dlg As New PrintPreviewDialog With {.Document = doc}
+            Dim t = Result
+            If t Is Nothing Then Return
+            Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+            Dim lineHeight = Font.Height + 4, perPage = (1169 - 200) \ lineHeight - 1
+            Dim w = (827 - 100) \ Math.Max(t.Columns.Count, 1)
+            For first = 0 To Math.Max(t.Rows.Count - 1, 0) Step perPage
+                Dim page As New Bitmap(827, 1169)
+                Using g = Graphics.FromImage(page)
+                    g.Clear(Color.White)
+                    For i = 0 To t.Columns.Count - 1
+                        g.DrawString(t.Columns(i).ColumnName, Font, Brushes.Black, 50 + i * w, 100)
+                    Next
+                    For r = first To Math.Min(first + perPage, t.Rows.Count) - 1
+                        For i = 0 To t.Columns.Count - 1
+                            g.DrawString(Convert.ToString(t.Rows(r)(i)), Font, Brushes.Black, 50 + i * w, 100 + (r - first + 1) * lineHeight)
+                        Next
+                    Next
+                End Using
+                pages.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
+            Next
+            Using dlg As New Form With {.Text = "Print Preview", .Size = New Size(890, 900), .StartPosition = FormStartPosition.CenterScreen, .ShowInTaskbar = False}
+                dlg.Controls.Add(pages)
                 dlg.ShowDialog()
             End Using
         End Sub
