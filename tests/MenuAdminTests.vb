@@ -119,7 +119,7 @@ Public Class MenuAdminTests
                               a.SimpleButton3.PerformClick()
                           End Sub)
         Assert.Equal("0 0 1", String.Join(" ", Db.Table("Select u_5 From userpassword Order By Runrecno").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())))
-        Assert.Equal(0L, Convert.ToInt64(Db.Scalar("Select active From userpassword Where email='b@x'")) - 1)
+        Assert.Equal(1L, Convert.ToInt64(Db.Scalar("Select active From userpassword Where email='b@x'")))
     End Sub
 
     <Fact>
@@ -169,7 +169,8 @@ Public Class MenuAdminTests
                           Sub(f)
                               f.SimpleButton1.PerformClick()
                               Assert.True(f.DxErrorProvider1.GetError(f.GridLookUpEdit1) <> "" AndAlso f.DxErrorProvider1.GetError(f.TextEdit18) <> "")
-                              Assert.Equal("กองเทคโนโลยีสารสนเทศ", f.GridLookUpEdit1.Text & CStr(CType(f.GridLookUpEdit1.Items(0), DataRowView)("Direct_Name")))
+                              Assert.Equal("", f.GridLookUpEdit1.Text)
+                              Assert.Equal("กองเทคโนโลยีสารสนเทศ", f.GridLookUpEdit1.GetItemText(f.GridLookUpEdit1.Items(0)))
                               f.GridLookUpEdit1.EditValue = "1000"
                               f.TextEdit18.Text = "กลุ่มใหม่"
                               f.SimpleButton1.PerformClick()

@@ -110,6 +110,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnCreateControl()
             Appearance.ApplyTo(Me)
             TextAlign = Appearance.ToContentAlignment()
+            If AutoSizeMode <> LabelAutoSizeMode.None Then AutoSize = True ' DevExpress sizes a label to its text
             MyBase.OnCreateControl()
         End Sub
     End Class
@@ -290,6 +291,11 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
             MyBase.OnCheckedChanged(e)
             RaiseEvent EditValueChanged(Me, e)
+        End Sub
+        ''' <summary>As DevExpress' AutoHeight: tall enough for its font (Mono draws no caption that does not fit).</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Height = Math.Max(Height, Font.Height + 2)
         End Sub
     End Class
 

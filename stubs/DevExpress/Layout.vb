@@ -115,14 +115,15 @@ Namespace DevExpress.XtraLayout
             Dim hasCaption = TextVisible AndAlso Text <> ""
             If hasCaption Then
                 If caption Is Nothing Then
-                    caption = New Label With {.AutoSize = False, .AutoEllipsis = True}
+                    ' captions are in the layout's own font (DevExpress' Tahoma 8.25, the font TextSize was measured in), not the parent's
+                    caption = New Label With {.AutoSize = False, .AutoEllipsis = True, .Font = New Font("Tahoma", 8.25F)}
                     owner.Controls.Add(caption)
                 End If
                 caption.Text = Text
                 AppearanceItemCaption.ApplyTo(caption)
                 caption.TextAlign = AppearanceItemCaption.ToContentAlignment()
                 Dim w = If(TextSize.Width > 0, TextSize.Width, TextRenderer.MeasureText(Text, caption.Font).Width)
-                Dim h = If(TextSize.Height > 0, TextSize.Height, caption.Font.Height)
+                Dim h = Math.Max(TextSize.Height, caption.Font.Height)
                 If TextLocation = Locations.Top Then
                     caption.Bounds = New Rectangle(r.X, r.Y, r.Width, h)
                     r = New Rectangle(r.X, r.Y + h + 2, r.Width, Math.Max(r.Height - h - 2, 10))

@@ -121,6 +121,7 @@ Namespace DevExpress.XtraPivotGrid
             Set(value As Object)
                 _dataSource = value
                 Grid.DataSource = If(TypeOf value Is DataTable, Build(CType(value, DataTable)), Nothing)
+                If IsHandleCreated Then Grid.AutoResizeColumns()
             End Set
         End Property
 
@@ -200,6 +201,7 @@ Namespace DevExpress.XtraPivotGrid
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
+            Grid.AutoResizeColumns()
             AddHandler Grid.CellFormatting, Sub(s, e)
                                                 If e.RowIndex < 0 OrElse Not TypeOf e.Value Is Decimal Then Return
                                                 Dim a As New PivotCustomAppearanceEventArgs(e.Value, New AppearanceObject With {.Font = Grid.Font})
@@ -232,8 +234,9 @@ Namespace DevExpress.XtraPivotGrid
                 End Using
                 pages.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
             Next
-            Using dlg As New Form With {.Text = "Print Preview", .Size = New Size(890, 900), .StartPosition = FormStartPosition.CenterScreen, .ShowInTaskbar = False}
+            Using dlg As New Form With {.Text = "Print Preview", .Size = New Size(890, 900), .StartPosition = FormStartPosition.CenterScreen, .ShowInTaskbar = False, .KeyPreview = True}
                 dlg.Controls.Add(pages)
+                AddHandler dlg.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then dlg.Close()
                 dlg.ShowDialog()
             End Using
         End Sub
