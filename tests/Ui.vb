@@ -51,11 +51,9 @@ Public Class Ui
 
     ''' <summary>The title and every text shown on a window.</summary>
     Public Shared Function TextOf(c As Control) As String
-        ' A message box draws its text itself and keeps it in a field of its own.
-        Dim drawn = c.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Where(Function(f) f.FieldType Is GetType(String) AndAlso f.DeclaringType.Assembly Is GetType(Form).Assembly AndAlso TypeOf c Is Form).
-            Select(Function(f) CStr(f.GetValue(c)))
-        Return c.Text & " " & String.Join(" ", drawn) & " " & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
+        ' Mono's message box draws its text itself; the text is in the form's field msgbox_text.
+        Dim drawn = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(c)
+        Return c.Text & " " & If(drawn Is Nothing, "", drawn & " ") & String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) TextOf(x)))
     End Function
 
     ''' <summary>True when a collected message contains text.</summary>

@@ -110,6 +110,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnCreateControl()
             Appearance.ApplyTo(Me)
             TextAlign = Appearance.ToContentAlignment()
+            If AutoSizeMode <> LabelAutoSizeMode.None Then AutoSize = True ' DevExpress sizes a label to its text
             MyBase.OnCreateControl()
         End Sub
     End Class
@@ -291,6 +292,11 @@ Namespace DevExpress.XtraEditors
             MyBase.OnCheckedChanged(e)
             RaiseEvent EditValueChanged(Me, e)
         End Sub
+        ''' <summary>As DevExpress' AutoHeight: tall enough for its font (Mono draws no caption that does not fit).</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Height = Math.Max(Height, Font.Height + 2)
+        End Sub
     End Class
 
     ''' <summary>A drop-down list editor: Properties.Items fill its list; the text can also be typed.</summary>
@@ -362,9 +368,11 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
 
         Friend Sub Bind()
+            Dim keep = pending ' binding selects the first row; the value asked for stays
             DisplayMember = Properties.DisplayMember
             ValueMember = Properties.ValueMember
             DataSource = Properties.DataSource
+            pending = keep
             If pending IsNot Nothing Then EditValue = pending Else SelectedIndex = -1
         End Sub
 

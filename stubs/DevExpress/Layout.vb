@@ -42,10 +42,6 @@ Namespace DevExpress.XtraLayout
     Public Class BaseLayoutItem
         Inherits Component
         Implements ISupportInitialize
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
         Friend Owner As LayoutControl
         Private _visibility As Utils.LayoutVisibility
         Private _enabled As Boolean = True
@@ -96,6 +92,10 @@ Namespace DevExpress.XtraLayout
         Friend Overridable Sub Arrange(owner As LayoutControl, origin As Point, shown As Boolean)
             Me.Owner = owner
         End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class EmptySpaceItem
@@ -115,14 +115,15 @@ Namespace DevExpress.XtraLayout
             Dim hasCaption = TextVisible AndAlso Text <> ""
             If hasCaption Then
                 If caption Is Nothing Then
-                    caption = New Label With {.AutoSize = False, .AutoEllipsis = True}
+                    ' captions are in the layout's own font (DevExpress' Tahoma 8.25, the font TextSize was measured in), not the parent's
+                    caption = New Label With {.AutoSize = False, .AutoEllipsis = True, .Font = New Font("Tahoma", 8.25F)}
                     owner.Controls.Add(caption)
                 End If
                 caption.Text = Text
                 AppearanceItemCaption.ApplyTo(caption)
                 caption.TextAlign = AppearanceItemCaption.ToContentAlignment()
                 Dim w = If(TextSize.Width > 0, TextSize.Width, TextRenderer.MeasureText(Text, caption.Font).Width)
-                Dim h = If(TextSize.Height > 0, TextSize.Height, caption.Font.Height)
+                Dim h = Math.Max(TextSize.Height, caption.Font.Height)
                 If TextLocation = Locations.Top Then
                     caption.Bounds = New Rectangle(r.X, r.Y, r.Width, h)
                     r = New Rectangle(r.X, r.Y + h + 2, r.Width, Math.Max(r.Height - h - 2, 10))
