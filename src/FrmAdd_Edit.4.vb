@@ -182,8 +182,13 @@ Partial Public Class FrmAdd_Edit
             If (V_variable.add_edit_show = "ADD") Then
                 If XtraMessageBox.Show("บันทึกรายการเรียบร้อยแล้ว คุณต้องการแนบบไฟล์", "Add File", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' Switches to EDIT so the next save updates the row just inserted instead of
-                    ' inserting another.
+                    ' inserting another; EDIT finds the row by P_Number, its Runrecno.
                     V_variable.add_edit_show = "EDIT"
+                    Dim NewRow As New SqlCommand("Select Max(Runrecno) From Stock Where Stock_Id=@Stock_Id", _Mysqlcon)
+                    NewRow.Parameters.AddWithValue("@Stock_Id", v.null2string(TextEdit99.Text))
+                    _Mysqlcon.Open()
+                    V_variable.P_Number = NewRow.ExecuteScalar()
+                    _Mysqlcon.Close()
 
                     ' The new Stock_Id is kept across Ini_get and put back, so the attachment tab
                     ' works on the record just inserted.

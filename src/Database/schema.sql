@@ -7,8 +7,9 @@
 -- hold 1/0; dates are DATETIME; money is DECIMAL; all other columns are NULL-able so partial
 -- INSERTs work.
 --
--- Note: Stock.DateRec is written by FrmAdd_Edit.4.vb as the text 'dd/MM/yyyy' (SQL Server
--- with DATEFORMAT dmy accepts that); MariaDB only accepts 'yyyy-MM-dd ...' for a DATETIME.
+-- Stock.DateRec (and Stock_History's copy) is text: FrmAdd_Edit.4.vb writes it as 'dd/MM/yyyy'
+-- (get_DateFormat), which SQL Server with DATEFORMAT dmy took into a date but MariaDB refuses for a
+-- DATETIME; the item form's DateEdit parses the text back.
 
 SET NAMES utf8mb4;
 
@@ -129,7 +130,7 @@ CREATE TABLE Stock (
   GetMachineName           VARCHAR(255)  NULL,
   GetOSPlatform            VARCHAR(100)  NULL,
   IsOs64Bit                VARCHAR(20)   NULL,
-  DateRec                  DATETIME      NULL,
+  DateRec                  VARCHAR(30)   NULL,
   GetNote                  TEXT          NULL,
   GetStock_Regis           VARCHAR(100)  NULL,
   SubDirect_Id             VARCHAR(20)   NULL,
@@ -181,7 +182,7 @@ CREATE TABLE Stock_History (
   GetMachineName           VARCHAR(255)  NULL,
   GetOSPlatform            VARCHAR(100)  NULL,
   IsOs64Bit                VARCHAR(20)   NULL,
-  DateRec                  DATETIME      NULL,
+  DateRec                  VARCHAR(30)   NULL,
   GetNote                  TEXT          NULL,
   GetStock_Regis           VARCHAR(100)  NULL,
   SubDirect_Id             VARCHAR(20)   NULL,

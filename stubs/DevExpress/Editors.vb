@@ -64,6 +64,9 @@ Namespace DevExpress.XtraEditors
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon)
         End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
+        End Function
         Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(owner, text, caption, buttons, icon)
         End Function
@@ -330,21 +333,25 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Properties As Repository.RepositoryItemCheckedComboBoxEdit
         Public Property StyleController As Object
         Public Property EnterMoveNextControl As Boolean
-        Protected Overrides Sub OnDropDown(e As EventArgs)
+        Private checkedText As String = ""
+        ' The list is filled when the editor is entered: Mono builds the drop-down before OnDropDown runs.
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            checkedText = Text
             Items.Clear()
             For Each i In Properties.Items
                 Items.Add(i)
             Next
-            MyBase.OnDropDown(e)
+            Text = checkedText
+            MyBase.OnEnter(e)
         End Sub
+        ' A pick toggles its item in the checked text as it was before (Mono has already put the pick in Text).
         Protected Overrides Sub OnSelectionChangeCommitted(e As EventArgs)
             MyBase.OnSelectionChangeCommitted(e)
             Dim picked = CStr(SelectedItem)
-            Dim parts = Text.Split({", "}, StringSplitOptions.RemoveEmptyEntries).ToList()
-            BeginInvoke(Sub()
-                            If parts.Contains(picked) Then parts.Remove(picked) Else parts.Add(picked)
-                            Text = String.Join(", ", parts)
-                        End Sub)
+            Dim parts = checkedText.Split({", "}, StringSplitOptions.RemoveEmptyEntries).ToList()
+            If parts.Contains(picked) Then parts.Remove(picked) Else parts.Add(picked)
+            checkedText = String.Join(", ", parts)
+            BeginInvoke(Sub() Text = checkedText)
         End Sub
     End Class
 
@@ -352,7 +359,7 @@ Namespace DevExpress.XtraEditors
     Public Class LookUpEditBase
         Inherits ComboBox
         Public Event EditValueChanged As EventHandler
-        Private pending As Object
+        Private pending As Object, binding As Boolean
         Public Sub New()
             Properties = New Repository.RepositoryItemGridLookUpEdit(Me)
             DropDownStyle = ComboBoxStyle.DropDownList
@@ -362,9 +369,14 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
 
         Friend Sub Bind()
+            ' The value asked for survives the rebinding (which selects rows of its own on the way).
+            Dim asked = pending
+            binding = True
             DisplayMember = Properties.DisplayMember
             ValueMember = Properties.ValueMember
             DataSource = Properties.DataSource
+            binding = False
+            pending = asked
             If pending IsNot Nothing Then EditValue = pending Else SelectedIndex = -1
         End Sub
 
@@ -380,7 +392,7 @@ Namespace DevExpress.XtraEditors
                     SelectedIndex = -1
                 Else
                     For i = 0 To Items.Count - 1
-                        If Object.Equals(CStr(GetItemValue(i)), CStr(pending)) Then
+                        If Object.Equals(Convert.ToString(GetItemValue(i)), Convert.ToString(pending)) Then
                             SelectedIndex = i
                             Return
                         End If
@@ -402,7 +414,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            If SelectedIndex >= 0 Then pending = SelectedValue
+            If SelectedIndex >= 0 AndAlso Not binding Then pending = SelectedValue
             RaiseEvent EditValueChanged(Me, e)
         End Sub
     End Class

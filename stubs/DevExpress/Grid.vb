@@ -197,6 +197,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property EnableAppearanceFocusedCell As Boolean
         Public Property MultiSelect As Boolean
     End Class
+    ''' <summary>The stand-in's grids are read-only lists unless a designer sets Editable; then a cell is edited where its column's AllowEdit is True.</summary>
+    Public Class OptionsBehavior
+        Public Property Editable As Boolean
+    End Class
     Public Class OptionsView
         Public Property ColumnAutoWidth As Boolean
         Public Property EnableAppearanceEvenRow As Boolean
@@ -247,6 +251,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsFind As New OptionsFind
         Public ReadOnly Property OptionsSelection As New OptionsSelection
         Public ReadOnly Property OptionsView As New OptionsView
+        Public ReadOnly Property OptionsBehavior As New OptionsBehavior
         Public Property FocusRectStyle As DrawFocusRectStyle
         Public Property GroupPanelText As String
         Public Property IndicatorWidth As Integer
@@ -279,6 +284,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub DataBound()
             RemoveHandler Grid.CellFormatting, AddressOf OnCellFormatting
             AddHandler Grid.CellFormatting, AddressOf OnCellFormatting
+            Grid.ReadOnly = Not OptionsBehavior.Editable
+            RemoveHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
+            AddHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
+            RemoveHandler Grid.CellValueChanged, AddressOf OnCellValueChanged
+            AddHandler Grid.CellValueChanged, AddressOf OnCellValueChanged
             RemoveHandler Grid.DataBindingComplete, AddressOf OnBound
             AddHandler Grid.DataBindingComplete, AddressOf OnBound
             OnBound(Grid, Nothing)
@@ -302,6 +312,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent RowCellStyle(Me, a)
             If Not a.Appearance.BackColor.IsEmpty Then e.CellStyle.BackColor = a.Appearance.BackColor : e.CellStyle.SelectionBackColor = a.Appearance.BackColor
             If Not a.Appearance.ForeColor.IsEmpty Then e.CellStyle.ForeColor = a.Appearance.ForeColor : e.CellStyle.SelectionForeColor = a.Appearance.ForeColor
+        End Sub
+
+        Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+            e.Cancel = c Is Nothing OrElse Not c.OptionsColumn.AllowEdit
+        End Sub
+
+        Private Sub OnCellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+            If e.RowIndex < 0 Then Return
+            Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+            If c IsNot Nothing Then RaiseEvent CellValueChanged(Me, New Base.CellValueChangedEventArgs(e.RowIndex, c, Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
         End Sub
 
         Friend Sub RaiseDoubleClick(e As EventArgs)

@@ -121,7 +121,8 @@ Namespace DevExpress.Utils
             ShowInTaskbar = False
             Controls.Add(label)
             Show()
-            Application.DoEvents()
+            ' Painted at once; the other waiting messages (clicks, timers) wait until the busy caller is done.
+            Refresh()
         End Sub
     End Class
 End Namespace
