@@ -65,6 +65,12 @@ Partial Public Class MainMenu
         FrmAddEditSubDirect = Nothing
     End Sub
 
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
+        FrmChangShow = Nothing
+        FrmChangShow.ShowDialog()
+        FrmChangShow = Nothing
+    End Sub
+
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         PrivotG_1 = Nothing
         PrivotG_1.ShowDialog()

@@ -224,7 +224,7 @@ Public Class MenuAdminTests
                           opened.Add(f.GetType().Name & ":" & V_variable.add_edit_show)
                           Return DialogResult.Cancel
                       End Function
-        For Each open As Action In {Sub() menu.ToolStripMenuItem_4.PerformClick(), Sub() menu.กองToolStripMenuItem.PerformClick(),
+        For Each open As Action In {Sub() menu.SimpleButton3.PerformClick(), Sub() menu.ToolStripMenuItem_4.PerformClick(), Sub() menu.กองToolStripMenuItem.PerformClick(),
                                     Sub() menu.กลมToolStripMenuItem.PerformClick(), Sub()
                                                                                           menu.XtraTabControl1.SelectedIndex = 1
                                                                                           menu.SimpleButton1.PerformClick()
@@ -232,7 +232,7 @@ Public Class MenuAdminTests
             V_variable.add_edit_show = "EDIT"
             Ui.Run(open, closeIt)
         Next
-        Assert.Equal({"Admin_1:ADD", "FrmAddEditDirect:ADD", "FrmAddEditSubDirect:ADD", "PrivotG_1:EDIT"}, opened)
+        Assert.Equal({"FrmChangShow:EDIT", "Admin_1:ADD", "FrmAddEditDirect:ADD", "FrmAddEditSubDirect:ADD", "PrivotG_1:EDIT"}, opened)
 
         menu.SimpleButton2.PerformClick()
         Assert.False(menu.GroupBox1.Visible)
