@@ -93,13 +93,10 @@ Partial Public Class FrmAdd_Edit
                 SimpleButton1.Enabled = False '//ดึงข้อมูลกลับมา
             End If
         End If
-        ' The size and place saved when the form last closed; before the first closing there is
-        ' no file and the designer's size stays.
-        If IO.File.Exists("WindowsState.txt") Then
-            Me.Size = New System.Drawing.Size(CInt(v.ReadTxtFile("WindowsState.txt", 2)), CInt(v.ReadTxtFile("WindowsState.txt", 3)))
-            Me.Top = CInt(v.ReadTxtFile("WindowsState.txt", 4))
-            Me.Left = CInt(v.ReadTxtFile("WindowsState.txt", 5))
-        End If
+        ' CInt raises an error if any of these lines is empty or not a number.
+        Me.Size = New System.Drawing.Size(CInt(v.ReadTxtFile("WindowsState.txt", 2)), CInt(v.ReadTxtFile("WindowsState.txt", 3)))
+        Me.Top = CInt(v.ReadTxtFile("WindowsState.txt", 4))
+        Me.Left = CInt(v.ReadTxtFile("WindowsState.txt", 5))
 
     End Sub
 

@@ -124,13 +124,10 @@ Partial Public Class FrmShow_History
         Else
             Me.WindowState = FormWindowState.Normal
         End If
-        ' The size and position are applied after the window state has been set, once the item
-        ' form has saved them.
-        If IO.File.Exists("WindowsState.txt") Then
-            Me.Size = New System.Drawing.Size(v.ReadTxtFile("WindowsState.txt", 2), v.ReadTxtFile("WindowsState.txt", 3))
-            Me.Top = v.ReadTxtFile("WindowsState.txt", 4)
-            Me.Left = v.ReadTxtFile("WindowsState.txt", 5)
-        End If
+        ' The size and position are applied after the window state has been set.
+        Me.Size = New System.Drawing.Size(v.ReadTxtFile("WindowsState.txt", 2), v.ReadTxtFile("WindowsState.txt", 3))
+        Me.Top = v.ReadTxtFile("WindowsState.txt", 4)
+        Me.Left = v.ReadTxtFile("WindowsState.txt", 5)
     End Sub
     Sub InitSkins()
         DevExpress.Skins.SkinManager.EnableFormSkins()

@@ -70,6 +70,7 @@ Public Class Ui
     Public Shared Function InNewFolder() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "talteNia-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WindowsState.txt"), Path.Combine(dir, "WindowsState.txt")) ' shipped beside the program
         Environment.CurrentDirectory = dir
         Return dir
     End Function
