@@ -88,6 +88,8 @@ CREATE USER IF NOT EXISTS 'app_user'@'%' IDENTIFIED BY '$DB_PASS';
 CREATE USER IF NOT EXISTS 'app_user'@'localhost' IDENTIFIED BY '$DB_PASS';
 GRANT ALL PRIVILEGES ON DIP_Servey.* TO 'app_user'@'%';
 GRANT ALL PRIVILEGES ON DIP_Servey.* TO 'app_user'@'localhost';
+GRANT ALL PRIVILEGES ON DIP_Servey_Tests.* TO 'app_user'@'%';
+GRANT ALL PRIVILEGES ON DIP_Servey_Tests.* TO 'app_user'@'localhost';
 FLUSH PRIVILEGES;
 EOF
     "${M[@]}" DIP_Servey <"$ROOT/src/Database/schema.sql" && \

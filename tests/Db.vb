@@ -7,15 +7,10 @@ Public Class Db
     Private Shared ReadOnly Name As String = Settings.DatabaseName
     Private Shared ReadOnly SqlFolder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Database")
 
-    ''' <summary>The program's settings as this test assembly's config file gives them. Mono reads
-    ''' application settings from the entry assembly's config (the test runner's), so without this the
-    ''' program and the tests would use the defaults (the shared database DIP_Servey).</summary>
+    ''' <summary>The program's settings with the database switched to the tests' own (DIP_Servey_Tests),
+    ''' so that the tests never touch what the program keeps in DIP_Servey.</summary>
     Private Shared Function Configured() As Global.talteNia.My.MySettings
-        Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(Db).Assembly.Location)
-        Dim section = CType(config.GetSectionGroup("applicationSettings").Sections("talteNia.My.MySettings"), Configuration.ClientSettingsSection)
-        For Each setting As Configuration.SettingElement In section.Settings
-            Global.talteNia.My.MySettings.Default(setting.Name) = setting.Value.ValueXml.InnerText
-        Next
+        Global.talteNia.My.MySettings.Default("DatabaseName") = Global.talteNia.My.MySettings.Default.DatabaseName & "_Tests"
         Return Global.talteNia.My.MySettings.Default
     End Function
 
