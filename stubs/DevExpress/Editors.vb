@@ -6,7 +6,6 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraEditors
     Public Class LookAndFeelSettings
         Public Property SkinName As String
-        Public Property UseDefaultLookAndFeel As Boolean = True
     End Class
 
     Public Class XtraForm
@@ -203,10 +202,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Class ButtonEdit
-        Inherits TextEdit
-    End Class
-
     Public Class MemoEdit
         Inherits TextEdit
         Public Sub New()
@@ -239,15 +234,6 @@ Namespace DevExpress.XtraEditors
                     If Date.TryParse(CStr(value), d) Then value = d
                 End If
                 MyBase.EditValue = value
-            End Set
-        End Property
-        Public Property DateTime As Date
-            Get
-                Dim d = EditValue
-                Return If(d Is Nothing, Date.MinValue, CDate(d))
-            End Get
-            Set(value As Date)
-                EditValue = value
             End Set
         End Property
         Protected Overrides Function FormatValue(value As Object) As String
@@ -586,9 +572,6 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
                 Return marked.Count > 0
             End Get
         End Property
-        Public Function GetError(c As Control) As String
-            Return MyBase.GetError(c)
-        End Function
     End Class
 End Namespace
 

@@ -353,18 +353,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return TryCast(Grid.Rows(rowHandle).DataBoundItem, DataRowView)?.Row
         End Function
 
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
-            Return GetDataRow(rowHandle)?.Item(fieldName)
-        End Function
-
-        Public Function GetFocusedRowCellValue(fieldName As String) As Object
-            Return GetRowCellValue(FocusedRowHandle, fieldName)
-        End Function
-
         Public Sub DeleteRow(rowHandle As Integer)
             GetDataRow(rowHandle)?.Delete()
         End Sub

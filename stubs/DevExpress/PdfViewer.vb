@@ -12,15 +12,12 @@ Namespace DevExpress.XtraPdfViewer
             ScrollBars = ScrollBars.Both
         End Sub
 
-        ''' <summary>The number of pages of the loaded document.</summary>
-        Public Property PageCount As Integer
-
         Public Sub LoadDocument(path As String)
             path = FindIgnoringCase(path)
             Dim raw = IO.File.ReadAllText(path, System.Text.Encoding.GetEncoding("ISO-8859-1"))
-            PageCount = Regex.Matches(raw, "/Type\s*/Page[^s]").Count
+            Dim pages = Regex.Matches(raw, "/Type\s*/Page[^s]").Count
             Dim words = Regex.Matches(raw, "\(([^)]*)\)\s*Tj").Cast(Of Match).Select(Function(m) m.Groups(1).Value)
-            Me.Text = IO.Path.GetFileName(path) & " - " & New IO.FileInfo(path).Length & " bytes, " & PageCount & " page(s)" & vbCrLf & vbCrLf & String.Join(vbCrLf, words)
+            Me.Text = IO.Path.GetFileName(path) & " - " & New IO.FileInfo(path).Length & " bytes, " & pages & " page(s)" & vbCrLf & vbCrLf & String.Join(vbCrLf, words)
         End Sub
 
         ''' <summary>The file at a Windows path, the letters' case ignored as on Windows (c:\temppdf\1.pdf finds c:/TempPdf/1.pdf).</summary>
