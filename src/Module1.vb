@@ -12,8 +12,9 @@ Module Module1
             form = New DevExpress.Utils.WaitDialogForm(caption, title)
         End Sub
 
+        ''' <summary>Disposed, not only closed: under Mono, with a window manager, a closed window shown during a modal dialog stays on the screen.</summary>
         Public Sub CloseWaitDialog()
-            If form IsNot Nothing Then form.Close() : form = Nothing
+            If form IsNot Nothing Then form.Dispose() : form = Nothing
         End Sub
     End Class
 End Module
