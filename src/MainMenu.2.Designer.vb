@@ -47,6 +47,8 @@ Partial Class MainMenu
     Friend WithEvents กองToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents กลมToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents สมาชกToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents แบบดำเนนการToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Direct_Id As System.Windows.Forms.Label
     Friend WithEvents Direct_Name As System.Windows.Forms.Label
     Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl

@@ -44,25 +44,32 @@ Partial Public Class MainMenu
         Xtradashborad = Nothing
     End Sub
 
+    ''' <summary>Shows the list of rows that sql returns; the list opens editForm to add, or on a double-click to edit the row whose keyField is P_Number.</summary>
+    Private Sub ShowList(title As String, sql As String, keyField As String, editForm As Func(Of Form), Optional canAdd As Boolean = True)
+        Using List As New FrmList(title, sql, keyField, editForm, canAdd)
+            List.ShowDialog()
+        End Using
+    End Sub
+
     Private Sub ToolStripMenuItem_4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem_4.Click
-        add_edit_show = "ADD"
-        Admin_1 = Nothing
-        Admin_1.ShowDialog()
-        Admin_1 = Nothing
+        ShowList(ToolStripMenuItem_4.Text, "Select Runrecno,email,username,status,active,SubDirect_Id From userpassword Order by Runrecno", "Runrecno", Function() Admin_1)
     End Sub
 
     Private Sub กองToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles กองToolStripMenuItem.Click
-        add_edit_show = "ADD"
-        FrmAddEditDirect = Nothing
-        FrmAddEditDirect.ShowDialog()
-        FrmAddEditDirect = Nothing
+        ShowList(กองToolStripMenuItem.Text, "Select Runrecno,Direct_Id,Direct_Name,Direct_Note From _Direct Order by Runrecno", "Runrecno", Function() FrmAddEditDirect)
     End Sub
 
     Private Sub กลมToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles กลมToolStripMenuItem.Click
-        add_edit_show = "ADD"
-        FrmAddEditSubDirect = Nothing
-        FrmAddEditSubDirect.ShowDialog()
-        FrmAddEditSubDirect = Nothing
+        ShowList(กลมToolStripMenuItem.Text, "Select S.Runrecno,S.SubDirect_Id,S.SubDirect_Name,D.Direct_Name From _SubDirect As S Left Join _Direct As D On S.Direct_Id=D.Direct_Id Order by S.Runrecno", "Runrecno", Function() FrmAddEditSubDirect)
+    End Sub
+
+    Private Sub สมาชกToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles สมาชกToolStripMenuItem.Click
+        ShowList(สมาชกToolStripMenuItem.Text, "Select Runrecno,Id_member,Id_card,Id_Barcode,name,Tel,DateCardExpire From Member Order by Runrecno", "Runrecno", Function() Member_1)
+    End Sub
+
+    ''' <summary>Orders are only edited (XtraAddEdit has no insert), so the list has no add button.</summary>
+    Private Sub แบบดำเนนการToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles แบบดำเนนการToolStripMenuItem.Click
+        ShowList(แบบดำเนนการToolStripMenuItem.Text, "Select auto_no,order_refer,trader_name,order_invoice,order_surveillance_group,order_status_isclose From tb10_nsw_lite_order Order by auto_no", "auto_no", Function() XtraAddEdit, False)
     End Sub
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click

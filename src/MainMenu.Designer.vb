@@ -18,6 +18,8 @@ Partial Class MainMenu
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.กลมToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem_2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.สมาชกToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.แบบดำเนนการToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Isadmin = New System.Windows.Forms.Label()
         Me.GroupUser = New System.Windows.Forms.Label()
         Me.userId = New System.Windows.Forms.Label()
@@ -174,7 +176,7 @@ Partial Class MainMenu
         '
         'ตงคาระบบToolStripMenuItem
         '
-        Me.ตงคาระบบToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem_4, Me.ToolStripMenuItem4, Me.กองกลมToolStripMenuItem, Me.ToolStripMenuItem_2})
+        Me.ตงคาระบบToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem_4, Me.ToolStripMenuItem4, Me.กองกลมToolStripMenuItem, Me.สมาชกToolStripMenuItem, Me.แบบดำเนนการToolStripMenuItem, Me.ToolStripMenuItem_2})
         Me.ตงคาระบบToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.ตงคาระบบToolStripMenuItem.Name = "ตงคาระบบToolStripMenuItem"
         Me.ตงคาระบบToolStripMenuItem.Size = New System.Drawing.Size(61, 23)
@@ -214,6 +216,18 @@ Partial Class MainMenu
         Me.กลมToolStripMenuItem.Name = "กลมToolStripMenuItem"
         Me.กลมToolStripMenuItem.Size = New System.Drawing.Size(107, 24)
         Me.กลมToolStripMenuItem.Text = "กลุ่ม"
+        '
+        'สมาชกToolStripMenuItem
+        '
+        Me.สมาชกToolStripMenuItem.Name = "สมาชกToolStripMenuItem"
+        Me.สมาชกToolStripMenuItem.Size = New System.Drawing.Size(198, 24)
+        Me.สมาชกToolStripMenuItem.Text = "สมาชิก"
+        '
+        'แบบดำเนนการToolStripMenuItem
+        '
+        Me.แบบดำเนนการToolStripMenuItem.Name = "แบบดำเนนการToolStripMenuItem"
+        Me.แบบดำเนนการToolStripMenuItem.Size = New System.Drawing.Size(198, 24)
+        Me.แบบดำเนนการToolStripMenuItem.Text = "แบบดำเนินการ"
         '
         'ToolStripMenuItem_2
         '

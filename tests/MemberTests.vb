@@ -1,25 +1,13 @@
 Imports talteNia
 Imports talteNia.DLL_Miridor.Servey
 
-''' <summary>Member_1, opened as the program opens its add/edit forms: mode and row in V_variable, then its default instance.</summary>
+''' <summary>Member_1, opened as a user opens it: Setup → สมาชิก, then the list's add button or a double-click on a member's row.</summary>
 Public Class MemberTests
-    ''' <summary>Opens Member_1 in mode (row number) and hands it to act while it is shown; closes and drops it after.</summary>
-    Private Shared Function Open(mode As String, number As Long, act As Action(Of Member_1)) As Ui
+    ''' <summary>Opens Member_1 from the member list, to add (number 0) or to edit the member whose Runrecno is number, and hands it to act while it is shown.</summary>
+    Private Shared Function Open(number As Long, act As Action(Of Member_1)) As Ui
         Call New Vfunction().ThaiFormat() ' as LoginForm does when the program starts
-        add_edit_show = mode
-        P_Number = number
-        Dim said = Ui.Run(Sub() Global.talteNia.My.MyProject.Forms.Member_1.ShowDialog(),
-                          Function(f)
-                              If TypeOf f IsNot Member_1 Then Return DialogResult.OK
-                              ' acted on from the form's own message loop, so that the timer also answers the boxes it opens
-                              f.BeginInvoke(Sub()
-                                                act(CType(f, Member_1))
-                                                If f.Visible Then f.DialogResult = DialogResult.Cancel
-                                            End Sub)
-                              Return DialogResult.None
-                          End Function)
-        Global.talteNia.My.MyProject.Forms.Member_1 = Nothing
-        Return said
+        Dim menu = Global.talteNia.My.MyProject.Forms.MainMenu
+        Return Ui.Drive(Of Member_1)(Sub() menu.สมาชกToolStripMenuItem.PerformClick(), act, Sub(l) Ui.Pick(l, number))
     End Function
 
     ''' <summary>Moves the focus from field to another control, as a user tabbing out; True when the field let it go.</summary>
@@ -56,7 +44,7 @@ Public Class MemberTests
         File.WriteAllText("SetupNumberPeeMember.txt", "8#years the card lasts" & vbNewLine)
         Dim numberShown = ""
         Dim after = ""
-        Open("ADD", 0, Sub(f)
+        Open(0, Sub(f)
                            numberShown = f.TextEdit7.Text
                            f.TextEdit4.Text = "1103700012345"
                            f.TextEdit3.Text = "BC-77"
@@ -85,7 +73,7 @@ Public Class MemberTests
         Db.Reset()
         Ui.InNewFolder()
         Dim marked = ""
-        Open("ADD", 0, Sub(f)
+        Open(0, Sub(f)
                            f.DateEdit1.EditValue = Nothing
                            Click(f.SimpleButton1)
                            marked = String.Join(",", {f.TextEdit4, f.TextEdit1, f.DateEdit1, f.TextEdit9}.Select(Function(c) f.DxErrorProvider1.GetError(c)))
@@ -100,7 +88,7 @@ Public Class MemberTests
         Ui.InNewFolder()
         StoreMember("1000")
         Dim left = New List(Of Boolean)
-        Dim u = Open("ADD", 0, Sub(f)
+        Dim u = Open(0, Sub(f)
                                    f.TextEdit4.Text = "1103700012345"
                                    left.Add(LeaveField(f.TextEdit4, f.TextEdit1))
                                    f.TextEdit4.Text = "3100500067891"
@@ -126,7 +114,7 @@ Public Class MemberTests
         Dim runrecno = StoreMember("1005")
         Dim loaded = ""
         Dim photo As Size
-        Dim u = Open("EDIT", runrecno, Sub(f)
+        Dim u = Open(runrecno, Sub(f)
                                            loaded = String.Join("|", f.TextEdit7.Text, f.TextEdit1.Text, f.TextEdit9.Text, f.DateEdit5.Text, f.RadioGroup2.SelectedIndex)
                                            photo = f.PictureEdit1.Image.Size
                                            f.TextEdit1.Text = "สมหญิง รักดี"
@@ -148,7 +136,7 @@ Public Class MemberTests
         Ui.InNewFolder()
         Dim runrecno = StoreMember("999")
         Dim enabled = ""
-        Open("EDIT", runrecno, Sub(f) enabled = f.SimpleButton1.Enabled & "," & f.XtraTabControl1.Enabled)
+        Open(runrecno, Sub(f) enabled = f.SimpleButton1.Enabled & "," & f.XtraTabControl1.Enabled)
         Assert.Equal("False,False", enabled)
     End Sub
 
@@ -159,7 +147,7 @@ Public Class MemberTests
         Dim status = ""
         Dim readers = -1
         Dim afterRead = ""
-        Open("ADD", 0, Sub(f)
+        Open(0, Sub(f)
                            f.getReadCard_Click(Nothing, Nothing)
                            status = f.LabelStatus.Text
                            readers = f.mCbxReaderList.Items.Count

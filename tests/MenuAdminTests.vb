@@ -21,41 +21,10 @@ Public Class MenuAdminTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs open; the form of type T that it shows modally goes to job once it has been shown
-    ''' (its Load done), from the form's message loop, so the windows that job opens are answered OK too;
-    ''' the form is closed after job if still open. Every other window is answered OK. A failure in job
-    ''' fails the test.</summary>
-    Private Shared Function Drive(Of T As Form)(open As Action, job As Action(Of T)) As Ui
-        Dim failed As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing, shown = False
-        Dim run = Ui.Run(open, Function(f)
-                                   If TypeOf f IsNot T Then Return DialogResult.OK
-                                   shown = True
-                                   Dim go = Sub() f.BeginInvoke(Sub()
-                                                                    Try
-                                                                        job(CType(f, T))
-                                                                    Catch ex As Exception
-                                                                        failed = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
-                                                                    End Try
-                                                                    If Not f.IsDisposed AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
-                                                                End Sub)
-                                   ' Mono marks a form shown (Shown raised) after its Load; a Load that pumps messages is still running here.
-                                   If CBool(GetType(Form).GetField("shown_raised", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)) Then go() Else AddHandler f.Shown, Sub() go()
-                                   Return DialogResult.None
-                               End Function)
-        failed?.Throw()
-        Assert.True(shown, GetType(T).Name & " was not shown")
-        Return run
-    End Function
-
-    Private Shared Sub EditMode(number As Long)
-        V_variable.add_edit_show = "EDIT"
-        V_variable.P_Number = number
-    End Sub
-
     <Fact>
     Public Sub SetupMenu_AddsUser()
         Dim menu = OpenMenu()
-        Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
+        Ui.Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
                           Sub(a)
                               Assert.False(a.SimpleButton3.Visible)
                               Assert.Contains("กองเทคโนโลยีสารสนเทศ {กลุ่มระบบคอมพิวเตอร์}", a.GridLookUpEdit1.Items.Cast(Of DataRowView).Select(Function(x) CStr(x("DirectAndSub"))))
@@ -64,7 +33,7 @@ Public Class MenuAdminTests
                               a.GridLookUpEdit1.EditValue = "1000"
                               a.reg_active.Checked = True : a.u_2.Checked = True : a.u_11.Checked = True
                               a.SimpleButton1.PerformClick()
-                          End Sub)
+                          End Sub, Sub(l) Ui.Pick(l))
         menu.Close()
         Dim r = Db.Table("Select * From userpassword Where email='new@dip.local'").Rows(0)
         Assert.Equal({"abcd", "Newbie", "monitor", "1000"}, {r("password"), r("username"), r("status"), r("SubDirect_Id")})
@@ -74,7 +43,7 @@ Public Class MenuAdminTests
     <Fact>
     Public Sub AddUser_RefusesEmptyFieldsAndMissingGroup()
         Dim menu = OpenMenu()
-        Dim run = Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
+        Dim run = Ui.Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
                           Sub(a)
                               a.TextEdit2.Text = "new@dip.local" : a.TextEdit3.Text = "Newbie"
                               a.SimpleButton1.PerformClick()
@@ -83,25 +52,24 @@ Public Class MenuAdminTests
                               a.TextEdit1.Text = "abcd"
                               a.SimpleButton1.PerformClick()
                               a.Close()
-                          End Sub)
+                          End Sub, Sub(l) Ui.Pick(l))
         menu.Close()
         Assert.True(run.Said("โปรดตรวจสอบกลุ่ม"), String.Join("|", run.Messages))
         Assert.Equal(1L, Convert.ToInt64(Db.Scalar("Select Count(*) From userpassword")))
     End Sub
 
     <Fact>
-    Public Sub EditUser_LoadsAndSavesIt()
-        Db.Reset() : Ui.InNewFolder()
-        EditMode(1)
-        Forms.Admin_1 = Nothing
-        Dim run = Drive(Of Admin_1)(Sub() Forms.Admin_1.ShowDialog(),
+    Public Sub UserList_EditsTheRowDoubleClicked()
+        Dim menu = OpenMenu()
+        Dim run = Ui.Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
                           Sub(a)
                               Assert.Equal({"admin@dip.local", "1234", "Admin", "1000"}, {a.TextEdit2.Text, a.TextEdit1.Text, a.TextEdit3.Text, CStr(a.GridLookUpEdit1.EditValue)})
                               Assert.Equal(2, a.RadioGroup2.SelectedIndex)
                               Assert.True(a.u_11.Checked AndAlso a.reg_active.Checked)
                               a.TextEdit3.Text = "Boss" : a.u_4.Checked = False
                               a.SimpleButton1.PerformClick()
-                          End Sub)
+                          End Sub, Sub(l) Ui.Pick(l, 1))
+        menu.Close()
         Assert.True(run.Said("แก้ไขรายการเรียบร้อยแล้ว"))
         Dim r = Db.Table("Select * From userpassword Where Runrecno=1").Rows(0)
         Assert.Equal({"Boss", "0", "1"}, {CStr(r("username")), r("u_4").ToString(), r("u_3").ToString()})
@@ -109,63 +77,64 @@ Public Class MenuAdminTests
 
     <Fact>
     Public Sub ApplyToAll_SetsRightsOfEveryoneWithTheStatus()
-        Db.Reset() : Ui.InNewFolder()
+        Dim menu = OpenMenu()
         Db.Exec("Insert Into userpassword (SubDirect_Id,email,password,username,active,status,u_5) Values ('1000','b@x','1','B',1,'admin',1),('1000','c@x','1','C',1,'user',1)")
-        EditMode(1)
-        Forms.Admin_1 = Nothing
-        Drive(Of Admin_1)(Sub() Forms.Admin_1.ShowDialog(),
+        Ui.Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
                           Sub(a)
                               a.u_5.Checked = False
                               a.SimpleButton3.PerformClick()
-                          End Sub)
+                          End Sub, Sub(l) Ui.Pick(l, 1))
+        menu.Close()
         Assert.Equal("0 0 1", String.Join(" ", Db.Table("Select u_5 From userpassword Order By Runrecno").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())))
         Assert.Equal(1L, Convert.ToInt64(Db.Scalar("Select active From userpassword Where email='b@x'")))
     End Sub
 
     <Fact>
     Public Sub UsbSerialLabel_FindsNoDriveHere()
-        Db.Reset() : Ui.InNewFolder()
-        EditMode(1)
-        Forms.Admin_1 = Nothing
-        Dim run = Drive(Of Admin_1)(Sub() Forms.Admin_1.ShowDialog(),
+        Dim menu = OpenMenu()
+        Dim run = Ui.Drive(Of Admin_1)(Sub() menu.ToolStripMenuItem_4.PerformClick(),
                           Sub(a)
                               ClickOn(a.LabelControl12)
                               Assert.Equal("", a.TextEdit4.Text)
                               a.Close()
-                          End Sub)
-        Assert.Equal(1, run.Messages.Count)
+                          End Sub, Sub(l) Ui.Pick(l, 1))
+        menu.Close()
+        Assert.Equal(2, run.Messages.Count) ' the list and the user form, no message
     End Sub
 
     <Fact>
-    Public Sub DivisionMenu_AddsDivisionWithNewId_AndEditSavesIt()
+    Public Sub DivisionList_AddsDivisionWithNewIdAndReloads_AndEditSavesIt()
         Dim menu = OpenMenu()
-        Drive(Of FrmAddEditDirect)(Sub() menu.กองToolStripMenuItem.PerformClick(),
+        Dim listed = 0
+        Ui.Drive(Of FrmAddEditDirect)(Sub() menu.กองToolStripMenuItem.PerformClick(),
                           Sub(f)
                               f.SimpleButton1.PerformClick()
                               Assert.Equal("โปรดใส่ข้อมูล", f.DxErrorProvider1.GetError(f.TextEdit18))
                               f.TextEdit18.Text = "กองใหม่" : f.MemoEdit1.Text = "note"
                               f.SimpleButton1.PerformClick()
-                          End Sub)
-        menu.Close()
+                          End Sub, Sub(l)
+                                       Ui.Pick(l)
+                                       listed = l.GridView1.RowCount
+                                   End Sub)
+        Assert.Equal(2, listed)
         Assert.Equal("1001", Db.Scalar("Select Direct_Id From _Direct Where Direct_Name='กองใหม่'"))
         Assert.Equal(1001, Convert.ToInt32(Db.Scalar("Select Direct_Id From billrec")))
 
-        EditMode(1)
-        Forms.FrmAddEditDirect = Nothing
-        Dim run = Drive(Of FrmAddEditDirect)(Sub() Forms.FrmAddEditDirect.ShowDialog(),
+        Dim run = Ui.Drive(Of FrmAddEditDirect)(Sub() menu.กองToolStripMenuItem.PerformClick(),
                           Sub(f)
                               Assert.Equal("1000", f.TextEdit99.Text)
                               f.TextEdit18.Text = "กองแก้ไข"
                               f.SimpleButton1.PerformClick()
-                          End Sub)
+                          End Sub, Sub(l) Ui.Pick(l, 1))
+        menu.Close()
         Assert.True(run.Said("แก้ไขรายการเรียบร้อยแล้ว"))
         Assert.Equal("กองแก้ไข", Db.Scalar("Select Direct_Name From _Direct Where Runrecno=1"))
     End Sub
 
     <Fact>
-    Public Sub GroupMenu_AddsGroupUnderChosenDivision()
+    Public Sub GroupList_AddsGroupUnderChosenDivision_AndEditSavesIt()
         Dim menu = OpenMenu()
-        Drive(Of FrmAddEditSubDirect)(Sub() menu.กลมToolStripMenuItem.PerformClick(),
+        Ui.Drive(Of FrmAddEditSubDirect)(Sub() menu.กลมToolStripMenuItem.PerformClick(),
                           Sub(f)
                               f.SimpleButton1.PerformClick()
                               Assert.True(f.DxErrorProvider1.GetError(f.GridLookUpEdit1) <> "" AndAlso f.DxErrorProvider1.GetError(f.TextEdit18) <> "")
@@ -174,11 +143,20 @@ Public Class MenuAdminTests
                               f.GridLookUpEdit1.EditValue = "1000"
                               f.TextEdit18.Text = "กลุ่มใหม่"
                               f.SimpleButton1.PerformClick()
-                          End Sub)
-        menu.Close()
+                          End Sub, Sub(l) Ui.Pick(l))
         Dim r = Db.Table("Select * From _SubDirect Where SubDirect_Name='กลุ่มใหม่'").Rows(0)
         Assert.Equal({"1000", "1001"}, {r("Direct_Id"), r("SubDirect_Id")})
         Assert.Equal(1001, Convert.ToInt32(Db.Scalar("Select SubDirect_Id From billrec")))
+
+        Dim run = Ui.Drive(Of FrmAddEditSubDirect)(Sub() menu.กลมToolStripMenuItem.PerformClick(),
+                          Sub(f)
+                              Assert.Equal({"กลุ่มใหม่", "1001"}, {f.TextEdit18.Text, f.TextEdit99.Text})
+                              f.TextEdit18.Text = "กลุ่มแก้ไข"
+                              f.SimpleButton1.PerformClick()
+                          End Sub, Sub(l) Ui.Pick(l, CLng(r("Runrecno"))))
+        menu.Close()
+        Assert.True(run.Said("แก้ไขรายการเรียบร้อยแล้ว"))
+        Assert.Equal("กลุ่มแก้ไข", Db.Scalar("Select SubDirect_Name From _SubDirect Where SubDirect_Id='1001'"))
     End Sub
 
     Private Const StockRow As String = "Insert Into Stock (Stock_Id,Stock_Kind,Computer_Kind,Stock_Status,SubDirect_Id) Values "
@@ -187,7 +165,7 @@ Public Class MenuAdminTests
     Public Sub PivotReport_CountsStockByKindAndRefreshes()
         Dim menu = OpenMenu(1)
         Db.Exec(StockRow & "('1','Computer','Pc','ชำรุด','1000'),('2','Computer','Pc','ใช้งานได้ (ปกติ)','1000'),('3','Printer','','ชำรุด','1000')")
-        Dim run = Drive(Of PrivotG_1)(Sub() menu.SimpleButton1.PerformClick(),
+        Dim run = Ui.Drive(Of PrivotG_1)(Sub() menu.SimpleButton1.PerformClick(),
                           Sub(p)
                               Dim rows = Function() String.Join(";", p.PivotGridControl1.Result.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
                               Assert.Equal("Computer,Pc,2;Printer,,1;รวมทั้งสิ้น,,3", rows())
@@ -206,7 +184,7 @@ Public Class MenuAdminTests
     Public Sub Dashboard_CountsByKindAndStatus()
         Dim menu = OpenMenu(1)
         Db.Exec(StockRow & "('1','Computer','Pc','ชำรุด','1000'),('2','Computer','Pc','ใช้งานได้ (ปกติ)','1000'),('3','Printer','','ชำรุด','1000')")
-        Drive(Of Xtradashborad)(Sub() menu.SimpleButton6.PerformClick(),
+        Ui.Drive(Of Xtradashborad)(Sub() menu.SimpleButton6.PerformClick(),
                           Sub(d)
                               Dim text = Function(g As DevExpress.XtraGrid.GridControl) String.Join(";", CType(g.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r(0) & "=" & r(1)))
                               Assert.Equal("Computer=2;Printer=1", text(d.GridControl1))
@@ -232,7 +210,7 @@ Public Class MenuAdminTests
             V_variable.add_edit_show = "EDIT"
             Ui.Run(open, closeIt)
         Next
-        Assert.Equal({"FrmChangShow:EDIT", "Admin_1:ADD", "FrmAddEditDirect:ADD", "FrmAddEditSubDirect:ADD", "PrivotG_1:EDIT"}, opened)
+        Assert.Equal({"FrmChangShow:EDIT", "FrmList:EDIT", "FrmList:EDIT", "FrmList:EDIT", "PrivotG_1:EDIT"}, opened)
 
         menu.SimpleButton2.PerformClick()
         Assert.False(menu.GroupBox1.Visible)

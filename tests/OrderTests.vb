@@ -5,8 +5,9 @@ Imports DocumentFormat.OpenXml.Spreadsheet
 Imports talteNia
 
 ''' <summary>
-''' Orders and traders: XtraAddEdit opened on an order (P_Number = its auto_no), XtraShowStore on a
-''' trader (P_Char), the files they show in PdfViewer_1 and XtraFrmBrower, and the mailed notice.
+''' Orders and traders: XtraAddEdit opened on an order from the order list (Setup → แบบดำเนินการ),
+''' XtraShowStore on a trader (P_Char), the files they show in PdfViewer_1 and XtraFrmBrower, and the
+''' mailed notice.
 ''' </summary>
 Public Class OrderTests
     Private Shared ReadOnly Property Forms As Global.talteNia.My.MyProject.MyForms
@@ -26,13 +27,15 @@ Public Class OrderTests
         Forms.MainMenu.did.Text = "1000"
     End Sub
 
-    ''' <summary>Opens an order as a caller does: P_Number and a new default instance.</summary>
-    Private Shared Function Open(Optional order As Long = 1) As XtraAddEdit
-        P_Number = order
-        Forms.XtraAddEdit = Nothing
-        Dim f = Forms.XtraAddEdit
-        Ui.Run(Sub() f.Show())
-        Return f
+    ''' <summary>Opens the seeded order as a user does, by a double-click on its row (auto_no 1) in the order
+    ''' list, and hands the form to job while it is shown; change (if any) runs first, with the list shown.</summary>
+    Private Shared Function Open(job As Action(Of XtraAddEdit), Optional change As Action = Nothing) As Ui
+        Return Ui.Drive(Of XtraAddEdit)(Sub() Forms.MainMenu.แบบดำเนนการToolStripMenuItem.PerformClick(), job,
+                                        Sub(l)
+                                            Assert.False(l.SimpleButton1.Visible) ' orders are only edited
+                                            change?.Invoke()
+                                            Ui.Pick(l, 1)
+                                        End Sub)
     End Function
 
     Private Shared Function Rows(grid As DevExpress.XtraGrid.GridControl) As DataRowCollection
@@ -42,32 +45,29 @@ Public Class OrderTests
     <Fact>
     Public Sub OpenOrder_FillsFieldsGroupsFilesAndSuggestions()
         Login()
-        Dim f = Open()
-        Assert.Equal({"1", "INV-0001", "REF-0001", "บริษัท ตัวอย่าง จำกัด", "agent@trader.example", "ยังไม่ปิด"},
-                     {f.TextEdit99.Text, f.TextEdit2.Text, f.TextEdit9.Text, f.MemoEdit2.Text, f.TextEdit17.Text, f.ComboBoxEdit2.Text})
-        Assert.Equal({"", "กลุ่ม 1", "กลุ่ม 2"}, f.ComboBoxEdit1.Properties.Items.Cast(Of Object).Select(Function(i) i.ToString()))
-        Assert.Equal("กลุ่ม 1", f.ComboBoxEdit1.Text)
-        Assert.Equal("1.pdf", Rows(f.GridControl2)(0)("file_name"))
-        Assert.Contains("สมศักดิ์ ตรวจดี", f.TextEdit1.MaskBox.AutoCompleteCustomSource.Cast(Of String))
-        Assert.Contains("บริษัท", f.TextEdit21.MaskBox.AutoCompleteCustomSource.Cast(Of String))
-        Assert.True(f.SimpleButton1.Enabled And f.SimpleButton2.Enabled And f.SimpleButton3.Enabled And f.SimpleButton4.Enabled)
-        Ui.Run(Sub() f.Close())
+        Open(Sub(f)
+                 Assert.Equal({"1", "INV-0001", "REF-0001", "บริษัท ตัวอย่าง จำกัด", "agent@trader.example", "ยังไม่ปิด"},
+                              {f.TextEdit99.Text, f.TextEdit2.Text, f.TextEdit9.Text, f.MemoEdit2.Text, f.TextEdit17.Text, f.ComboBoxEdit2.Text})
+                 Assert.Equal({"", "กลุ่ม 1", "กลุ่ม 2"}, f.ComboBoxEdit1.Properties.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                 Assert.Equal("กลุ่ม 1", f.ComboBoxEdit1.Text)
+                 Assert.Equal("1.pdf", Rows(f.GridControl2)(0)("file_name"))
+                 Assert.Contains("สมศักดิ์ ตรวจดี", f.TextEdit1.MaskBox.AutoCompleteCustomSource.Cast(Of String))
+                 Assert.Contains("บริษัท", f.TextEdit21.MaskBox.AutoCompleteCustomSource.Cast(Of String))
+                 Assert.True(f.SimpleButton1.Enabled And f.SimpleButton2.Enabled And f.SimpleButton3.Enabled And f.SimpleButton4.Enabled)
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub OpenOrder_WithoutRightU2_OrU5OutsideItsGroup_LocksButtons_UnknownOrderSaysSo()
         For Each rights In {"u_2=0", "u_5=0"}
             Login(rights)
-            Dim f = Open()
-            Assert.False(f.SimpleButton1.Enabled Or f.SimpleButton2.Enabled Or f.SimpleButton3.Enabled Or f.SimpleButton4.Enabled, rights)
-            Ui.Run(Sub() f.Close())
+            Open(Sub(f) Assert.False(f.SimpleButton1.Enabled Or f.SimpleButton2.Enabled Or f.SimpleButton3.Enabled Or f.SimpleButton4.Enabled, rights))
         Next
-        P_Number = 99
-        Forms.XtraAddEdit = Nothing
-        Dim shown = Ui.Run(Sub() Forms.XtraAddEdit.Show())
+        ' the order goes (another user removes it) while the list still shows it
+        Dim refer = "-"
+        Dim shown = Open(Sub(f) refer = f.TextEdit9.Text, change:=Sub() Db.Exec("Delete From tb10_nsw_lite_order"))
         Assert.True(shown.Said("พบปัญหา"))
-        Assert.Equal("", Forms.XtraAddEdit.TextEdit9.Text)
-        Ui.Run(Sub() Forms.XtraAddEdit.Close())
+        Assert.Equal("", refer)
     End Sub
 
     <Fact>
@@ -86,9 +86,7 @@ Public Class OrderTests
                End Sub,
                Function(d)
                    If Not TypeOf d Is MainMenu Then Return DialogResult.OK
-                   Dim f = Open()
-                   unlocked = f.SimpleButton1.Enabled And f.SimpleButton4.Enabled
-                   Ui.Run(Sub() f.Close())
+                   Open(Sub(f) unlocked = f.SimpleButton1.Enabled And f.SimpleButton4.Enabled)
                    Return DialogResult.Cancel
                End Function)
         Assert.True(unlocked)
@@ -97,20 +95,23 @@ Public Class OrderTests
     <Fact>
     Public Sub SaveOrder_WritesTheEditedFieldsAndCloses()
         Login()
-        Dim f = Open()
-        f.MemoEdit3.Text = "จอภาพ"
-        f.ComboBoxEdit1.Text = "กลุ่ม 2"
-        f.TextEdit18.Text = "BK-7"
-        f.DateEdit5.EditValue = New Date(2024, 4, 2)
-        f.TextEdit19.Text = "12"
         Saveform = False
-        Dim shown = Ui.Run(Sub() f.SimpleButton1.PerformClick())
+        Dim shown As Ui = Nothing, closed = False
+        Open(Sub(f)
+                 f.MemoEdit3.Text = "จอภาพ"
+                 f.ComboBoxEdit1.Text = "กลุ่ม 2"
+                 f.TextEdit18.Text = "BK-7"
+                 f.DateEdit5.EditValue = New Date(2024, 4, 2)
+                 f.TextEdit19.Text = "12"
+                 shown = Ui.Run(Sub() f.SimpleButton1.PerformClick())
+                 closed = Not f.Visible
+             End Sub)
         Assert.True(shown.Said("บันทึกรายการเรียบร้อยแล้ว"))
         Dim row = Db.Table("Select * From tb10_nsw_lite_order Where auto_no=1").Rows(0)
         Assert.Equal({"จอภาพ", "กลุ่ม 2", "BK-7", "12", "INV-0001"},
                      {row("order_detial"), row("order_surveillance_group"), row("order_book_no"), row("order_detail_no"), row("order_invoice")})
         Assert.Equal(New Date(2024, 4, 2), row("order_book_date"))
-        Assert.True(Saveform And f.IsDisposed)
+        Assert.True(Saveform And closed)
     End Sub
 
     ''' <summary>
@@ -159,39 +160,39 @@ Public Class OrderTests
     Public Sub WorkLog_Yes_FillsTemplate_AddsLog_UpdatesOrderAndOperators()
         Login()
         Dim book = Template()
-        Dim f = Open()
-        Dim shown = Log(f, f.SimpleButton2, DialogResult.Yes)
-        Assert.Equal(1, shown.Messages.Count)
-        Assert.True(Opened("1"))
-        Using doc = SpreadsheetDocument.Open(book, False)
-            Dim cells = doc.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of Cell)().ToDictionary(Function(c) c.CellReference.Value, Function(c) c.InnerText)
-            Assert.Equal({"บริษัท ตัวอย่าง จำกัด", "REF-0001", "กองทดสอบ"}, {cells("B2"), cells("D2"), cells("L2")})
-        End Using
-        Dim entry = Db.Table("Select * From tb10_nsw_lite_order_tran_operator").Rows.Cast(Of DataRow).Single()
-        Assert.Equal({"REF-0001", "นายทดสอบ ระบบ", "แบบที่ 1", "นายผู้อนุญาต"}, {entry("order_refer"), entry("name"), entry("action"), entry("allower_name")})
-        Dim order = Db.Table("Select * From tb10_nsw_lite_order").Rows(0)
-        Assert.Equal({New Date(2024, 4, 1), New Date(2024, 4, 5)}, {order("order_allow_date"), order("order_nut_date")})
-        Assert.Equal("นายผู้อนุญาต", order("allower_name"))
-        Assert.Equal("029999999", Db.Scalar("Select group_tel From tb10_nsw_lite_operator Where name='นายทดสอบ ระบบ'"))
-        Assert.Equal(1, Rows(f.GridControl1).Count)
-        Assert.Contains("นายทดสอบ ระบบ", f.TextEdit16.MaskBox.AutoCompleteCustomSource.Cast(Of String))
-        Ui.Run(Sub() f.Close())
+        Open(Sub(f)
+                 Dim shown = Log(f, f.SimpleButton2, DialogResult.Yes)
+                 Assert.Equal(1, shown.Messages.Count)
+                 Assert.True(Opened("1"))
+                 Using doc = SpreadsheetDocument.Open(book, False)
+                     Dim cells = doc.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of Cell)().ToDictionary(Function(c) c.CellReference.Value, Function(c) c.InnerText)
+                     Assert.Equal({"บริษัท ตัวอย่าง จำกัด", "REF-0001", "กองทดสอบ"}, {cells("B2"), cells("D2"), cells("L2")})
+                 End Using
+                 Dim entry = Db.Table("Select * From tb10_nsw_lite_order_tran_operator").Rows.Cast(Of DataRow).Single()
+                 Assert.Equal({"REF-0001", "นายทดสอบ ระบบ", "แบบที่ 1", "นายผู้อนุญาต"}, {entry("order_refer"), entry("name"), entry("action"), entry("allower_name")})
+                 Dim order = Db.Table("Select * From tb10_nsw_lite_order").Rows(0)
+                 Assert.Equal({New Date(2024, 4, 1), New Date(2024, 4, 5)}, {order("order_allow_date"), order("order_nut_date")})
+                 Assert.Equal("นายผู้อนุญาต", order("allower_name"))
+                 Assert.Equal("029999999", Db.Scalar("Select group_tel From tb10_nsw_lite_operator Where name='นายทดสอบ ระบบ'"))
+                 Assert.Equal(1, Rows(f.GridControl1).Count)
+                 Assert.Contains("นายทดสอบ ระบบ", f.TextEdit16.MaskBox.AutoCompleteCustomSource.Cast(Of String))
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub WorkLog_AnsweredNo_OrWithoutTemplate_WritesNothing()
         Login()
         Template()
-        Dim f = Open()
-        Log(f, f.SimpleButton3, DialogResult.No)
-        Assert.True(Opened("2"))
-        File.Delete("SetupExcelName.txt")
-        Dim shown = Log(f, f.SimpleButton2, DialogResult.Yes)
-        Assert.Equal(2, shown.Messages.Count)   ' the question, then the error
-        Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_tran_operator"))
-        Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_operator Where name='นายทดสอบ ระบบ'"))
-        Assert.True(IsDBNull(Db.Scalar("Select allower_name From tb10_nsw_lite_order")))
-        Ui.Run(Sub() f.Close())
+        Open(Sub(f)
+                 Log(f, f.SimpleButton3, DialogResult.No)
+                 Assert.True(Opened("2"))
+                 File.Delete("SetupExcelName.txt")
+                 Dim shown = Log(f, f.SimpleButton2, DialogResult.Yes)
+                 Assert.Equal(2, shown.Messages.Count)   ' the question, then the error
+                 Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_tran_operator"))
+                 Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_operator Where name='นายทดสอบ ระบบ'"))
+                 Assert.True(IsDBNull(Db.Scalar("Select allower_name From tb10_nsw_lite_order")))
+             End Sub)
     End Sub
 
     ''' <summary>Fills the status tab (reason, closer) and ticks the two boxes (web record, mail) as given, then clicks SimpleButton4.</summary>
@@ -219,8 +220,11 @@ Public Class OrderTests
     Public Sub CloseOrder_FirstBox_RecordsStatusAndUpdatesOrder_WithoutMail()
         Login()
         Dim reason = "ตรวจแล้วครบถ้วน " & Guid.NewGuid().ToString("N")
-        Dim f = Open()
-        Assert.True(CloseOrder(f, reason, "Admin", True, False).Said("ดำเนินการเรียบร้อยแล้ว"))
+        Dim closed = False
+        Open(Sub(f)
+                 Assert.True(CloseOrder(f, reason, "Admin", True, False).Said("ดำเนินการเรียบร้อยแล้ว"))
+                 closed = Not f.Visible
+             End Sub)
         Dim status = Db.Table("Select * From tb10_nsw_lite_order_status").Rows(0)
         Assert.Equal({"REF-0001", "Admin", "ปิดแล้ว", reason, "Yes", "No"},
                      {status("order_refer"), status("order_whoclose"), status("order_status"), status("order_status_mess"), status("issendmess2web"), status("issendmess2email")})
@@ -228,7 +232,7 @@ Public Class OrderTests
         Assert.Equal({"ปิดแล้ว", reason, "Admin"}, {order("order_status_isclose"), order("order_status_mess"), order("order_status_who_close")})
         Assert.Equal(Date.Today, CDate(order("order_status_date_close")).Date)
         Assert.Null(MailWith(reason))
-        Assert.True(f.IsDisposed)
+        Assert.True(closed)
     End Sub
 
     <Fact>
@@ -238,8 +242,8 @@ Public Class OrderTests
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MiridorLogo.jpg"), logo, True)
         Try
             Dim reason = "อนุญาตให้นำเข้า " & Guid.NewGuid().ToString("N")
-            Dim f = Open()
-            Dim shown = CloseOrder(f, reason, "Admin", False, True)
+            Dim shown As Ui = Nothing
+            Open(Sub(f) shown = CloseOrder(f, reason, "Admin", False, True))
             Assert.True(shown.Said("ดำเนินการเรียบร้อยแล้ว") And Not shown.Said("Not Ok"))
             Dim mail = MailWith(reason)
             Assert.True(mail IsNot Nothing, String.Join("|", shown.Messages))
@@ -258,20 +262,19 @@ Public Class OrderTests
     <Fact>
     Public Sub CloseOrder_ShortReasonOrCloser_MarksThemAndWritesNothing()
         Login()
-        Dim f = Open()
-        Dim shown = CloseOrder(f, "สั้น", "Adm", True, False)
-        Assert.Empty(shown.Messages)
-        Assert.Equal({"โปรดใส่เหตุผลการดำเนินการ", "โปรดใส่ข้อมูล", ""},
-                     {f.DxErrorProvider1.GetError(f.MemoEdit5), f.DxErrorProvider1.GetError(f.TextEdit16), f.DxErrorProvider1.GetError(f.ComboBoxEdit2)})
-        Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_status"))
-        Assert.False(f.IsDisposed)
-        Ui.Run(Sub() f.Close())
+        Open(Sub(f)
+                 Dim shown = CloseOrder(f, "สั้น", "Adm", True, False)
+                 Assert.Empty(shown.Messages)
+                 Assert.Equal({"โปรดใส่เหตุผลการดำเนินการ", "โปรดใส่ข้อมูล", ""},
+                              {f.DxErrorProvider1.GetError(f.MemoEdit5), f.DxErrorProvider1.GetError(f.TextEdit16), f.DxErrorProvider1.GetError(f.ComboBoxEdit2)})
+                 Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_status"))
+                 Assert.True(f.Visible)
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub OrderFiles_FtpFileInPdfViewer_AddressInBrowser_TraderInShowStore()
         Login()
-        Dim f = Open()
         Dim seen As New List(Of String)
         Dim record = Function(d As Form)
                          If TypeOf d Is PdfViewer_1 Then seen.Add(CType(d, PdfViewer_1).PdfViewer1.Text)
@@ -280,18 +283,17 @@ Public Class OrderTests
                          Return DialogResult.OK
                      End Function
         P_Char = "other"
-        Ui.Run(Sub()
-                   Ui.Raise(f.PictureEdit3, "OnClick", EventArgs.Empty)
-                   Ui.Raise(f.PictureEdit1, "OnClick", EventArgs.Empty)
-                   Ui.Raise(f.PictureEdit2, "OnClick", EventArgs.Empty)
-               End Sub, record)
+        Open(Sub(f) Ui.Run(Sub()
+                               Ui.Raise(f.PictureEdit3, "OnClick", EventArgs.Empty)
+                               Ui.Raise(f.PictureEdit1, "OnClick", EventArgs.Empty)
+                               Ui.Raise(f.PictureEdit2, "OnClick", EventArgs.Empty)
+                           End Sub, record))
         Assert.Equal(3, seen.Count)
         Assert.Contains("1 page(s)", seen(0))
         Assert.Contains("talteNia test file", seen(0))
         Assert.Equal("http://127.0.0.1:81/File/1.pdf", seen(1))
         Assert.Equal("T0001 กรุงเทพมหานคร", seen(2))
         Assert.Equal("other", P_Char)
-        Ui.Run(Sub() f.Close())
     End Sub
 
     <Fact>
@@ -316,16 +318,16 @@ Public Class OrderTests
     <Fact>
     Public Sub AllowerName_KeptInAllowerTxt_WhenLongerThanFive()
         Login()
-        Dim f = Open()
-        f.TextEdit20.Text = "นายอนุญาต ลงนาม"
-        Ui.Raise(f.TextEdit20, "OnValidating", New CancelEventArgs())
-        Assert.Equal("นายอนุญาต ลงนาม#ผู้ลงนามอนุญาติ", File.ReadAllLines("Allower.txt")(0))
-        Ui.Run(Sub() f.Close())
-        f = Open()
-        Assert.Equal("นายอนุญาต ลงนาม", f.TextEdit20.Text)
-        f.TextEdit20.Text = "นายก"
-        Ui.Run(Sub() f.Close())
-        Assert.Equal("", Open().TextEdit20.Text)
-        Ui.Run(Sub() Forms.XtraAddEdit.Close())
+        Open(Sub(f)
+                 f.TextEdit20.Text = "นายอนุญาต ลงนาม"
+                 Ui.Raise(f.TextEdit20, "OnValidating", New CancelEventArgs())
+                 Assert.Equal("นายอนุญาต ลงนาม#ผู้ลงนามอนุญาติ", File.ReadAllLines("Allower.txt")(0))
+             End Sub)
+        Open(Sub(f)
+                 Assert.Equal("นายอนุญาต ลงนาม", f.TextEdit20.Text)
+                 f.TextEdit20.Text = "นายก"
+                 Ui.Run(Sub() f.Close())
+             End Sub)
+        Open(Sub(f) Assert.Equal("", f.TextEdit20.Text))
     End Sub
 End Class
