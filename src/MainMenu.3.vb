@@ -46,8 +46,8 @@ Partial Public Class MainMenu
 
     ''' <summary>Shows the list of rows that sql returns; the list opens editForm to add, or on a double-click to edit the row whose keyField is P_Number.</summary>
     Private Sub ShowList(title As String, sql As String, keyField As String, editForm As Func(Of Form), Optional canAdd As Boolean = True)
-        Using List As New FrmList(title, sql, keyField, editForm, canAdd)
-            List.ShowDialog()
+        Using ListForm As New FrmList(title, sql, keyField, editForm, canAdd)
+            ListForm.ShowDialog()
         End Using
     End Sub
 
