@@ -49,6 +49,7 @@ Partial Public Class MainMenu
         Using ListForm As New FrmList(title, sql, keyField, editForm, canAdd)
             ListForm.ShowDialog()
         End Using
+        Show() ' the order form hides the main menu when it loads
     End Sub
 
     Private Sub ToolStripMenuItem_4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem_4.Click

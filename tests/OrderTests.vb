@@ -76,7 +76,7 @@ Public Class OrderTests
         Ui.InNewFolder()
         Forms.LoginForm = Nothing
         Dim login = Forms.LoginForm
-        Dim unlocked As Boolean
+        Dim unlocked, menuBack As Boolean
         Ui.Run(Sub()
                    login.Show()
                    login.TxtUserName.Text = "admin@dip.local"
@@ -87,9 +87,11 @@ Public Class OrderTests
                Function(d)
                    If Not TypeOf d Is MainMenu Then Return DialogResult.OK
                    Open(Sub(f) unlocked = f.SimpleButton1.Enabled And f.SimpleButton4.Enabled)
+                   menuBack = d.Visible ' the order form hid it; the menu shows itself again once the list closes
                    Return DialogResult.Cancel
                End Function)
         Assert.True(unlocked)
+        Assert.True(menuBack)
     End Sub
 
     <Fact>
