@@ -328,7 +328,7 @@ Public Class OrderTests
         Open(Sub(f)
                  Assert.Equal("นายอนุญาต ลงนาม", f.TextEdit20.Text)
                  f.TextEdit20.Text = "นายก"
-                 Ui.Run(Sub() f.Close())
+                 Ui.Raise(f.TextEdit20, "OnValidating", New CancelEventArgs())
              End Sub)
         Open(Sub(f) Assert.Equal("", f.TextEdit20.Text))
     End Sub

@@ -16,6 +16,21 @@ Namespace DevExpress.XtraEditors
             Appearance.ApplyTo(Me)
             MyBase.OnLoad(e)
         End Sub
+
+        ''' <summary>True while a dialog handles WM_CLOSE: Windows closes a dialog without validating its
+        ''' fields, where Mono's Form runs ValidateChildren and stays open if one cancels.</summary>
+        Private closingDialog As Boolean
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            closingDialog = m.Msg = &H10 AndAlso Modal ' WM_CLOSE
+            Try
+                MyBase.WndProc(m)
+            Finally
+                closingDialog = False
+            End Try
+        End Sub
+        Public Overrides Function ValidateChildren() As Boolean
+            Return closingDialog OrElse MyBase.ValidateChildren()
+        End Function
     End Class
 
     Public Class XtraInputBox
