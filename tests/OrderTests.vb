@@ -116,31 +116,19 @@ Public Class OrderTests
         Assert.True(Saveform And closed)
     End Sub
 
-    ''' <summary>
-    ''' SetupExcelName.txt: a one-sheet workbook, its sheet, and the two documents opened after it is
-    ''' filled; no program here opens documents, so each is a script that leaves a file "opened1"/"opened2".
-    ''' </summary>
+    ''' <summary>The letter files that ship beside the program (SetupExcelName.txt, the workbook it names and
+    ''' the two letter stand-ins) copied as Ui does WindowsState.txt; returns the workbook.</summary>
     Private Shared Function Template() As String
-        Dim book = Path.Combine(Environment.CurrentDirectory, "letter.xlsx")
-        Using doc = SpreadsheetDocument.Create(book, DocumentFormat.OpenXml.SpreadsheetDocumentType.Workbook)
-            Dim wb = doc.AddWorkbookPart()
-            wb.Workbook = New Workbook()
-            Dim ws = wb.AddNewPart(Of WorksheetPart)()
-            ws.Worksheet = New Worksheet(New SheetData())
-            wb.Workbook.AppendChild(New Sheets(New Sheet With {.Id = wb.GetIdOfPart(ws), .SheetId = 1UI, .Name = "letter"}))
-        End Using
-        For Each n In {"1", "2"}
-            File.WriteAllText("letter" & n & ".sh", "#!/bin/sh" & vbLf & "touch '" & Path.Combine(Environment.CurrentDirectory, "opened" & n) & "'" & vbLf)
-            Process.Start("chmod", "+x letter" & n & ".sh").WaitForExit()
+        For Each name In {"SetupExcelName.txt", "OrderLetter.xlsx", "Letter1.exe", "Letter2.exe"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), name)
         Next
-        File.WriteAllLines("SetupExcelName.txt", {book & "#workbook", "letter#sheet", Path.GetFullPath("letter1.sh") & "#document 1", Path.GetFullPath("letter2.sh") & "#document 2"})
-        Return book
+        Return Path.GetFullPath("OrderLetter.xlsx")
     End Function
 
-    ''' True once the document script named by n has run (it runs on its own, so this waits up to 5 s).</summary>
+    ''' <summary>True once letter n has been opened: its stand-in names it in letters.log (it runs on its own, so this waits up to 5 s).</summary>
     Private Shared Function Opened(n As String) As Boolean
         For i = 1 To 50
-            If File.Exists("opened" & n) Then Return True
+            If File.Exists("letters.log") AndAlso File.ReadAllText("letters.log").Contains("Letter" & n & " OrderLetter.xlsx") Then Return True
             Threading.Thread.Sleep(100)
         Next
         Return False
