@@ -98,8 +98,6 @@ Public Class MemberTests
                                    f.TextEdit3.Text = "BC-78"
                                    f.TextEdit9.Text = ""
                                    left.Add(LeaveField(f.TextEdit9, f.TextEdit1))
-                                   f.TextEdit9.Text = "0812345678"
-                                   LeaveField(f.TextEdit9, f.TextEdit1)
                                End Sub)
         Assert.Equal({False, True, False, False}, left)
         Assert.True(u.Said("พบว่าหมายเลขบัตรประชาชนมีอยู่แล้วโปรดตรวจสอบ"))
