@@ -41,7 +41,7 @@ Public Class MemberTests
     Public Sub Add_SavesMemberWithPhotoAndDates_AndIsReadyForTheNext()
         Db.Reset()
         Ui.InNewFolder()
-        File.WriteAllText("SetupNumberPeeMember.txt", "8#years the card lasts" & vbNewLine)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SetupNumberPeeMember.txt"), "SetupNumberPeeMember.txt") ' shipped: 8 years
         Dim numberShown = ""
         Dim after = ""
         Open(0, Sub(f)
