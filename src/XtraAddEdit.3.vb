@@ -154,7 +154,7 @@ Partial Public Class XtraAddEdit
                 ' The "?" placeholders bind by position, so values must be added in the same order
                 ' as the column list. The empty parameter names carry no meaning.
                 With cmd.Parameters
-                    .AddWithValue("", v.get_date(DateEdit1.EditValue, TimeEdit1.Text))
+                    .AddWithValue("", v.get_date(DateEdit3.EditValue, TimeEdit1.Text))
                     .AddWithValue("", v.null2string(TextEdit13.Text.ToString))
                     .AddWithValue("", v.null2string(TextEdit1.Text.ToString))
                     .AddWithValue("", v.null2string(TextEdit4.Text.ToString))

@@ -160,6 +160,7 @@ Public Class OrderTests
                  End Using
                  Dim entry = Db.Table("Select * From tb10_nsw_lite_order_tran_operator").Rows.Cast(Of DataRow).Single()
                  Assert.Equal({"REF-0001", "นายทดสอบ ระบบ", "แบบที่ 1", "นายผู้อนุญาต"}, {entry("order_refer"), entry("name"), entry("action"), entry("allower_name")})
+                 Assert.Equal(CDate(f.DateEdit3.EditValue).Date, CDate(entry("date_rec")).Date)   ' the letter's date, not the invoice's
                  Dim order = Db.Table("Select * From tb10_nsw_lite_order").Rows(0)
                  Assert.Equal({New Date(2024, 4, 1), New Date(2024, 4, 5)}, {order("order_allow_date"), order("order_nut_date")})
                  Assert.Equal("นายผู้อนุญาต", order("allower_name"))
