@@ -208,6 +208,8 @@ Partial Class Admin_1
                         Case 2
                             sql = sql & " Where status='admin'"
                         Case Else
+                            .Close()
+                            Exit Sub
                     End Select
                     Dim Rsis As SqlCommand = Nothing
                     Rsis = New SqlCommand(sql, Cn)
@@ -237,6 +239,7 @@ Partial Class Admin_1
                 Me.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                .Close()
 
             End Try
         End With
@@ -309,7 +312,7 @@ Partial Class Admin_1
 
     Private Sub LabelControl12_Click(sender As Object, e As EventArgs) Handles LabelControl12.Click
         Dim S As String = ""
-        For i As Integer = 65 To 91
+        For i As Integer = 65 To 90
             S = V.ReadSerialUSB(Chr(i).ToString, "")
             If S.Length > 0 Then
                 If MsgBox("ใช่ usb ที่ Drive " & Chr(i).ToString & vbLf &
