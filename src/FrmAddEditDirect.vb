@@ -109,6 +109,7 @@ Public Class FrmAddEditDirect
             End If
             Me.Close()
         Catch ex As Exception
+            If _Mysqlcon.State <> ConnectionState.Closed Then _Mysqlcon.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
