@@ -141,7 +141,7 @@ Public Class FrmAddEditSubDirect
                 End If
             End With
             CmdEdit.ExecuteNonQuery()
-            ' On an exception this close is skipped. The State checks reopen only a closed
+            ' On an exception the catch below closes it instead. The State checks reopen only a closed
             ' connection, so an open one is reused.
             If _Mysqlcon.State = ConnectionState.Open Then
                 _Mysqlcon.Close()
@@ -153,6 +153,9 @@ Public Class FrmAddEditSubDirect
 
             Me.Close()
         Catch ex As Exception
+            If _Mysqlcon.State = ConnectionState.Open Then
+                _Mysqlcon.Close()
+            End If
             ' On error the form stays open with its entries, so the user can save again.
             MsgBox(ex.Message)
         End Try
