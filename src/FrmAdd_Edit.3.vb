@@ -29,7 +29,7 @@ Partial Public Class FrmAdd_Edit
             Drs_t = DatasetS_T.Rows(0)
             _Drsit = Drs_t
         Else
-
+            Drs_t = DatasetS_T.NewRow()
         End If
         If _MysqlconC.State = ConnectionState.Open Then
             _MysqlconC.Close()
@@ -404,7 +404,7 @@ Partial Public Class FrmAdd_Edit
     Function get_DateFormat(vari As Object, _formatdate As String)
         On Error Resume Next
         Dim _date As DateTime = vari
-        If IsDate(_date) = False Then
+        If IsDate(vari) = False Then
             get_DateFormat = DBNull.Value
             Exit Function
         End If
