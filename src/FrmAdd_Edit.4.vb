@@ -216,6 +216,9 @@ Partial Public Class FrmAdd_Edit
 
 
         Catch ex As Exception
+            If _Mysqlcon.State = ConnectionState.Open Then
+                _Mysqlcon.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -312,11 +315,13 @@ Partial Public Class FrmAdd_Edit
         crHistory = Nothing
         crHistory = New SqlCommand(cmdHis, _MysqlconHis)
         crHistory.Parameters.AddWithValue("@Stock_Id", TextEdit99.Text)
-        crHistory.ExecuteNonQuery()
-
-        If _MysqlconHis.State = ConnectionState.Open Then
-            _MysqlconHis.Close()
-        End If
+        Try
+            crHistory.ExecuteNonQuery()
+        Finally
+            If _MysqlconHis.State = ConnectionState.Open Then
+                _MysqlconHis.Close()
+            End If
+        End Try
     End Sub
 
     ''' <summary>
@@ -569,6 +574,10 @@ Partial Public Class FrmAdd_Edit
             w.CloseWaitDialog()
 
         Catch ex As Exception
+            If as400Conn IsNot Nothing AndAlso as400Conn.State = ConnectionState.Open Then
+                as400Conn.Close()
+            End If
+            w.CloseWaitDialog()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -650,7 +659,7 @@ Partial Public Class FrmAdd_Edit
         Dim ftp As Net.FtpWebRequest = Net.FtpWebRequest.Create(_UploadPath.Trim() & "/" & _FileNameDestination)
         ftp.Credentials = New Net.NetworkCredential(_FTPUser, _FTPPass)
         ftp.Method = Net.WebRequestMethods.Ftp.DeleteFile
-        ftp.GetResponse()
+        ftp.GetResponse().Close()
         ftp = Nothing
         Return True
 L0:
