@@ -47,7 +47,13 @@ Partial Public Class FrmAdd_Edit
             TextEdit28.Focus()
         Else
             w.CreateWaitDialog()
-            Call AddFileOnweb(TextEdit26, TextEdit27.Text)
+            Try
+                Call AddFileOnweb(TextEdit26, TextEdit27.Text)
+            Catch ex As Exception
+                w.CloseWaitDialog()
+                XtraMessageBox.Show(ex.Message, "แนบไฟล์", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             Dim P As String = ""
             ' TextEdit26 has already passed the length check, so AddFileOnweb has set CreatFile.
             ' If the upload throws, execution never reaches here and no row is inserted.
@@ -72,8 +78,17 @@ Partial Public Class FrmAdd_Edit
                     .AddWithValue("@Stock_Filename", CreatFile)
                     .AddWithValue("@Stock_Descrip", v.null2string(TextEdit28.Text))
                 End With
-                Cmd.ExecuteNonQuery()
-                MySQLConn.Close()
+                Try
+                    Cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                    w.CloseWaitDialog()
+                    XtraMessageBox.Show(ex.Message, "แนบไฟล์", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                Finally
+                    Cmd.Dispose()
+                    MySQLConn.Close()
+                    MySQLConn.Dispose()
+                End Try
                 ' Clearing the name stops a later click from inserting a row for this same upload
                 ' again.
                 CreatFile = ""
@@ -113,10 +128,10 @@ Partial Public Class FrmAdd_Edit
         ' The whole file is read into memory before the request stream opens. A missing source
         ' file therefore fails before anything is sent.
         Dim bFile() As Byte = System.IO.File.ReadAllBytes(FileNameSource)
-        Dim mStream As System.IO.Stream = M.GetRequestStream()
-        mStream.Write(bFile, 0, bFile.Length)
-        mStream.Close()
-        mStream.Dispose()
+        Using mStream As System.IO.Stream = M.GetRequestStream()
+            mStream.Write(bFile, 0, bFile.Length)
+        End Using
+        M.GetResponse().Close()
     End Sub
 
     Private Sub PictureEdit6_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureEdit6.EditValueChanged
@@ -266,6 +281,10 @@ Partial Public Class FrmAdd_Edit
             GridView3.SetMasterRowExpanded(0, True)
             w.CloseWaitDialog()
         Catch ex As Exception
+            If _Mysqlcon.State = ConnectionState.Open Then
+                _Mysqlcon.Close()
+            End If
+            w.CloseWaitDialog()
             MsgBox(ex.Message)
         End Try
 
