@@ -53,7 +53,7 @@ Friend Class LoginForm
     Public Sub SaveSkin()
         Dim Txt As String = ""
 
-        If v.null2string(ComboBoxEdit1.Text).Length > 5 Then
+        If v.null2string(ComboBoxEdit1.Text).Length > 0 Then
             Txt += v.null2string(ComboBoxEdit1.Text) & "#ชื่อskin" & vbNewLine
         End If
         My.Computer.FileSystem.WriteAllText("SetupSkin.txt", Txt, False)
@@ -111,7 +111,11 @@ Friend Class LoginForm
         oStr += Tstring
         Dim oDa As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(oStr, _Mysqlcon)
         Dim TCo_Dt As New DataTable()
-        oDa.Fill(TCo_Dt)
+        Try
+            oDa.Fill(TCo_Dt)
+        Finally
+            _Mysqlcon.Close()
+        End Try
 
         If v.null2string(TCo_Dt.Rows.Item(0).Item("version")).ToUpper <> v.null2string(version.Text).ToUpper Then
             DevExpress.XtraEditors.XtraMessageBox.Show("พบว่ามีการ Update ไฟล์ระบบ" & vbNewLine & "จะเรียกโปรแกรม Updateversion")
@@ -139,7 +143,7 @@ Friend Class LoginForm
             TxtPassword.Focus()
             Exit Sub
         End If
-        If _Mysqlcon.State = ConnectionState.Closed Then
+        If _Mysqlcon Is Nothing OrElse _Mysqlcon.State = ConnectionState.Closed Then
             _Mysqlcon = New SqlClient.SqlConnection
             _Mysqlcon.ConnectionString = M._MySqlConnectiongString
             _Mysqlcon.Open()
