@@ -20,9 +20,9 @@ Partial Public Class MainMenu
     ''' </summary>
     Private Sub PictureEdit1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureEdit1.Click
 
-        ' Any statement that fails is skipped and the next one runs, so one bad row or a failed
-        ' call does not stop the loop or the cleanup at the end.
-        On Error Resume Next
+        ' Any statement that fails stops the import and jumps to ImportError, which closes the
+        ' workbook and the connection and shows the error instead of the success message.
+        On Error GoTo ImportError
 
 
         w.CreateWaitDialog("", "")
@@ -39,6 +39,7 @@ Partial Public Class MainMenu
 
         'Sheet 
         ExcelSH = ExcelOP.Worksheets("1")
+        Dim lastRow As Integer = ExcelSH.UsedRange.Row + ExcelSH.UsedRange.Rows.Count - 1
 
         'Application Hide()
         ExcelBK.Visible = False
@@ -63,15 +64,15 @@ Partial Public Class MainMenu
         cmd = New SqlCommand(strDelete, _Mysqlcon)
         cmd.ExecuteNonQuery()
 
-        Do While Loop_1
+        Do While Loop_1 AndAlso i <= lastRow
 
             Dim Check As String = v.null2string(ExcelSH.cells(i, 2).value)
             ' This is written before the END check, so the END row is marked too. It is also
             ' written before the row is inserted.
             ExcelSH.cells(i, 29) = "Success"
 
-            ' The only way out of the loop is the text END in column 2, in any case. Loop_1 is
-            ' never set to False.
+            ' The loop ends at the text END in column 2, in any case, or after the last used row.
+            ' Loop_1 is never set to False.
             If Check.ToUpper = "END" Then
                 Exit Do
             Else
@@ -262,6 +263,23 @@ Partial Public Class MainMenu
         CloseMsword()
         w.CloseWaitDialog()
         XtraMessageBox.Show("ดำเนินการเรียบร้อยแล้ว")
+        Exit Sub
+ImportError:
+        Dim errText As String = Err.Description
+        On Error GoTo -1
+        On Error Resume Next
+        If _Mysqlcon.State = ConnectionState.Open Then
+            _Mysqlcon.Close()
+        End If
+        If ExcelOP IsNot Nothing Then ExcelOP.close(False)
+        If ExcelBK IsNot Nothing Then ExcelBK.quit()
+        releaseObject(ExcelSH)
+        releaseObject(ExcelOP)
+        releaseObject(ExcelBK)
+        CloseExcel()
+        CloseMsword()
+        w.CloseWaitDialog()
+        XtraMessageBox.Show(errText)
     End Sub
 
 #End Region

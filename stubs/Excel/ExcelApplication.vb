@@ -92,7 +92,9 @@ Namespace ExcelStandIn
             _doc = SpreadsheetDocument.Open(_stream, True, New OpenSettings With {.AutoSave = False})
         End Sub
 
-        Public Sub Close()
+        ''' <summary>Close(True) saves first; without it, or with False, unsaved changes are dropped.</summary>
+        Public Sub Close(Optional SaveChanges As Object = False)
+            If CBool(SaveChanges) Then Save()
             If _doc IsNot Nothing Then
                 _doc.Dispose()
                 _doc = Nothing
@@ -140,6 +142,15 @@ Namespace ExcelStandIn
         Public ReadOnly Property Cells As Range
             Get
                 Return New Range(Me, 0, 0)
+            End Get
+        End Property
+
+        ''' <summary>The rows from the first to the last that hold a cell (row 1 alone when the sheet is empty).</summary>
+        Public ReadOnly Property UsedRange As Range
+            Get
+                Dim used = Data.Elements(Of Row)().Where(Function(x) x.Elements(Of Cell)().Any()).Select(AddressOf RowNumber).ToList()
+                If used.Count = 0 Then Return New Range(Me, 1, 1)
+                Return New Range(Me, used.Min(), 1, used.Max() - used.Min() + 1)
             End Get
         End Property
 
@@ -254,12 +265,34 @@ Namespace ExcelStandIn
         Private ReadOnly _sheet As Worksheet
         Private ReadOnly _row As Integer
         Private ReadOnly _col As Integer
+        Private ReadOnly _rowCount As Integer
 
-        Friend Sub New(sheet As Worksheet, row As Integer, col As Integer)
+        Friend Sub New(sheet As Worksheet, row As Integer, col As Integer, Optional rowCount As Integer = 1)
             _sheet = sheet
             _row = row
             _col = col
+            _rowCount = rowCount
         End Sub
+
+        ''' <summary>The number of the range's first row.</summary>
+        Public ReadOnly Property Row As Integer
+            Get
+                Return _row
+            End Get
+        End Property
+
+        ''' <summary>The range's rows; their Count is how many.</summary>
+        Public ReadOnly Property Rows As Range
+            Get
+                Return Me
+            End Get
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _rowCount
+            End Get
+        End Property
 
         Default Public Property Item(RowIndex As Object, ColumnIndex As Object) As Object
             Get
