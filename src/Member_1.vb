@@ -86,6 +86,7 @@ Partial Friend Class Member_1
         ' the cleared fields.
         If CardNIDNum = "" Then
             LabelStatus.Text = "Status : Reading error!"
+            RetValue = disconnectCardRD(CardObj)
             RetValue = deselectReaderRD(CardObj)
             ReadingFg = False
             Return
@@ -107,6 +108,8 @@ Partial Friend Class Member_1
             ' read.
             If PhotoData = "" Then
                 LabelStatus.Text = "Status : Photo reading error!"
+                RetValue = disconnectCardRD(CardObj)
+                RetValue = deselectReaderRD(CardObj)
                 ReadingFg = False
                 Return
             End If
@@ -153,6 +156,8 @@ Partial Friend Class Member_1
             DateEdit4.EditValue = date3
         End If
 
+        RetValue = disconnectCardRD(CardObj)
+        RetValue = deselectReaderRD(CardObj)
         ReadingFg = False
     End Sub
 
@@ -212,12 +217,16 @@ L4:
         ' Cleared first so an earlier member's photo does not stay if this read fails.
         PictureEdit1.Image = Nothing
         PictureEdit1.EditValue = Nothing
-        getReadCard_Click(Nothing, Nothing)
-        Call readCard()
-        DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+        Try
+            getReadCard_Click(Nothing, Nothing)
+            Call readCard()
+        Finally
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+            ReadingFg = False
+            Me.Cursor = Cursors.Default
+        End Try
         DxErrorProvider1.ClearErrors()
         TextEdit4.Focus()
-        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub PictureEdit2_EditValueChanged(sender As Object, e As EventArgs) Handles PictureEdit2.EditValueChanged
@@ -282,7 +291,9 @@ L4:
                 Dim fstream As New System.IO.FileStream("nidphoto.jpg",
                                         System.IO.FileMode.Open,
                                         System.IO.FileAccess.Read)
-                SPhoto.Image = System.Drawing.Image.FromStream(fstream)
+                Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fstream)
+                    SPhoto.Image = New System.Drawing.Bitmap(img)
+                End Using
                 fstream.Close()
             End If
         End If
