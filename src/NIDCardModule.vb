@@ -54,6 +54,7 @@ Module NIDCardModule
         Dim sizeData As Integer
 
         ktp = Space(1024)
+        sizeData = Len(ktp)
         rCode = getNIDDataRD(mCard, ktp, sizeData)
         If rCode <> 0 Then
             getNIDData = ""
@@ -76,7 +77,7 @@ Module NIDCardModule
         Else
             ' Returned untrimmed because photo data may contain space characters that Trim would
             ' strip.
-            getNIDPhoto = ktp
+            getNIDPhoto = Left(ktp, sizeData)
         End If
     End Function
 #End Region
