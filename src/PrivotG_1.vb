@@ -23,6 +23,7 @@ Public Class PrivotG_1
     Dim DataBaseTable As DataTable
     Dim DataAdapter As OdbcDataAdapter
     Dim voption As String
+    Private boldFont As Font
 
     Public Sub New()
 
@@ -36,48 +37,54 @@ Public Class PrivotG_1
         DevExpress.UserSkins.BonusSkins.Register()
     End Sub
     Private Sub CloseIngMe(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If boldFont IsNot Nothing Then
+            boldFont.Dispose()
+            boldFont = Nothing
+        End If
 
     End Sub
     Public Sub refreshdata()
 
         w.CreateWaitDialog("", "")
+        Try
+            If _Mysqlcon.State = ConnectionState.Closed Then
+                _Mysqlcon = New SqlConnection
+                _Mysqlcon.ConnectionString = M._MySqlConnectiongString
+                _Mysqlcon.Open()
+            End If
 
-        If _Mysqlcon.State = ConnectionState.Closed Then
-            _Mysqlcon = New SqlConnection
-            _Mysqlcon.ConnectionString = M._MySqlConnectiongString
-            _Mysqlcon.Open()
-        End If
+            Dim Tsql As String = ""
+            Dim Da As SqlDataAdapter
+            Dim dt As DataTable
 
-        Dim Tsql As String = ""
-        Dim Da As SqlDataAdapter
-        Dim dt As DataTable
+            ' The constant 1 As Vtotal gives every stock row a count of one, so the data field sums to
+            ' a record count per cell. For example, three rows with the same kind and year show 3.
+            Tsql = "Select *,S.Stock_Id As Stock_Id,S.Runrecno As Runrecno,1 As Vtotal "
+            Tsql &= "From Stock As S,_SubDirect As Sd,_Direct As D"
+            Tsql &= " Where S.SubDirect_Id=Sd.SubDirect_Id And Sd.Direct_Id=D.Direct_Id"
+            ' voption is appended after the join conditions, so it must start with " And " or be
+            ' empty. A value of Nothing adds nothing to the string.
+            Tsql &= voption
+            Tsql &= " Order by S.Stock_pee,S.DataFrom,S.Stock_Kind,S.Computer_kind"
 
-        ' The constant 1 As Vtotal gives every stock row a count of one, so the data field sums to
-        ' a record count per cell. For example, three rows with the same kind and year show 3.
-        Tsql = "Select *,S.Stock_Id As Stock_Id,S.Runrecno As Runrecno,1 As Vtotal "
-        Tsql &= "From Stock As S,_SubDirect As Sd,_Direct As D"
-        Tsql &= " Where S.SubDirect_Id=Sd.SubDirect_Id And Sd.Direct_Id=D.Direct_Id"
-        ' voption is appended after the join conditions, so it must start with " And " or be
-        ' empty. A value of Nothing adds nothing to the string.
-        Tsql &= voption
-        Tsql &= " Order by S.Stock_pee,S.DataFrom,S.Stock_Kind,S.Computer_kind"
+            Da = New SqlDataAdapter(Tsql, _Mysqlcon)
+            ' Fill opens a closed connection itself and closes it again afterwards, so closing it here
+            ' does not stop the load.
+            _Mysqlcon.Close()
+            dt = New DataTable
+            Da.Fill(dt)
 
-        Da = New SqlDataAdapter(Tsql, _Mysqlcon)
-        ' Fill opens a closed connection itself and closes it again afterwards, so closing it here
-        ' does not stop the load.
-        _Mysqlcon.Close()
-        dt = New DataTable
-        Da.Fill(dt)
+            If dt.Rows.Count > 0 Then
 
-        If dt.Rows.Count > 0 Then
+            Else
 
-        Else
+            End If
 
-        End If
-
-        PivotGridControl1.DataSource = Nothing
-        PivotGridControl1.DataSource = dt
-        w.CloseWaitDialog()
+            PivotGridControl1.DataSource = Nothing
+            PivotGridControl1.DataSource = dt
+        Finally
+            w.CloseWaitDialog()
+        End Try
 
     End Sub
 
@@ -122,7 +129,8 @@ Public Class PrivotG_1
         ' highlighted.
         If e.Value IsNot Nothing And Convert.ToDecimal(e.Value) < 0 Then
             e.Appearance.BackColor = Color.Yellow
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            If boldFont Is Nothing Then boldFont = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = boldFont
         End If
     End Sub
 
