@@ -14,7 +14,7 @@ Public Class ShutdownComputer
     End Sub
 
     Sub LogOff()
-        Process.Start("shutdown", "-l -t 00")
+        Process.Start("shutdown", "-l")
     End Sub
 
 End Class
