@@ -46,8 +46,12 @@ Partial Public Class XtraAddEdit
             SimpleButton4.Enabled = False
         End If
 
-        ' This compares the group text in ComboBoxEdit1 as it stands now, before Ini_get sets it
-        ' from the order. Moving these checks below Ini_get would change what is compared.
+        ' Order matters. The group list must be filled before Ini_get sets ComboBoxEdit1.Text.
+        ' RefreshData filters on TextEdit9, which only Ini_get fills.
+        Addsurveillance_group()
+        Ini_get()
+
+        ' This compares the group text in ComboBoxEdit1 after Ini_get has set it from the order.
         If v.null2string(drSit("u_5")) <> "1" Then
             If v.null2string(MainMenu.did.Text) <> v.null2string(ComboBoxEdit1.Text) Then
                 SimpleButton1.Enabled = False
@@ -56,11 +60,6 @@ Partial Public Class XtraAddEdit
                 SimpleButton4.Enabled = False
             End If
         End If
-
-        ' Order matters. The group list must be filled before Ini_get sets ComboBoxEdit1.Text.
-        ' RefreshData filters on TextEdit9, which only Ini_get fills.
-        Addsurveillance_group()
-        Ini_get()
         RefreshData()
         defineGrid()
         addautocomplete()
@@ -112,7 +111,7 @@ Partial Public Class XtraAddEdit
             Next
         End If
 
-
+        scn.Close()
         w.CloseWaitDialog()
 
     End Sub
@@ -176,12 +175,11 @@ Partial Public Class XtraAddEdit
             If IsDate(dtr("order_inputdatetine").ToString) Then
                 tmp_date = dtr("order_inputdatetine").ToString
                 DateEdit2.EditValue = v.get_date(tmp_date)
-                ' TimeStart takes the full date and time. The Else branch below also assigns
-                ' tmp_date, which then holds the invoice date or the Date default.
+                ' TimeStart takes the full date and time. The Else branch below leaves it empty.
                 TimeStart.EditValue = tmp_date
             Else
                 DateEdit2.EditValue = DBNull.Value
-                TimeStart.EditValue = tmp_date
+                TimeStart.EditValue = DBNull.Value
             End If
 
             If IsDate(dtr("order_nut_date").ToString) Then
@@ -200,10 +198,6 @@ Partial Public Class XtraAddEdit
             End If
 
 
-            ' tmp_date still holds the last date parsed above (order_allow_date when valid,
-            ' otherwise an earlier one), so this replaces the value set from order_inputdatetine.
-            ' Reordering the date blocks changes what DateEdit2 gets.
-            DateEdit2.EditValue = v.get_date(tmp_date)
 
             TextEdit10.Text = v.null2string(dtr("order_user"))
 
@@ -309,9 +303,12 @@ Partial Public Class XtraAddEdit
             .AddWithValue("", v.null2string(TextEdit19.Text))
         End With
 
-        cmd.ExecuteNonQuery()
-        scn.Close()
-        w.CloseWaitDialog()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            scn.Close()
+            w.CloseWaitDialog()
+        End Try
 
         XtraMessageBox.Show("บันทึกรายการเรียบร้อยแล้ว", "Save", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         ' The form closes only after ExecuteNonQuery returns.
