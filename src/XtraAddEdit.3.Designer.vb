@@ -468,7 +468,7 @@ Partial Class XtraAddEdit
         Me.GridColumn5.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.GridColumn5.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
         Me.GridColumn5.Caption = "วันทำรายการ"
-        Me.GridColumn5.DisplayFormat.FormatString = "dd/MM/yy hh:mm"
+        Me.GridColumn5.DisplayFormat.FormatString = "dd/MM/yy HH:mm"
         Me.GridColumn5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn5.FieldName = "date_rec"
         Me.GridColumn5.Name = "GridColumn5"
