@@ -24,6 +24,8 @@ Imports talteNia.DLL_Miridor
 Partial Public Class XtraAddEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private _mailSent As Boolean
+
 #Region "GridView3"
 
 
@@ -72,13 +74,17 @@ Partial Public Class XtraAddEdit
             Dim ad As New MySqlDataAdapter(Str, SQLconn)
             ad.SelectCommand.Parameters.AddWithValue("", v.null2string(TextEdit9.Text))
             Dim dt As New DataTable
-            ad.Fill(dt)
-            SQLconn.Close()
+            Try
+                ad.Fill(dt)
+            Finally
+                SQLconn.Close()
+            End Try
             GridControl3.DataSource = dt
 
             GridView3.SetMasterRowExpanded(0, True)
             w.CloseWaitDialog()
         Catch ex As Exception
+            w.CloseWaitDialog()
             MsgBox(ex.Message)
             Exit Sub
         End Try
@@ -162,45 +168,51 @@ Partial Public Class XtraAddEdit
 
             Dim sqlcomm As MySqlCommand = Nothing
             sqlcomm = New MySqlCommand(Str, SQLconn)
-
-            With sqlcomm
-                ' Parameters carry no names and are added in the same order as the ? marks.
-                ' Reordering either the columns or these lines swaps the stored values.
-                .Parameters.Clear()
-                With .Parameters
-                    .AddWithValue("", v.null2string(TextEdit15.Text.ToString))
-                    .AddWithValue("", v.get_date(DateEdit4.EditValue, TimeEdit2.Text))
-                    .AddWithValue("", v.null2string(TextEdit16.Text.ToString))
-                    .AddWithValue("", v.null2string(ComboBoxEdit2.Text))
-                    .AddWithValue("", v.null2string(MemoEdit5.Text))
-                    ' This block runs only when item 0 is checked, so the first flag is always
-                    ' "Yes"; the second flag records whether the email will also be sent.
-                    If CheckedListBoxControl1.Items.Item(0).CheckState = CheckState.Checked Then .AddWithValue("", "Yes") Else .AddWithValue("", "No")
-                    If CheckedListBoxControl1.Items.Item(1).CheckState = CheckState.Checked Then .AddWithValue("", "Yes") Else .AddWithValue("", "No")
+            Try
+                With sqlcomm
+                    ' Parameters carry no names and are added in the same order as the ? marks.
+                    ' Reordering either the columns or these lines swaps the stored values.
+                    .Parameters.Clear()
+                    With .Parameters
+                        .AddWithValue("", v.null2string(TextEdit15.Text.ToString))
+                        .AddWithValue("", v.get_date(DateEdit4.EditValue, TimeEdit2.Text))
+                        .AddWithValue("", v.null2string(TextEdit16.Text.ToString))
+                        .AddWithValue("", v.null2string(ComboBoxEdit2.Text))
+                        .AddWithValue("", v.null2string(MemoEdit5.Text))
+                        ' This block runs only when item 0 is checked, so the first flag is always
+                        ' "Yes"; the second flag records whether the email will also be sent.
+                        If CheckedListBoxControl1.Items.Item(0).CheckState = CheckState.Checked Then .AddWithValue("", "Yes") Else .AddWithValue("", "No")
+                        If CheckedListBoxControl1.Items.Item(1).CheckState = CheckState.Checked Then .AddWithValue("", "Yes") Else .AddWithValue("", "No")
+                    End With
+                    .ExecuteNonQuery()
                 End With
-                .ExecuteNonQuery()
-            End With
 
-            Str = "Update tb10_nsw_lite_order"
-            Str += " Set order_status_isclose=?,order_status_mess=?"
-            Str += ",order_status_date_close=?,order_status_who_close=?"
-            Str += " Where order_refer=?"
+                Str = "Update tb10_nsw_lite_order"
+                Str += " Set order_status_isclose=?,order_status_mess=?"
+                Str += ",order_status_date_close=?,order_status_who_close=?"
+                Str += " Where order_refer=?"
 
-            sqlcomm = Nothing
-            sqlcomm = New MySqlCommand(Str, SQLconn)
+                sqlcomm = Nothing
+                sqlcomm = New MySqlCommand(Str, SQLconn)
 
-            With sqlcomm
-                .Parameters.Clear()
-                With .Parameters
-                    .AddWithValue("", v.null2string(ComboBoxEdit2.Text))
-                    .AddWithValue("", v.null2string(MemoEdit5.Text))
-                    .AddWithValue("", v.get_date(DateEdit4.EditValue, v.null2string(TimeEdit2.Text)))
-                    .AddWithValue("", v.null2string(TextEdit16.Text))
-                    .AddWithValue("", v.null2string(TextEdit15.Text.ToString))
+                With sqlcomm
+                    .Parameters.Clear()
+                    With .Parameters
+                        .AddWithValue("", v.null2string(ComboBoxEdit2.Text))
+                        .AddWithValue("", v.null2string(MemoEdit5.Text))
+                        .AddWithValue("", v.get_date(DateEdit4.EditValue, v.null2string(TimeEdit2.Text)))
+                        .AddWithValue("", v.null2string(TextEdit16.Text))
+                        .AddWithValue("", v.null2string(TextEdit15.Text.ToString))
+                    End With
+                    .ExecuteNonQuery()
                 End With
-                .ExecuteNonQuery()
-            End With
-            '*************************************************
+                '*************************************************
+            Catch ex As Exception
+                SQLconn.Close()
+                w.CloseWaitDialog()
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
 
             w.CloseWaitDialog()
             SQLconn.Close()
@@ -217,6 +229,7 @@ Partial Public Class XtraAddEdit
             w.CreateWaitDialog("", "")
             SendmailTextAndPicture()
             w.CloseWaitDialog()
+            If Not _mailSent Then Exit Sub
 
         End If
         '================================================
@@ -224,7 +237,7 @@ Partial Public Class XtraAddEdit
         DevExpress.XtraEditors.XtraMessageBox.Show("ดำเนินการเรียบร้อยแล้ว", "การดำเนินการ", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 
-        ' The form closes after the message whichever boxes were ticked.
+        ' The form closes after the message whichever boxes were ticked, unless the mail failed.
         Me.Close()
 
     End Sub
@@ -253,7 +266,7 @@ Partial Public Class XtraAddEdit
             email.IsBodyHtml = True                                         'รับค่าเป็น  ตัวหนา สี
             email.Subject = _subject
             email.Body = _body
-            test.AlternateViews.Add(av1)
+            email.AlternateViews.Add(av1)
 
 
             SmtpMail.Send(email)
@@ -268,6 +281,7 @@ Partial Public Class XtraAddEdit
     '##############################
     Sub SendmailTextAndPicture()
         w.CreateWaitDialog("", "")
+        _mailSent = False
         Dim _subject As String = "แจ้งข่าวสารจาก หน่วยงาน"
         Dim _date As String = "เลข Invoice ที่ " & v.null2string(TextEdit2.Text) & "  ลงวันที่ " & DateEdit1.Text
         Dim _subject1 As String = "ระบบแจ้งการพิจารณาอนุญาตนำเข้าผลิตภัณฑ์อุตสาหกรรม"
@@ -387,8 +401,8 @@ Partial Public Class XtraAddEdit
         htmlVieww = AlternateView.CreateAlternateViewFromString(body11, Nothing, System.Net.Mime.MediaTypeNames.Text.Html)
         htmlVieww.LinkedResources.Add(Img1)
 
+        Dim mail As New System.Net.Mail.MailMessage
         Try
-            Dim mail As New System.Net.Mail.MailMessage
 
             With mail
                 .Subject = _subject
@@ -411,6 +425,7 @@ Partial Public Class XtraAddEdit
                 .Credentials = New Net.NetworkCredential(_email, _pass)
                 .EnableSsl = True
                 .Send(mail)
+                _mailSent = True
 
             End With
         Catch ex As Exception
@@ -418,6 +433,8 @@ Partial Public Class XtraAddEdit
         Finally
             ' The wait dialog is closed whether the send succeeded or failed.
             w.CloseWaitDialog()
+            mail.Dispose()
+            Img2.Dispose()
         End Try
 
 
