@@ -158,7 +158,7 @@ Partial Class XtraAddEdit
         Me.GridColumn19.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         Me.GridColumn19.Caption = "วันที่"
         Me.GridColumn19.ColumnEdit = Me.RepositoryItemMemoEdit3
-        Me.GridColumn19.DisplayFormat.FormatString = "dd/MM/yy hh:mm"
+        Me.GridColumn19.DisplayFormat.FormatString = "dd/MM/yy HH:mm"
         Me.GridColumn19.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn19.FieldName = "order_datetime_close"
         Me.GridColumn19.Name = "GridColumn19"
