@@ -120,9 +120,6 @@ Public Class XtraShowStore
                     TimeStart.EditValue = bd
                 End If
 
-                ' This runs after either branch, so DateEdit2 always ends up showing bd, even when
-                ' the Else branch set it to DBNull.
-                DateEdit2.EditValue = v.get_date(bd)
 
             End With
             w.CloseWaitDialog()
@@ -182,9 +179,9 @@ Public Class XtraShowStore
 
         Dim sqlstr As String = ""
         Dim sqlwhere As String = ""
+        Dim cn As New MySqlConnection
         Try
 
-            Dim cn As New MySqlConnection
             cn.ConnectionString = M._MySqlConnectiongString
             Try
                 cn.Open()
@@ -211,6 +208,8 @@ Public Class XtraShowStore
             GridControl2.Focus()
             w.CloseWaitDialog()
         Catch ex As Exception
+            cn.Close()
+            w.CloseWaitDialog()
             MsgBox(ex.Message)
         End Try
     End Sub
