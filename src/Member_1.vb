@@ -310,7 +310,7 @@ L2:
     Function getNIDText(ByVal mCard As Integer) As String
         ' Fixed 1024-space buffer filled by the native call; Trim strips the unused padding.
         Dim mStr = Space(1024)
-        Dim mData As Integer
+        Dim mData As Integer = Len(mStr)
         ' A non-zero status means failure, returned as an empty string.
         If getNIDTextRD(mCard, mStr, mData) <> 0 Then Return ""
         getNIDText = Trim(mStr)
