@@ -172,7 +172,7 @@ Partial Public Class XtraAddEdit
                     End If
                     .AddWithValue("", v.get_date(DateEdit6.EditValue))
                     .AddWithValue("", v.null2string(TextEdit20.Text))
-                    .AddWithValue("", v.null2string(MainMenu.user.Text) & " " & Now.ToString("dd/MM/yy hh:mm"))
+                    .AddWithValue("", v.null2string(MainMenu.user.Text) & " " & Now.ToString("dd/MM/yy HH:mm"))
                     .AddWithValue("", v.get_date(DateEdit8.EditValue))
                 End With
                 cmd.ExecuteNonQuery()
