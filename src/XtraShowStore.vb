@@ -109,15 +109,14 @@ Public Class XtraShowStore
                 TextEdit1.Text = v.null2string(.Item("agent_email"))
                 MemoEdit6.Text = v.null2string(.Item("agent_mobile")) & " Tel " & v.null2string(.Item("agent_officephone")) & " ต่อ " & v.null2string(.Item("agent_officephone_to")) & " fax " & v.null2string(.Item("agent_fax")) & " faxต่อ " & v.null2string(.Item("agent_offficefax_to"))
 
-                ' If date_of_data is not a date, bd still holds trader_date from above, or the
-                ' default Date if neither field parsed.
+                ' If date_of_data is not a date, both boxes stay blank.
                 If IsDate(.Item("date_of_data").ToString) Then
                     bd = .Item("date_of_data").ToString
                     DateEdit2.EditValue = v.get_date(bd)
                     TimeStart.EditValue = bd
                 Else
                     DateEdit2.EditValue = DBNull.Value
-                    TimeStart.EditValue = bd
+                    TimeStart.EditValue = DBNull.Value
                 End If
 
 
