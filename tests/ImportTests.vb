@@ -43,16 +43,16 @@ Public Class ImportTests
         Return r
     End Function
 
-    Private Shared Sub Import(file As String)
+    Private Shared Function Import(file As String) As Ui
         Global.talteNia.My.MyProject.Forms.MainMenu = Nothing
         Dim menu = Global.talteNia.My.MyProject.Forms.MainMenu
-        Ui.Run(Sub()
-                   menu.Show()
-                   menu.TextEdit6.Text = file
-                   Ui.Raise(menu.SimpleButton5, "OnClick", EventArgs.Empty)
-                   menu.Close()
-               End Sub)
-    End Sub
+        Return Ui.Run(Sub()
+                          menu.Show()
+                          menu.TextEdit6.Text = file
+                          Ui.Raise(menu.SimpleButton5, "OnClick", EventArgs.Empty)
+                          menu.Close()
+                      End Sub)
+    End Function
 
     <Fact>
     Public Sub Import_ReplacesStockWithTheSheetRowsUntilEnd_AndMarksThem()
@@ -74,11 +74,16 @@ Public Class ImportTests
     End Sub
 
     <Fact>
-    Public Sub Import_OfASheetThatStartsWithEnd_LeavesStockEmpty()
+    Public Sub Import_OfASheetThatStartsWithEnd_LeavesStockEmpty_WithoutEndStopsAfterTheLastRow_UnopenedKeepsStock()
         Db.Reset()
         Ui.InNewFolder()
         Db.Exec("Insert Into Stock (Stock_Id,Stock_Kind) Values ('0999','Old')")
         Import(Workbook({New String() {Nothing, "end"}, Item("1", "1", "R-1", "1")}))
         Assert.Equal(0L, CLng(Db.Scalar("Select Count(*) From Stock")))
+        Assert.True(Import(Workbook({Item("1", "1", "R-1", "1"), Item("2", "1", "R-2", "2")})).Said("ดำเนินการเรียบร้อยแล้ว"))
+        Assert.Equal(2L, CLng(Db.Scalar("Select Count(*) From Stock")))
+        Dim run = Import(IO.Path.Combine(Environment.CurrentDirectory, "missing.xlsx"))
+        Assert.False(run.Said("ดำเนินการเรียบร้อยแล้ว"), String.Join("|", run.Messages))
+        Assert.Equal(2L, CLng(Db.Scalar("Select Count(*) From Stock")))
     End Sub
 End Class

@@ -6,15 +6,17 @@ Public Class LoginTests
         Return Global.talteNia.My.MyProject.Forms.LoginForm
     End Function
 
-    ''' <summary>Opens the login form as the program does and logs in; returns the windows it showed.</summary>
-    Private Shared Function LogIn(email As String, password As String, Optional remember As Boolean = False, Optional onMenu As Action(Of MainMenu) = Nothing) As Ui
+    ''' <summary>Opens the login form as the program does and logs in (again, after each menu closes, clicks times); returns the windows it showed.</summary>
+    Private Shared Function LogIn(email As String, password As String, Optional remember As Boolean = False, Optional onMenu As Action(Of MainMenu) = Nothing, Optional clicks As Integer = 1) As Ui
         Dim form = NewLogin()
         Return Ui.Run(Sub()
                           form.Show()
                           form.TxtUserName.Text = email
                           form.TxtPassword.Text = password
                           form.CheckEdit1.Checked = remember
-                          form.SimpleButton1.PerformClick()
+                          For n = 1 To clicks
+                              form.SimpleButton1.PerformClick()
+                          Next
                           If Not form.IsDisposed Then form.Close()
                       End Sub,
                       Function(f)
@@ -67,15 +69,17 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub LogIn_OpensMainMenuWithUserDivisionAndGroup_AndRemembersName()
+    Public Sub LogIn_OpensMainMenuWithUserDivisionAndGroup_AgainAfterItCloses_AndRemembersName()
         Db.Reset()
         Ui.InNewFolder()
-        Dim user = "", division = "", group = ""
+        Dim user = "", division = "", group = "", menus = 0
         LogIn("admin@dip.local", "1234", True, Sub(menu)
                                                     user = menu.user.Text
                                                     division = menu.Direct_Name.Text
                                                     group = menu.subname.Text
-                                                End Sub)
+                                                    menus += 1
+                                                End Sub, clicks:=2)
+        Assert.Equal(2, menus)
         Assert.Equal(Db.Scalar("Select username From userpassword Where email='admin@dip.local'"), user)
         Assert.Equal(Db.Scalar("Select Direct_name From _direct Where Direct_Id='1000'"), division)
         Assert.Equal(Db.Scalar("Select SubDirect_Name From _subdirect Where SubDirect_Id='1000'"), group)

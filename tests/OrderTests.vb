@@ -227,7 +227,7 @@ Public Class OrderTests
     End Sub
 
     <Fact>
-    Public Sub CloseOrder_SecondBox_MailsNoticeWithLogo_WithoutStatus()
+    Public Sub CloseOrder_SecondBox_MailsNoticeWithLogo_WithoutStatus_AFailedMailKeepsTheFormOpen()
         Login()
         Dim logo = Path.Combine(Application.StartupPath, "MiridorLogo.jpg")   ' the test runner is the program here
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MiridorLogo.jpg"), logo, True)
@@ -245,6 +245,15 @@ Public Class OrderTests
             Assert.Contains(Convert.ToBase64String(File.ReadAllBytes(logo)).TrimEnd("="c), mail.Replace(vbCrLf, ""))
             Assert.Equal(0L, Db.Scalar("Select Count(*) From tb10_nsw_lite_order_status"))
             Assert.Equal("ยังไม่ปิด", Db.Scalar("Select order_status_isclose From tb10_nsw_lite_order"))
+            Login()
+            Db.Exec("Update tb10_nsw_lite_trader Set agent_email=''")
+            Dim stayed = False
+            Open(Sub(f)
+                     shown = CloseOrder(f, reason, "Admin", False, True)
+                     stayed = f.Visible
+                 End Sub)
+            Assert.True(shown.Said("Not Ok") And Not shown.Said("ดำเนินการเรียบร้อยแล้ว"), String.Join("|", shown.Messages))
+            Assert.True(stayed)
         Finally
             File.Delete(logo)
         End Try
