@@ -7,7 +7,7 @@
 -- hold 1/0; dates are DATETIME; money is DECIMAL; all other columns are NULL-able so partial
 -- INSERTs work.
 --
--- Stock.DateRec (and Stock_History's copy) is text: FrmAdd_Edit.4.vb writes it as 'dd/MM/yyyy'
+-- Stock.DateRec (and Stock_History's copy) is text: FrmAdd_Edit.Save.vb writes it as 'dd/MM/yyyy'
 -- (get_DateFormat), which SQL Server with DATEFORMAT dmy took into a date but MariaDB refuses for a
 -- DATETIME; the item form's DateEdit parses the text back.
 
@@ -145,11 +145,11 @@ CREATE TABLE Stock (
   KEY ix_stock_subdirect (SubDirect_Id)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_unicode_ci;
 
--- "Insert Into Stock_History Select * From Stock Where Stock_Id=@Stock_Id" (FrmAdd_Edit.4.vb):
+-- "Insert Into Stock_History Select * From Stock Where Stock_Id=@Stock_Id" (FrmAdd_Edit.Save.vb):
 -- SQL Server skips the IDENTITY column _Runrecno, so the remaining columns are Stock's columns
 -- in Stock's order, Runrecno included (a plain copy here, not a key). In MariaDB list them:
 --   Insert Into Stock_History (Runrecno, Stock_Id, ..., Isexplorer) Select * From Stock ...
--- FrmShow_History.2.vb reads a row by _Runrecno; FrmAdd_Edit.5.vb reads _Runrecno too.
+-- FrmShow_History.Load.vb reads a row by _Runrecno; FrmAdd_Edit.FilesAndHistory.vb reads _Runrecno too.
 CREATE TABLE Stock_History (
   _Runrecno                INT AUTO_INCREMENT PRIMARY KEY,
   Runrecno                 INT           NULL,
@@ -204,7 +204,7 @@ CREATE TABLE Stock_File (
   KEY ix_file_stock_id (Stock_Id)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_unicode_ci;
 
--- ---------------------------------------------------------------- members (Member_14.vb)
+-- ---------------------------------------------------------------- members (Member_1.Data.vb)
 CREATE TABLE Member (
   Runrecno         INT AUTO_INCREMENT PRIMARY KEY,
   Id_member        VARCHAR(20)   NULL,
@@ -331,7 +331,7 @@ CREATE TABLE tb10_nsw_lite_operator (
   KEY ix_operator_name (name)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_unicode_ci;
 
--- Work log per order (XtraAddEdit.3.vb).
+-- Work log per order (XtraAddEdit.Letters.vb).
 CREATE TABLE tb10_nsw_lite_order_tran_operator (
   Runrecno          INT AUTO_INCREMENT PRIMARY KEY,
   date_rec          DATETIME     NULL,
@@ -352,7 +352,7 @@ CREATE TABLE tb10_nsw_lite_order_tran_operator (
   KEY ix_tran_refer (order_refer)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_unicode_ci;
 
--- Status history per order (XtraAddEdit.4.vb); the two flags hold 'Yes' / 'No'.
+-- Status history per order (XtraAddEdit.Status.vb); the two flags hold 'Yes' / 'No'.
 CREATE TABLE tb10_nsw_lite_order_status (
   Runrecno              INT AUTO_INCREMENT PRIMARY KEY,
   order_refer           VARCHAR(50)  NULL,

@@ -21,7 +21,7 @@ INSERT INTO userpassword (SubDirect_Id, email, password, username, active, statu
 VALUES ('1000', 'admin@dip.local', '1234', 'Admin', 1, 'admin',
         1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1);
 
--- lookup lists (values the code itself uses where it names them: MainMenu.2.vb's import)
+-- lookup lists (values the code itself uses where it names them: MainMenu.Import.vb's import)
 INSERT INTO _Stockkind (StockKind) VALUES
   ('Computer'), ('Printer'), ('Scanner'), ('Monitor'), ('Peripheral'), ('Other');
 

@@ -11,7 +11,7 @@ the same root is served over HTTP on port 81 by start.sh).
 import os
 import sys
 
-# Pairs taken from src/*.vb (LoginForm, FrmAdd_Edit.4/.5, XtraAddEdit.3, XtraShowStore, MainMenu.3).
+# Pairs taken from src/*.vb (LoginForm, FrmAdd_Edit.Save/.FilesAndHistory, XtraAddEdit.Letters, XtraShowStore, MainMenu.Lists).
 PAIRS = {
     ("<ftp-user>", "<ftp-password>"),
     ("FTP_USER", "FTP_PASSWORD"),
