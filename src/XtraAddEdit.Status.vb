@@ -245,7 +245,6 @@ Partial Public Class XtraAddEdit
     Public Sub SendEmail(ByVal _subject As String, ByVal _body As String, ByVal SendTo As String, ByVal av1 As AlternateView)
         ' Returns early with a message when no address is given, so no client or message is built.
         If v.null2string(SendTo).Length = 0 Then DevExpress.XtraEditors.XtraMessageBox.Show("คณไม่ได้ใส่ Email", "Email", MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
-        Dim test As New MailMessage
 
         Try
             Dim _email = v.null2string(SendTo)
@@ -338,11 +337,9 @@ Partial Public Class XtraAddEdit
         End Select
         '*********************************************************
         Dim Img1 As New System.Net.Mail.LinkedResource(Application.StartupPath & "\MiridorLogo.jpg", "image/jpg")
-        Dim Img2 As New System.Net.Mail.LinkedResource(Application.StartupPath & "\MiridorLogo.jpg", "image/jpg")
 
         ' "Image1" must match the cid:Image1 in the img tag, or the logo shows as a broken image.
         Img1.ContentId = "Image1"
-        Img2.ContentId = "Image2"
 
 
         Dim body11 As String
@@ -434,7 +431,6 @@ Partial Public Class XtraAddEdit
             ' The wait dialog is closed whether the send succeeded or failed.
             w.CloseWaitDialog()
             mail.Dispose()
-            Img2.Dispose()
         End Try
 
 
