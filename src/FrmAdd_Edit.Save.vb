@@ -502,10 +502,10 @@ Partial Public Class FrmAdd_Edit
     End Sub
     Private Sub SetIndicator(ByVal val As Integer, ByVal icon As Boolean)
         GridView2.Invalidate()
-        GridView2.IndicatorWidth = Convert.ToInt32(val)
+        GridView2.IndicatorWidth = val
 
         GridView3.Invalidate()
-        GridView3.IndicatorWidth = Convert.ToInt32(val)
+        GridView3.IndicatorWidth = val
 
     End Sub
     Private Sub GridView2_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView2.CustomDrawRowIndicator

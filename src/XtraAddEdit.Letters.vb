@@ -546,7 +546,7 @@ Partial Public Class XtraAddEdit
     End Sub
     Private Sub SetIndicator_2(ByVal val As Integer, ByVal icon As Boolean)
         GridView2.Invalidate()
-        GridView2.IndicatorWidth = Convert.ToInt32(val)
+        GridView2.IndicatorWidth = val
     End Sub
     Private Sub gridView2_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles GridView2.CustomDrawRowIndicator
 

@@ -28,9 +28,9 @@ Partial Public Class XtraAddEdit
         DevExpress.UserSkins.BonusSkins.Register()
 
         ' A taller header row on all three grids.
-        Me.GridView1.ColumnPanelRowHeight = Convert.ToInt32(35)
-        Me.GridView2.ColumnPanelRowHeight = Convert.ToInt32(35)
-        Me.GridView3.ColumnPanelRowHeight = Convert.ToInt32(35)
+        Me.GridView1.ColumnPanelRowHeight = 35
+        Me.GridView2.ColumnPanelRowHeight = 35
+        Me.GridView3.ColumnPanelRowHeight = 35
 
     End Sub
     Public Sub InitSkins()
@@ -337,7 +337,7 @@ Partial Public Class XtraAddEdit
     End Sub
     Private Sub SetIndicator(val As Integer, icon As Boolean)
         GridView1.Invalidate()
-        GridView1.IndicatorWidth = Convert.ToInt32(val)
+        GridView1.IndicatorWidth = val
     End Sub
     Private Sub gridView1_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
         ' Negative handles are not data rows, so they get the header caption instead of a number.

@@ -103,7 +103,7 @@ Partial Public Class XtraAddEdit
 
     Private Sub SetIndicator_3(ByVal val As Integer, ByVal icon As Boolean)
         GridView3.BaseView.Invalidate()
-        Me.GridView3.IndicatorWidth = System.Convert.ToInt32(val)
+        Me.GridView3.IndicatorWidth = val
     End Sub
 
     ''' <summary>

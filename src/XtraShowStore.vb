@@ -147,7 +147,7 @@ Public Class XtraShowStore
 
     Private Sub SetIndicator(ByVal val As Integer, ByVal icon As Boolean)
         Me.GridView1.Invalidate()
-        Me.GridView1.IndicatorWidth = Convert.ToInt32(val)
+        Me.GridView1.IndicatorWidth = val
     End Sub
 
     Private Sub gridView1_CustomDrawRowIndicator(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
