@@ -123,7 +123,7 @@ Partial Public Class FrmAdd_Edit
         ' The destination is plain concatenation, so iPaddress must already include the ftp scheme
         ' and end with a slash.
         Dim M As FtpWebRequest = WebRequest.Create(iPaddress & FileNameDestination)
-        M.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
+        M.Credentials = New NetworkCredential(My.Settings.FtpUser, My.Settings.FtpPassword)
         M.Method = System.Net.WebRequestMethods.Ftp.UploadFile
         ' The whole file is read into memory before the request stream opens. A missing source
         ' file therefore fails before anything is sent.
@@ -170,7 +170,7 @@ Partial Public Class FrmAdd_Edit
     Private Sub PictureEdit8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureEdit8.Click
         Dim ck As String = XtraInputBox.Show("ใส่รหัสผ่านเพื่อเปิดการแก้ไข คำอธิบาย", "Password", "").ToString 'InputBox
         ' The description column becomes editable only when the entered text matches exactly.
-        If "EDIT_PASSWORD" = ck Then
+        If My.Settings.EditPassword = ck Then
             MessageBox.Show("ระบบเปิดเรียบร้อยแล้ว")
             GridColumn27.OptionsColumn.AllowEdit = True
             Exit Sub

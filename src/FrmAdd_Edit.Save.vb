@@ -646,7 +646,7 @@ Partial Public Class FrmAdd_Edit
 
         ' The return value is not checked, so the grid row is removed whether or not the server
         ' deletion succeeded.
-        WebDeleteFile(cRow("Stock_Filename"), MainMenu.Ipftp.Text, "FTP_USER", "FTP_PASSWORD")
+        WebDeleteFile(cRow("Stock_Filename"), MainMenu.Ipftp.Text, My.Settings.FtpUser, My.Settings.FtpPassword)
         GridView2.DeleteRow(GridView2.FocusedRowHandle)
 
         If _MysqlconHis.State = ConnectionState.Open Then

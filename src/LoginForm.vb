@@ -265,6 +265,6 @@ Friend Class LoginForm
 
     End Sub
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
-        v.WebDownloadFile("c:\TempPdf", "1.pdf", MainMenu.Ipftp.Text, "<ftp-user>", "<ftp-password>")
+        v.WebDownloadFile("c:\TempPdf", "1.pdf", MainMenu.Ipftp.Text, My.Settings.FtpLoginUser, My.Settings.FtpLoginPassword)
     End Sub
 End Class

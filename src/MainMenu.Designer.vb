@@ -404,7 +404,7 @@ Partial Class MainMenu
         Me.PasswordFTP.Name = "PasswordFTP"
         Me.PasswordFTP.Size = New System.Drawing.Size(65, 16)
         Me.PasswordFTP.TabIndex = 39
-        Me.PasswordFTP.Text = "<ftp-password>"
+        Me.PasswordFTP.Text = My.Settings.FtpMenuPassword
         '
         'UserFtp
         '
@@ -415,7 +415,7 @@ Partial Class MainMenu
         Me.UserFtp.Name = "UserFtp"
         Me.UserFtp.Size = New System.Drawing.Size(43, 16)
         Me.UserFtp.TabIndex = 38
-        Me.UserFtp.Text = "admin"
+        Me.UserFtp.Text = My.Settings.FtpMenuUser
         '
         'Ipftp
         '

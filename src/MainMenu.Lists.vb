@@ -126,8 +126,8 @@ Partial Public Class MainMenu
         Dim PassDownload As String = ""
         Template_Path = Application.StartupPath
         Download_Path = My.Settings.UpdatePath
-        UserDownload = "win7"
-        PassDownload = "<password>"
+        UserDownload = My.Settings.UpdateUser
+        PassDownload = My.Settings.UpdatePassword
 
         w.CreateWaitDialog("", "")
         v.WebDownloadFile(Template_Path, "UpdateDipVersion.exe", Download_Path, UserDownload, PassDownload)

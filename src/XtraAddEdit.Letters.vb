@@ -394,7 +394,7 @@ Partial Public Class XtraAddEdit
 
         ' The file lands in c:\TempPdf. The viewer path below uses lower case, which Windows
         ' treats as the same folder.
-        v.WebDownloadFile("c:\TempPdf", file_name, MainMenu.Ipftp.Text, "admin", "PLACEHOLDER_FTP_PASSWORD")
+        v.WebDownloadFile("c:\TempPdf", file_name, MainMenu.Ipftp.Text, My.Settings.FtpOrderUser, My.Settings.FtpOrderPassword)
 
         w.CloseWaitDialog()
         Me.Cursor = Cursors.Default

@@ -251,7 +251,7 @@ Partial Public Class XtraAddEdit
             Dim SmtpMail As New SmtpClient
             Dim email As New MailMessage
             SmtpMail.UseDefaultCredentials = False
-            SmtpMail.Credentials = New Net.NetworkCredential("alerts@agency.example", "<SMTP_PASSWORD>")
+            SmtpMail.Credentials = New Net.NetworkCredential("alerts@agency.example", My.Settings.SmtpPassword)
             SmtpMail.Port = 587 ' Gmail works on this port
             ' SmtpClient starts TLS on the port-587 session only when EnableSsl is set.
             SmtpMail.EnableSsl = True
@@ -320,16 +320,16 @@ Partial Public Class XtraAddEdit
         Select Case _type.ToString.ToUpper
             Case Is = "SenderA".ToUpper
                 _email = "sender.a@mail.example"
-                _pass = "<SMTP_PASSWORD_A>"
+                _pass = My.Settings.SmtpPasswordSenderA
             Case Is = "SenderB".ToUpper
                 _email = "sender.b@mail.example"
-                _pass = "<SMTP_PASSWORD_B>"
+                _pass = My.Settings.SmtpPasswordSenderB
             Case Is = "MailGoThai".ToUpper
                 _email = "surveillance@mail.agency.example"
-                _pass = "<SMTP_PASSWORD_C>"
+                _pass = My.Settings.SmtpPasswordMailGoThai
             Case Is = "miridor".ToUpper
                 _email = "alerts@agency.example"
-                _pass = "<SMTP_PASSWORD>"
+                _pass = My.Settings.SmtpPassword
             ' No sender is set on this path and execution carries on, so the send below runs with
             ' empty credentials.
             Case Else

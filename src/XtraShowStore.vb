@@ -227,7 +227,7 @@ Public Class XtraShowStore
         Me.Cursor = Cursors.WaitCursor
         ' The download folder differs from the viewer path only in letter case, which Windows
         ' treats as the same folder.
-        v.WebDownloadFile("c:\TempPdf", file, MainMenu.Ipftp.Text, "admin", "FTP_PASSWORD")
+        v.WebDownloadFile("c:\TempPdf", file, MainMenu.Ipftp.Text, My.Settings.FtpReadUser, My.Settings.FtpReadPassword)
         w.CloseWaitDialog()
         Me.Cursor = Cursors.Default
         PdfViewer_1 = Nothing

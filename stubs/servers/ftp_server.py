@@ -11,7 +11,7 @@ the same root is served over HTTP on port 81 by start.sh).
 import os
 import sys
 
-# Pairs taken from src/*.vb (LoginForm, FrmAdd_Edit.Save/.FilesAndHistory, XtraAddEdit.Letters, XtraShowStore, MainMenu.Lists).
+# Pairs taken from the Ftp* and Update* accounts in src/app.config.
 PAIRS = {
     ("<ftp-user>", "<ftp-password>"),
     ("FTP_USER", "FTP_PASSWORD"),
