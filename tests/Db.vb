@@ -7,9 +7,13 @@ Public Class Db
     Private Shared ReadOnly Name As String = Settings.DatabaseName
     Private Shared ReadOnly SqlFolder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Database")
 
-    ''' <summary>The program's settings with the database switched to the tests' own (DIP_Servey_Tests),
+    ''' <summary>The program's settings as src/app.config gives them (under the test runner, Mono reads
+    ''' only the settings' defaults), with the database switched to the tests' own (DIP_Servey_Tests),
     ''' so that the tests never touch what the program keeps in DIP_Servey.</summary>
     Private Shared Function Configured() As Global.talteNia.My.MySettings
+        For Each s As Configuration.SettingElement In CType(Configuration.ConfigurationManager.GetSection("applicationSettings/talteNia.My.MySettings"), Configuration.ClientSettingsSection).Settings
+            Global.talteNia.My.MySettings.Default(s.Name) = s.Value.ValueXml.InnerText
+        Next
         Global.talteNia.My.MySettings.Default("DatabaseName") = Global.talteNia.My.MySettings.Default.DatabaseName & "_Tests"
         Return Global.talteNia.My.MySettings.Default
     End Function

@@ -258,17 +258,18 @@ Public Class StockTests
     End Sub
 
     <Fact>
-    Public Sub DescriptionEdit_OnlyBehindThePassword()
+    Public Sub DescriptionEdit_OnlyBehindTheConfiguredPassword()
         Start(Item & "'1001','Printer','REG-0001','ชำรุด','A','B','05/03/2024','1000','',1);Insert Into Stock_File (Stock_Id,Stock_Filename,Stock_Descrip) Values ('1001','x.pdf','เดิม')")
         Dim a = Open(1)
-        Dim typed = "1234"
+        Global.talteNia.My.MySettings.Default("EditPassword") = "ลับ" ' a department's own, set in app.config
+        Dim typed = "EDIT_PASSWORD"
         Dim password = Function(f As Form)
                            If f.Controls.ContainsKey("Answer") Then f.Controls("Answer").Text = typed
                            Return DialogResult.OK
                        End Function
         Assert.True(Ui.Run(Sub() Ui.Raise(a.PictureEdit8, "OnClick", EventArgs.Empty), password).Said("รหัสไม่ถูกต้อง"))
         Assert.False(a.GridColumn27.OptionsColumn.AllowEdit)
-        typed = "EDIT_PASSWORD"
+        typed = "ลับ"
         Assert.True(Ui.Run(Sub() Ui.Raise(a.PictureEdit8, "OnClick", EventArgs.Empty), password).Said("ระบบเปิดเรียบร้อยแล้ว"))
         a.XtraTabControl1.SelectedTabPage = a.XtraTabPage2
         Dim grid = GridOf(a.GridControl2)
