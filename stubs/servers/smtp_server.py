@@ -2,7 +2,8 @@
 """talteNia stand-in: local SMTP submission server (aiosmtpd) replacing smtp.gmail.com:587.
 
 STARTTLS with the given certificate, then AUTH LOGIN/PLAIN (only after STARTTLS) for the
-account src/XtraAddEdit.Status.vb uses (SmtpPassword in src/app.config). Every accepted message is saved as MAILDIR/<time>-<n>.eml.
+account src/XtraAddEdit.Status.vb uses (SmtpPassword in src/app.config). Every accepted message
+is saved as MAILDIR/<time>-<n>.eml.
 
   smtp_server.py CERT KEY MAILDIR      (SMTP_PORT env to change 587)
 """
